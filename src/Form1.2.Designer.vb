@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents KuhinjsiElementiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FajlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZatvoriProgramToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZatvoriProgramToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KuhinjskiElementiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViseciElementiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KrojnaListaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrikaziToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SacuvajToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ObrisiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StampajToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrikazKuhinje2DToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KakoSeKoristiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents putanja As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents KontaktirajteNasToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SacuvajModelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ObrisiModelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PomocnaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZatvoriToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrikaziToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents IzradiKrojnuListuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KalkulatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IstorijaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoviProjekatdaPokreceOdPocetkaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrikazKuhinjeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TroskoviToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrikaziOkvirnuCenuKuhinjeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As ToolStripSeparator
+    Friend WithEvents OtvoriToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SacuvajToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents StampajToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As ToolStripSeparator
+    Friend WithEvents NoviUnosToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripButton5 As ToolStripButton
+    Friend WithEvents ToolStripButton6 As ToolStripButton
+    Friend WithEvents ToolStripButton7 As ToolStripButton
+    Friend WithEvents ToolStripButton8 As ToolStripButton
+    Friend WithEvents PrintDocument1 As Printing.PrintDocument
+End Class

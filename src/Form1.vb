@@ -1,0 +1,222 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private StartPoint As Point
+
+    Friend WithEvents PrikaziPodatkeUExceluToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+    Private Sub ToolStripKalkulator_Click(sender As Object, e As EventArgs) Handles ToolStripKalkulator.Click
+        ToolStripKalkulator.Visible = False
+        ToolStripSeparator1.Visible = True
+        ToolStripocisti.Visible = False
+        ToolStripistorija.Visible = True
+        ToolStripKonverter.Visible = True
+        ' Form17 is closed so that only one embedded view occupies Panel7 at a time.
+        Form17.Close()
+
+        Label2.Text = "Kalkulator"
+        ' The form is sized to Panel7 before embedding so it fills the panel.
+        Form13.Width = Panel7.Width
+        Form13.Height = Panel7.Height
+        ' A form must stop being top-level before it can be added to a panel's Controls. Adding a
+        ' top-level form throws.
+        Form13.TopLevel = False
+        Form13.TopMost = True
+        Panel7.Controls.Add(Form13)
+        Form13.Show()
+        IstorijaToolStripMenuItem.Enabled = True
+
+    End Sub
+
+
+    Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles PictureBox7.Click
+
+    End Sub
+
+    Private Sub PictureBox7_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox7.MouseMove
+        ' Moving over this control restores PictureBox14's normal image, undoing the hover image
+        ' set in PictureBox14_MouseMove.
+        PictureBox14.Image = PictureBox15.Image
+        If e.Button = MouseButtons.Left Then
+            Dim dx As Integer = e.X - StartPoint.X
+            Dim dy As Integer = e.Y - StartPoint.Y
+            ' Panel4 is dragged horizontally only. Its vertical position never changes here.
+            Panel4.Location = New Point(Panel4.Location.X + dx, Panel4.Location.Y)
+        End If
+    End Sub
+
+    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
+
+    End Sub
+
+    Private Sub Label2_MouseMove(sender As Object, e As MouseEventArgs) Handles Label2.MouseMove
+        If e.Button = MouseButtons.Left Then
+            Dim dx As Integer = e.X - StartPoint.X
+            Dim dy As Integer = e.Y - StartPoint.Y
+            Panel4.Location = New Point(Panel4.Location.X + dx, Panel4.Location.Y)
+        End If
+    End Sub
+
+    Private Sub DodajKrojnuListuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DodajKrojnuListuToolStripMenuItem.Click
+        ' Any runtime error in this handler is swallowed. A line with fewer than ten "|" fields
+        ' fails on its first missing index, and the remaining subitem calls fail too, but the item
+        ' is still added with fewer columns. An empty line gives one field, so it is added with
+        ' only a first column.
+        On Error Resume Next
+        Form8.OpenFileDialog1.Filter = "KL fajl (*.klf)|*.klf"
+        ' Clearing FileName stops the dialog from preselecting the previously chosen file.
+        Form8.OpenFileDialog1.FileName = ""
+        If Form8.OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim afile() As String = System.IO.File.ReadAllLines((Form8.OpenFileDialog1.FileName))
+            For Each line As String In afile
+
+                ' Each line must hold ten "|"-separated fields, in the same order as the columns
+                ' of Form8.ListView1. Fields beyond the tenth are ignored.
+                Dim linea() As String = line.Split("|"c)
+                Dim it As New ListViewItem(linea(0))
+                it.SubItems.Add(linea(1))
+                it.SubItems.Add(linea(2))
+                it.SubItems.Add(linea(3))
+                it.SubItems.Add(linea(4))
+                it.SubItems.Add(linea(5))
+                it.SubItems.Add(linea(6))
+                it.SubItems.Add(linea(7))
+                it.SubItems.Add(linea(8))
+                it.SubItems.Add(linea(9))
+                Form8.ListView1.Items.Add(it)
+
+
+            Next
+            Form8.Label1.Text = "0"
+        End If
+
+    End Sub
+
+    Private Sub KalendarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KalendarToolStripMenuItem.Click
+        ToolStrip3.Visible = False
+        ' Both other embedded views are closed before the calendar takes Panel7.
+        Form13.Close()
+        Form17.Close()
+
+        Label2.Text = "Kalendar"
+        Form25.Width = Panel7.Width
+        Form25.Height = Panel7.Height
+        Form25.TopLevel = False
+        Form25.TopMost = True
+        Panel7.Controls.Add(Form25)
+        Form25.Show()
+        Panel4.Visible = True
+    End Sub
+
+    Private Sub Panel6_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel6.MouseMove
+        Form25.PictureBox1.Image = Form25.PictureBox2.Image
+        Form25.Label1.ForeColor = Color.Black
+        Form25.Label2.ForeColor = Color.Black
+    End Sub
+
+    Private Sub Panel6_Paint(sender As Object, e As PaintEventArgs) Handles Panel6.Paint
+
+    End Sub
+
+    Private Sub ToolStripButton13_Click(sender As Object, e As EventArgs) Handles ToolStripButton13.Click
+        ' The saved note lives in the project folder held in Form7.TextBox11. If that file exists,
+        ' it is deleted. Unsaved text is only cleared from the box.
+        If System.IO.File.Exists(Form7.TextBox11.Text & "\Beleske.klf") = True Then
+            ' DefaultButton2 makes "No" the default, so pressing Enter does not delete the note.
+            If MsgBox("Da li zelite da obrisete Belesku iz svog projekta?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2) = MsgBoxResult.Yes Then
+                rtb1.Text = ""
+                System.IO.File.Delete(Form7.TextBox11.Text & "\Beleske.klf")
+                MsgBox("Beleska je obrisana iz projekta.", MsgBoxStyle.Exclamation)
+                ' Collapses the notes panel to its 28-pixel header height.
+                Panel1.Height = 28
+                PictureBox1.Image = PictureBox2.Image
+            End If
+        ElseIf rtb1.Text <> "" Then
+            If MsgBox("Da li zelite da obrisete Belesku bez cuvanja?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2) = MsgBoxResult.Yes Then
+                rtb1.Text = ""
+            End If
+        Else
+            MsgBox("Beleska je vec prazna.", vbExclamation)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Closes every embedded view, so Panel4 is hidden with nothing left running in Panel7.
+    ''' </summary>
+    Private Sub PictureBox14_Click(sender As Object, e As EventArgs) Handles PictureBox14.Click
+        IstorijaToolStripMenuItem.Checked = False
+        PictureBox14.Image = PictureBox15.Image
+        Panel4.Visible = False
+        Form13.Close()
+        Form17.Close()
+        Form25.Close()
+    End Sub
+
+    Private Sub PictureBox14_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox14.MouseMove
+        PictureBox14.Image = PictureBox16.Image
+
+    End Sub
+
+    Private Sub ToolStrip3_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles ToolStrip3.ItemClicked
+
+    End Sub
+
+    Private Sub ToolStrip3_MouseMove(sender As Object, e As MouseEventArgs) Handles ToolStrip3.MouseMove
+        PictureBox14.Image = PictureBox15.Image
+    End Sub
+
+    Private Sub SacuvajKaoscvToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SacuvajKaoscvToolStripMenuItem.Click
+        ' The menu item reuses Form16's button handler and passes its own sender and event args.
+        Form16.Button1_Click(sender, e)
+    End Sub
+
+    Private Sub SacuvajKaoscvToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SacuvajKaoscvToolStripMenuItem1.Click
+        Form8.Button5_Click_1(sender, e)
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If ToolStripLabel1.Visible = False Then
+            ToolStripLabel1.Visible = True
+        Else
+            ToolStripLabel1.Visible = False
+        End If
+    End Sub
+
+    Private Sub OtvoriscvToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+        Form8.Button7_Click(sender, e)
+    End Sub
+
+    Private Sub PrikaziPodatkeKaocsvToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Form8.Button8_Click(sender, e)
+
+    End Sub
+
+    Private Sub PrikaziPodatkeUExceluToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Form16.Button2_Click(sender, e)
+    End Sub
+
+    Private Sub IstraziteCeneOkovaToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        ' Assigning MdiParent succeeds only if this form is an MDI container.
+        Form16.MdiParent = Me
+        Form16.Show()
+        ' Location is set after Show, so it overrides any placement made while the form was being
+        ' shown.
+        Form16.Location = New Point(0, 0)
+        Form16.TabControl1.SelectedIndex = 1
+        Form16.TabControl1.Height = 407
+        Form16.Label6.Text = "Istrazite Cene"
+        Form16.Panel3.Visible = False
+        Form16.Label7.Visible = False
+        ' These file commands stay disabled while the price view is open. This handler never
+        ' re-enables them.
+        OtvoriToolStripMenuItem.Enabled = False
+        SacuvajToolStripMenuItem1.Enabled = False
+        StampajToolStripMenuItem1.Enabled = False
+        NoviUnosToolStripMenuItem.Enabled = False
+        SacuvajKaoscvToolStripMenuItem.Enabled = False
+        OtvoriscvToolStripMenuItem.Enabled = False
+        PrikaziPodatkeUExceluToolStripMenuItem.Enabled = False
+    End Sub
+
+End Class

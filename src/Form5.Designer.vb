@@ -1,0 +1,55 @@
+Partial Class Form5
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox50 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox49 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox51 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox52 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Osam As System.Windows.Forms.Panel
+    Friend WithEvents Osam11 As System.Windows.Forms.Label
+    Friend WithEvents Osam1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Sedam As System.Windows.Forms.Panel
+    Friend WithEvents Sedam11 As System.Windows.Forms.Label
+    Friend WithEvents Sedam1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Sest As System.Windows.Forms.Panel
+    Friend WithEvents Sest11 As System.Windows.Forms.Label
+    Friend WithEvents Sest1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pet As System.Windows.Forms.Panel
+    Friend WithEvents Pet11 As System.Windows.Forms.Label
+    Friend WithEvents Pet1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Cetiri As System.Windows.Forms.Panel
+    Friend WithEvents Cetiri11 As System.Windows.Forms.Label
+    Friend WithEvents Cetiri1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tri As System.Windows.Forms.Panel
+    Friend WithEvents Tri11 As System.Windows.Forms.Label
+    Friend WithEvents Tri1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Dva As System.Windows.Forms.Panel
+    Friend WithEvents Dva11 As System.Windows.Forms.Label
+    Friend WithEvents Dva1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jedan As System.Windows.Forms.Panel
+    Friend WithEvents Jedan11 As System.Windows.Forms.Label
+    Friend WithEvents Jedan1 As System.Windows.Forms.PictureBox
+End Class
