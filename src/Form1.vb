@@ -5,6 +5,13 @@ Partial Public Class Form1
 
     Friend WithEvents PrikaziPodatkeUExceluToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        MenuStrip1.Enabled = True
+        ToolStrip1.Enabled = True
+        ' No licence is registered, so the program runs as the trial and its paid functions stay refused.
+        ToolStripLabel1.Visible = True
+    End Sub
+
     Private Sub ToolStripKalkulator_Click(sender As Object, e As EventArgs) Handles ToolStripKalkulator.Click
         ToolStripKalkulator.Visible = False
         ToolStripSeparator1.Visible = True

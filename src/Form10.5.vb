@@ -225,4 +225,16 @@ Partial Public Class Form10
         End If
     End Sub
 
+    Public Sub Button2_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Public Sub Button3_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Public Sub Button7_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
 End Class

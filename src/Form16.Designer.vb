@@ -1,6 +1,8 @@
 Partial Class Form16
     Inherits System.Windows.Forms.Form
 
+    Private imageToPrint As System.Drawing.Image
+
     Friend WithEvents Panel9 As System.Windows.Forms.Panel
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage

@@ -386,4 +386,12 @@ Partial Public Class Form16
             End If
         End If
     End Sub
+    Public Sub Button1_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Public Sub Button2_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
 End Class

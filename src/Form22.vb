@@ -1,0 +1,3 @@
+Public Class Form22
+
+End Class
