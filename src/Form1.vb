@@ -190,11 +190,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OtvoriscvToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub OtvoriscvToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles OtvoriscvToolStripMenuItem1.Click
         Form8.Button7_Click(sender, e)
     End Sub
 
-    Private Sub PrikaziPodatkeKaocsvToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PrikaziPodatkeKaocsvToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrikaziPodatkeKaocsvToolStripMenuItem.Click
         Form8.Button8_Click(sender, e)
 
     End Sub
@@ -224,6 +224,37 @@ Partial Public Class Form1
         SacuvajKaoscvToolStripMenuItem.Enabled = False
         OtvoriscvToolStripMenuItem.Enabled = False
         PrikaziPodatkeUExceluToolStripMenuItem.Enabled = False
+    End Sub
+
+    Private Sub PrikaziToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrikaziToolStripMenuItem.Click, ToolStripButton5.Click
+        Form8.MdiParent = Me
+        Form8.Show()
+        Form8.Location = New Point(0, 0)
+        ' The items that act on the cut list are on while Form8 is open; its closing turns them off.
+        OtvoriToolStripMenuItem2.Enabled = True
+        SacuvajToolStripMenuItem.Enabled = True
+        StampajToolStripMenuItem.Enabled = True
+        PrikaziPodatkeKaocsvToolStripMenuItem.Enabled = True
+        OtvoriscvToolStripMenuItem1.Enabled = True
+        SacuvajKaoscvToolStripMenuItem1.Enabled = True
+        DodajKrojnuListuToolStripMenuItem.Enabled = True
+        ObrisiToolStripMenuItem.Enabled = True
+    End Sub
+
+    Private Sub OtvoriToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles OtvoriToolStripMenuItem2.Click
+        Form8.OtvoriKrojnuListu(sender, e)
+    End Sub
+
+    Private Sub SacuvajToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SacuvajToolStripMenuItem.Click
+        Form8.SacuvajKrojnuListu(sender, e)
+    End Sub
+
+    Private Sub StampajToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StampajToolStripMenuItem.Click
+        Form8.StampajKrojnuListu(sender, e)
+    End Sub
+
+    Private Sub ObrisiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ObrisiToolStripMenuItem.Click
+        Form8.ObrisiKrojnuListu(sender, e)
     End Sub
 
 End Class
