@@ -12,7 +12,8 @@ Public Class CutListTests
         Next
     End Sub
 
-    Private Sub Close8()
+    <TearDown>
+    Public Sub Close8()
         Forms.Form8.Label1.Text = "1"
         Forms.Form8.Close()
     End Sub
@@ -51,7 +52,6 @@ Public Class CutListTests
         Forms.Form8.ListView1.Items.Add("old")
         Ui.Run(Sub() Forms.Form1.OtvoriToolStripMenuItem2.PerformClick(), file)
         Assert.That(Rows(), [Is].EqualTo({Row1, Row2}))
-        Close8()
     End Sub
 
     <Test>
@@ -78,7 +78,6 @@ Public Class CutListTests
         Finally
             Forms.Form1.ToolStripLabel1.Visible = True
         End Try
-        Close8()
     End Sub
 
     <Test>
@@ -90,7 +89,6 @@ Public Class CutListTests
         Ui.Run(Sub() Forms.Form1.ObrisiToolStripMenuItem.PerformClick(), DialogResult.Yes)
         Assert.That(Forms.Form8.ListView1.Items.Count, [Is].EqualTo(0))
         Assert.That(Forms.Form8.Label1.Text, [Is].EqualTo("0"))
-        Close8()
     End Sub
 
     <Test>
@@ -117,7 +115,6 @@ Public Class CutListTests
             Forms.Form1.ToolStripLabel1.Visible = True
         End Try
         Assert.That(pages, [Is].GreaterThan(1))
-        Close8()
     End Sub
 
     <Test>
@@ -133,7 +130,6 @@ Public Class CutListTests
         Assert.That(firsts(), [Is].EqualTo("acb"))
         click(2)
         Assert.That(firsts(), [Is].EqualTo("bca"))
-        Close8()
     End Sub
 
 End Class
