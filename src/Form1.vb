@@ -199,11 +199,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub PrikaziPodatkeUExceluToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PrikaziPodatkeUExceluToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrikaziPodatkeUExceluToolStripMenuItem.Click
         Form16.Button2_Click(sender, e)
     End Sub
 
-    Private Sub IstraziteCeneOkovaToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub IstraziteCeneOkovaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IstraziteCeneOkovaToolStripMenuItem.Click
         ' Assigning MdiParent succeeds only if this form is an MDI container.
         Form16.MdiParent = Me
         Form16.Show()
@@ -224,6 +224,41 @@ Partial Public Class Form1
         SacuvajKaoscvToolStripMenuItem.Enabled = False
         OtvoriscvToolStripMenuItem.Enabled = False
         PrikaziPodatkeUExceluToolStripMenuItem.Enabled = False
+    End Sub
+
+    Private Sub PrikaziOkvirnuCenuKuhinjeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrikaziOkvirnuCenuKuhinjeToolStripMenuItem.Click, ToolStripButton6.Click
+        ' The mirror of IstraziteCeneOkovaToolStripMenuItem_Click: the cost list tab, with the file commands enabled.
+        Form16.MdiParent = Me
+        Form16.Show()
+        Form16.Location = New Point(0, 0)
+        Form16.TabControl1.SelectedIndex = 0
+        Form16.TabControl1.Height = 375
+        Form16.Label6.Text = "Okvirna Cena"
+        Form16.Panel3.Visible = True
+        Form16.Label7.Visible = True
+        OtvoriToolStripMenuItem.Enabled = True
+        SacuvajToolStripMenuItem1.Enabled = True
+        StampajToolStripMenuItem1.Enabled = True
+        NoviUnosToolStripMenuItem.Enabled = True
+        SacuvajKaoscvToolStripMenuItem.Enabled = True
+        OtvoriscvToolStripMenuItem.Enabled = True
+        PrikaziPodatkeUExceluToolStripMenuItem.Enabled = True
+    End Sub
+
+    Private Sub OtvoriToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OtvoriToolStripMenuItem.Click
+        Form16.Button6_Click(sender, e)
+    End Sub
+
+    Private Sub SacuvajToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SacuvajToolStripMenuItem1.Click
+        Form16.Button5_Click(sender, e)
+    End Sub
+
+    Private Sub StampajToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles StampajToolStripMenuItem1.Click
+        Form16.Button4_Click(sender, e)
+    End Sub
+
+    Private Sub NoviUnosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NoviUnosToolStripMenuItem.Click
+        Form16.Button3_Click(sender, e)
     End Sub
 
 End Class

@@ -292,7 +292,7 @@ Partial Public Class Form16
         pagenum = 0
     End Sub
 
-    Private Sub Form16_LocationChanged(sender As Object, e As EventArgs)
+    Private Sub Form16_LocationChanged(sender As Object, e As EventArgs) Handles MyBase.LocationChanged
         ' Form19 is centred horizontally on this form with its top at this form's vertical middle;
         ' e.g. Top 100 and Height 400 put Form19.Top at 300.
         Form19.Top = Me.Top + ((Me.Height) / 2)

@@ -29,7 +29,7 @@ Partial Public Class Form16
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SacuvajKaoscvToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
-    Private Sub Form16_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form16_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Form19 is closed before any prompt appears, and again in every branch below.
         Form19.Close()
         ' Label1 holds "1" when nothing needs saving. Load sets it to "1", while starting over or
@@ -77,7 +77,7 @@ Partial Public Class Form16
 
     End Sub
 
-    Private Sub Form16_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form16_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The image on Button4 is removed whenever Form1's ToolStripLabel1 is hidden.
         If Form1.ToolStripLabel1.Visible = False Then
             Button4.Image = Nothing
@@ -386,12 +386,94 @@ Partial Public Class Form16
             End If
         End If
     End Sub
-    Public Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Function EscapeCsv(ByVal value As String) As String
+        ' The same quoting as Form10's CSV export.
+        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCrLf) Then
+            value = value.Replace("""", """""")
+            value = """" & value & """"
+        End If
+        Return value
+    End Function
 
+    Public Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click, SacuvajKaoscvToolStripMenuItem.Click
+        ' Export runs only while Form1's trial label is hidden, as in Form10.
+        If Not Form1.ToolStripLabel1.Visible Then
+            If ListView1.Items.Count = 0 Then
+                MsgBox("Lista Troskova je prazna! Nije moguce Sacuvati praznu Listu.", MsgBoxStyle.Exclamation)
+            Else
+                Dim saveFileDialog As New SaveFileDialog()
+                saveFileDialog.Filter = "CSV Files|*.csv"
+                saveFileDialog.Title = "Sačuvaj kao CSV fajl"
+                saveFileDialog.FileName = "Troskovi.csv"
+                If saveFileDialog.ShowDialog() = DialogResult.OK Then
+                    Using writer As New System.IO.StreamWriter(saveFileDialog.FileName, False, System.Text.Encoding.UTF8)
+                        Dim headers As New List(Of String)
+                        For Each column As ColumnHeader In ListView1.Columns
+                            headers.Add(EscapeCsv(column.Text))
+                        Next
+                        writer.WriteLine(String.Join(",", headers))
+                        For Each item As ListViewItem In ListView1.Items
+                            Dim fields As New List(Of String)
+                            For i As Integer = 0 To item.SubItems.Count - 1
+                                fields.Add(EscapeCsv(item.SubItems(i).Text))
+                            Next
+                            writer.WriteLine(String.Join(",", fields))
+                        Next
+                    End Using
+                    MessageBox.Show("Troskovi izrade kuhinje su uspesno sacuvani kao CSV fajl.", "DraveTia Software",
+                                    MessageBoxButtons.OK, MessageBoxIcon.Information)
+                End If
+            End If
+        Else
+            MsgBox("Registrujte DraveTia Software placenom verzijom kako bi omogucili ovu funkciju.", MsgBoxStyle.Exclamation)
+        End If
     End Sub
 
-    Public Sub Button2_Click(sender As Object, e As EventArgs)
+    Public Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click, PrikaziPodatkeUExceluToolStripMenuItem.Click
+        If Not Form1.ToolStripLabel1.Visible Then
+            Dim oExcel As Object
+            Dim oBook As Object
+            Dim oSheet As Object
+            oExcel = CreateObject("Excel.Application")
+            oBook = oExcel.Workbooks.Add
+            oSheet = oBook.Sheets(1)
+            ' Row 1 holds the column headers and the rows start at row 2, as in Form10.
+            For i As Integer = 0 To ListView1.Columns.Count - 1
+                oSheet.Cells(1, i + 1).Value = ListView1.Columns(i).Text
+            Next
+            For i As Integer = 0 To ListView1.Items.Count - 1
+                For j As Integer = 0 To ListView1.Items(i).SubItems.Count - 1
+                    oSheet.Cells(i + 2, j + 1).Value = ListView1.Items(i).SubItems(j).Text
+                Next
+            Next
+            oExcel.Visible = True
+        Else
+            MsgBox("Registrujte DraveTia Software placenom verzijom kako bi omogucili ovu funkciju.", MsgBoxStyle.Exclamation)
+        End If
+    End Sub
 
+    Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click, Label5.Click, Label8.Click, Label9.Click, Label10.Click, Label11.Click, Label12.Click, Label13.Click
+        ' As Label3_Click: the label's panel is highlighted, the others whitened, and its shop's
+        ' picture and link are copied into PictureBox13 and LinkLabel10.
+        Dim i As Integer = Array.IndexOf(New Label() {Label4, Label5, Label8, Label9, Label10, Label11, Label12, Label13}, sender)
+        For Each p As Panel In Panel20.Controls
+            p.BackColor = Color.White
+        Next
+        sender.Parent.BackColor = Color.LightGray
+        PictureBox13.Image = New PictureBox() {PictureBox1, PictureBox2, PictureBox4, PictureBox6, PictureBox7, PictureBox8, PictureBox9, PictureBox10}(i).Image
+        LinkLabel10.Text = New LinkLabel() {LinkLabel1, LinkLabel2, LinkLabel3, LinkLabel5, LinkLabel6, LinkLabel7, LinkLabel8, LinkLabel9}(i).Text
+    End Sub
+
+    Private Sub Label3_MouseMove(sender As Object, e As MouseEventArgs) Handles Label3.MouseMove, Label4.MouseMove, Label5.MouseMove, Label8.MouseMove, Label9.MouseMove, Label10.MouseMove, Label11.MouseMove, Label12.MouseMove, Label13.MouseMove
+        sender.ForeColor = SystemColors.MenuHighlight
+    End Sub
+
+    Private Sub Panel19_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel19.MouseMove, TabPage1.MouseMove
+        Panel21_MouseMove(sender, e)
+    End Sub
+
+    Private Sub LinkLabel10_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
+        Process.Start(LinkLabel10.Text)
     End Sub
 
 End Class
