@@ -226,4 +226,112 @@ Partial Public Class Form1
         PrikaziPodatkeUExceluToolStripMenuItem.Enabled = False
     End Sub
 
+    ''' <summary>
+    ''' Opens and closes the notes panel: 28 pixels is the header alone, 314 shows ToolStrip2 and rtb1.
+    ''' </summary>
+    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click, Label1.Click, PictureBox5.Click, BeleskeToolStripMenuItem.Click, ToolStripButton2.Click
+        If Panel1.Height = 314 Then
+            Panel1.Height = 28
+            PictureBox1.Image = PictureBox2.Image
+        Else
+            Panel1.Height = 314
+            PictureBox1.Image = PictureBox3.Image
+        End If
+    End Sub
+
+    Private Sub ToolStripButton12_Click(sender As Object, e As EventArgs) Handles ToolStripButton12.Click
+        If System.IO.File.Exists(Form7.TextBox11.Text & "\Beleske.klf") = True Then
+            rtb1.Text = System.IO.File.ReadAllText(Form7.TextBox11.Text & "\Beleske.klf")
+        End If
+    End Sub
+
+    Private Sub ToolStripButton9_Click(sender As Object, e As EventArgs) Handles ToolStripButton9.Click
+        rtb1.Text = ""
+    End Sub
+
+    Private Sub ToolStripButton10_Click(sender As Object, e As EventArgs) Handles ToolStripButton10.Click
+        System.IO.File.WriteAllText(Form7.TextBox11.Text & "\Beleske.klf", rtb1.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Printing is refused in the trial, as Form16.Button4_Click refuses it, and set up the same way.
+    ''' </summary>
+    Private Sub ToolStripButton11_Click(sender As Object, e As EventArgs) Handles ToolStripButton11.Click
+        If ToolStripLabel1.Visible = False Then
+            Me.PrintPreviewDialog1.WindowState = FormWindowState.Maximized
+            Me.PrintPreviewDialog1.Document = Me.PrintDocument3
+            PrintDocument3.DefaultPageSettings.Landscape = False
+            Me.PrintPreviewDialog1.PrintPreviewControl.Columns = 1
+            Me.PrintPreviewDialog1.PrintPreviewControl.Rows = 2
+            Me.PrintPreviewDialog1.PrintPreviewControl.Zoom = 1.0
+            Me.PrintPreviewDialog1.ShowDialog()
+        Else
+            MsgBox("Registrujte DraveTia Software placenom verzijom kako bi omogucili ovu funkciju.", MsgBoxStyle.Exclamation)
+        End If
+    End Sub
+
+    Private Sub PrintDocument3_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
+        ' ostatak is the text still to print; Nothing between print jobs.
+        Static ostatak As String = Nothing
+        If ostatak Is Nothing Then ostatak = rtb1.Text
+        Dim znakova, redova As Integer
+        e.Graphics.MeasureString(ostatak, rtb1.Font, e.MarginBounds.Size, StringFormat.GenericTypographic, znakova, redova)
+        e.Graphics.DrawString(ostatak, rtb1.Font, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
+        ostatak = ostatak.Substring(znakova)
+        e.HasMorePages = ostatak <> ""
+        If e.HasMorePages = False Then ostatak = Nothing
+    End Sub
+
+    Private Sub PictureBox7_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox7.MouseDown, Label2.MouseDown
+        StartPoint = e.Location
+    End Sub
+
+    Private Sub OtvoriToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles OtvoriToolStripMenuItem1.Click, ToolStripButton3.Click
+        ToolStripKalkulator_Click(sender, e)
+        Form25.Close()
+        ToolStrip3.Visible = True
+        Panel4.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' The converter mode is the toolbar state that ToolStripKalkulator_Click undoes.
+    ''' </summary>
+    Private Sub KonverterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KonverterToolStripMenuItem.Click, ToolStripKonverter.Click
+        ToolStripKalkulator.Visible = True
+        ToolStripSeparator1.Visible = False
+        ToolStripocisti.Visible = False
+        ToolStripistorija.Visible = False
+        ToolStripKonverter.Visible = False
+        Form13.Close()
+        Form25.Close()
+
+        Label2.Text = "Konverter"
+        Form17.Width = Panel7.Width
+        Form17.Height = Panel7.Height
+        Form17.TopLevel = False
+        Form17.TopMost = True
+        Panel7.Controls.Add(Form17)
+        Form17.Show()
+        IstorijaToolStripMenuItem.Enabled = False
+        ToolStrip3.Visible = True
+        Panel4.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Shows or hides the calculator's history list; the menu check and "Ocisti" follow it.
+    ''' </summary>
+    Private Sub ToolStripistorija_Click(sender As Object, e As EventArgs) Handles ToolStripistorija.Click, IstorijaToolStripMenuItem.Click
+        Form13.ListBox1.Visible = Not Form13.ListBox1.Visible
+        IstorijaToolStripMenuItem.Checked = Form13.ListBox1.Visible
+        ToolStripocisti.Visible = Form13.ListBox1.Visible
+    End Sub
+
+    Private Sub ToolStripocisti_Click(sender As Object, e As EventArgs) Handles ToolStripocisti.Click
+        Form13.ListBox1.Items.Clear()
+    End Sub
+
+    Private Sub ZatvoriProgramToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ZatvoriProgramToolStripMenuItem1.Click
+        Me.Close()
+    End Sub
+
 End Class
