@@ -226,4 +226,28 @@ Partial Public Class Form1
         PrikaziPodatkeUExceluToolStripMenuItem.Enabled = False
     End Sub
 
+    Private Sub NoviProjekatdaPokreceOdPocetkaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NoviProjekatdaPokreceOdPocetkaToolStripMenuItem.Click, ToolStripButton4.Click
+        Form7.MdiParent = Me
+        Form7.Show()
+        Form7.Location = New Point(0, 0)
+    End Sub
+
+    Private Sub PrikazKuhinjeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrikazKuhinjeToolStripMenuItem.Click
+        Form5.MdiParent = Me
+        Form5.Show()
+        Form5.Location = New Point(0, 0)
+    End Sub
+
+    Private Sub SacuvajModelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SacuvajModelToolStripMenuItem.Click
+        Form5.Button1.PerformClick()
+    End Sub
+
+    Private Sub ObrisiModelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ObrisiModelToolStripMenuItem.Click
+        Form5.Obrisi2DPrikazToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    Private Sub IzradiKrojnuListuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IzradiKrojnuListuToolStripMenuItem.Click
+        Form5.Button3_Click_1(sender, e)
+    End Sub
+
 End Class

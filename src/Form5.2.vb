@@ -293,14 +293,6 @@ Partial Public Class Form5
             Form6.PictureBox17.Image = PictureBox17.Image
         End If
 
-        If PictureBox18.Width = 100 Or PictureBox18.Width = 101 Or PictureBox18.Width = 102 Or PictureBox18.Width = 103 Then
-            Form6.PictureBox18.Width = 54
-            Form6.PictureBox18.Image = PictureBox18.Image
-        Else
-            Form6.PictureBox18.Width = 108
-            Form6.PictureBox18.Image = PictureBox18.Image
-        End If
-
         If PictureBox26.Width = 100 Or PictureBox26.Width = 101 Or PictureBox26.Width = 102 Or PictureBox26.Width = 103 Then
             Form6.PictureBox26.Width = 54
             Form6.PictureBox26.Image = PictureBox26.Image
@@ -318,10 +310,10 @@ Partial Public Class Form5
         End If
         '------------------
         If PictureBox4.Height = 300 Then
-            ' Height map for the print view: 300 becomes 150, 451 becomes 243, and any other
+            ' Height map for the print view: 300 becomes 150, 450 becomes 243, and any other
             ' height becomes 103.
             Form6.PictureBox4.Height = 150
-        ElseIf PictureBox4.Height = 451 Then
+        ElseIf PictureBox4.Height = 450 Then
             Form6.PictureBox4.Height = 243
             ' The picture is raised before its checkbox, so the tall picture covers its neighbours
             ' while the checkbox stays on top of it.
@@ -333,7 +325,7 @@ Partial Public Class Form5
 
         If PictureBox10.Height = 300 Then
             Form6.PictureBox10.Height = 150
-        ElseIf PictureBox10.Height = 451 Then
+        ElseIf PictureBox10.Height = 450 Then
             Form6.PictureBox10.Height = 243
             Form6.PictureBox10.BringToFront()
             Form6.CheckBox2.BringToFront()
@@ -343,7 +335,7 @@ Partial Public Class Form5
 
         If PictureBox11.Height = 300 Then
             Form6.PictureBox11.Height = 150
-        ElseIf PictureBox11.Height = 451 Then
+        ElseIf PictureBox11.Height = 450 Then
             Form6.PictureBox11.Height = 243
             Form6.PictureBox11.BringToFront()
             Form6.CheckBox3.BringToFront()
@@ -352,7 +344,7 @@ Partial Public Class Form5
         End If
         If PictureBox12.Height = 300 Then
             Form6.PictureBox12.Height = 150
-        ElseIf PictureBox12.Height = 451 Then
+        ElseIf PictureBox12.Height = 450 Then
             Form6.PictureBox12.Height = 243
             Form6.PictureBox12.BringToFront()
             Form6.CheckBox4.BringToFront()
@@ -361,7 +353,7 @@ Partial Public Class Form5
         End If
         If PictureBox17.Height = 300 Then
             Form6.PictureBox17.Height = 150
-        ElseIf PictureBox17.Height = 451 Then
+        ElseIf PictureBox17.Height = 450 Then
             Form6.PictureBox17.Height = 243
             Form6.PictureBox17.BringToFront()
             Form6.CheckBox5.BringToFront()
@@ -371,7 +363,7 @@ Partial Public Class Form5
         '------------------------------------------------------------
         If PictureBox26.Height = 300 Then
             Form6.PictureBox26.Height = 150
-        ElseIf PictureBox26.Height = 451 Then
+        ElseIf PictureBox26.Height = 450 Then
             Form6.PictureBox26.Height = 243
             Form6.PictureBox26.BringToFront()
             Form6.CheckBox6.BringToFront()
@@ -380,7 +372,7 @@ Partial Public Class Form5
         End If
         If PictureBox43.Height = 300 Then
             Form6.PictureBox43.Height = 150
-        ElseIf PictureBox43.Height = 451 Then
+        ElseIf PictureBox43.Height = 450 Then
             Form6.PictureBox43.Height = 243
             Form6.PictureBox43.BringToFront()
             Form6.CheckBox15.BringToFront()
