@@ -226,4 +226,32 @@ Partial Public Class Form1
         PrikaziPodatkeUExceluToolStripMenuItem.Enabled = False
     End Sub
 
+    Private Sub KuhinjskiElementiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KuhinjskiElementiToolStripMenuItem.Click, ToolStripButton1.Click
+        Form2.MdiParent = Me
+        Form2.Show()
+        Form2.Location = New Point(0, 0)
+        Form2.TabControl1.SelectedIndex = 0
+    End Sub
+
+    Private Sub ViseciElementiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ViseciElementiToolStripMenuItem.Click
+        Form2.MdiParent = Me
+        Form2.Show()
+        Form2.Location = New Point(0, 0)
+        Form2.TabControl1.SelectedIndex = 1
+    End Sub
+
+    Private Sub VertikalniElementiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VertikalniElementiToolStripMenuItem.Click
+        Form2.MdiParent = Me
+        Form2.Show()
+        Form2.Location = New Point(0, 0)
+        Form2.TabControl1.SelectedIndex = 2
+    End Sub
+
+    Private Sub UgradniElementiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UgradniElementiToolStripMenuItem.Click
+        Form2.MdiParent = Me
+        Form2.Show()
+        Form2.Location = New Point(0, 0)
+        Form2.TabControl1.SelectedIndex = 3
+    End Sub
+
 End Class

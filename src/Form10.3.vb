@@ -22,7 +22,7 @@ Partial Public Class Form10
         End If
     End Sub
 
-    Private Sub Form10_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) 'Postavljanje forme u zavisnosti od lokacije glavne forme
+    Private Sub Form10_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LocationChanged 'Postavljanje forme u zavisnosti od lokacije glavne forme
         ' Form20's top edge sits at this form's vertical midpoint, and it is centred horizontally.
         ' Example: Left 100, Width 800 and Form20 width 400 give Form20.Left 300.
         Form20.Top = Me.Top + Me.Height / 2

@@ -57,6 +57,7 @@ Partial Public Class Form10
             Form20.TextBox10.Text = lvi.SubItems(9).Text
             Form20.Label2.Text = "Izmeni Stavku u Krojnoj Listi Pojedinacnog Elementa"
             Form20.Button2.Visible = False
+            Form20.Button1.Visible = True
             ' The edit form's labels take the current ListView1 headers of columns 5, 6, 8 and 9
             ' so they match the list.
             Form20.Label7.Text = ListView1.Columns(5).Text

@@ -64,7 +64,7 @@ Partial Public Class Form2
     Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
     Friend WithEvents kantfront As System.Windows.Forms.Label
 
-    Private Sub Form2_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form2_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         Form10.Close()
 
     End Sub
@@ -78,7 +78,7 @@ Partial Public Class Form2
     ''' derived from it. With a form height of 600 and Panel2 at 100, Panel1 is 562, Panel3 is 457
     ''' and TabControl1 is 452.
     ''' </summary>
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Panel1.Height = Me.Height - 38
         Panel3.Height = Panel1.Height - Panel2.Height - 5

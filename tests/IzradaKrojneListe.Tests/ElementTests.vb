@@ -1,0 +1,146 @@
+Public Class ElementTests
+
+    ''' <summary>Runs a form's event handler (also a Private one) with the form as sender.</summary>
+    Private Shared Sub Handler(target As Object, name As String, Optional e As EventArgs = Nothing)
+        target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {target, If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Opens Form2 from the menu, confirms the kitchen data and clicks one element picture.</summary>
+    Private Shared Sub OpenElement(picture As String)
+        Forms.Form1.KuhinjskiElementiToolStripMenuItem.PerformClick()
+        With Forms.Form2
+            .TextBox1.Text = "82" : .TextBox2.Text = "56" : .TextBox3.Text = "35" : .TextBox4.Text = "10"
+            .ComboBox1.Text = "1.8" : .ComboBox3.Text = "3.8" : .ComboBox4.Text = "ABS 2 mm" : .ComboBox2.Text = "Iverica" : .TextBox5.Text = "Bela"
+        End With
+        Handler(Forms.Form2, "Button1_Click")
+        Handler(Forms.Form2, picture & "_Click")
+    End Sub
+
+    Private Shared Function Cells(item As ListViewItem) As String()
+        Return item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray()
+    End Function
+
+    ''' <summary>Adds a row through Form20 ("Dodaj Stavku" needs a selected row).</summary>
+    Private Shared Sub AddRow(a As String, b As String, ParamArray cells() As String)
+        Dim f10 = Forms.Form10
+        f10.ListView1.Items(f10.ListView1.Items.Count - 1).Selected = True
+        f10.DodajStavkuToolStripMenuItem.PerformClick()
+        Assert.That(f10.MinimizeBox, [Is].False)
+        Forms.Form20.TextBox1.Text = a : Forms.Form20.TextBox11.Text = b
+        Dim boxes() As TextBox = {Forms.Form20.TextBox2, Forms.Form20.TextBox3, Forms.Form20.TextBox4, Forms.Form20.TextBox5, Forms.Form20.TextBox6, Forms.Form20.TextBox7, Forms.Form20.TextBox8, Forms.Form20.TextBox9, Forms.Form20.TextBox10}
+        For i As Integer = 0 To 8
+            boxes(i).Text = If(i < cells.Length, cells(i), "")
+        Next
+        Forms.Form20.Button2.PerformClick()
+        Assert.That(f10.MinimizeBox)
+    End Sub
+
+    <Test>
+    Public Sub ElementiMenuItemsOpenForm2OnTheirTab()
+        Dim f1 = Forms.Form1
+        Dim items() As ToolStripItem = {f1.KuhinjskiElementiToolStripMenuItem, f1.ViseciElementiToolStripMenuItem, f1.VertikalniElementiToolStripMenuItem, f1.UgradniElementiToolStripMenuItem, f1.ToolStripButton1}
+        Dim tabs() As Integer = {0, 1, 2, 3, 0}
+        For i As Integer = 0 To 4
+            items(i).PerformClick()
+            Assert.That(Forms.Form2.Visible)
+            Assert.That(Forms.Form2.MdiParent, [Is].SameAs(f1))
+            Assert.That(Forms.Form2.Location, [Is].EqualTo(New Point(0, 0)))
+            Assert.That(Forms.Form2.TabControl1.SelectedIndex, [Is].EqualTo(tabs(i)), items(i).Name)
+        Next
+        ' Form2_Load ran: its lists are filled, and its edge band choice renames Form10's headers.
+        Assert.That(Forms.Form2.ComboBox4.Items.Count, [Is].EqualTo(2))
+        Forms.Form2.ComboBox4.Text = "ABS 1 mm"
+        Assert.That(Forms.Form10.ListView1.Columns(9).Text, [Is].EqualTo("K Kant 1/42"))
+        Forms.Form2.ComboBox4.Text = "ABS 2 mm"
+    End Sub
+
+    <Test>
+    Public Sub FourDrawerBaseSharesTheHeightInHalfCentimetres()
+        OpenElement("PictureBox6")
+        Dim f = Forms.Form10
+        Assert.That(f.Visible And f.MdiParent Is Forms.Form1 And f.Panel5.Visible And Not f.Panel23.Visible)
+        Assert.That(f.Left, [Is].EqualTo(Forms.Form2.Left + Forms.Form2.Width))
+        Assert.That({f.ComboBox3.Text, f.ComboBox6.Text, f.TextBox5.Text, f.TextBox8.Text}, [Is].EqualTo({"0", "4", "0", "68.2"}))
+        Assert.That(f.TextBox8.Enabled, [Is].False)
+        f.plus1.PerformClick()
+        f.plus2.PerformClick()
+        f.minus1.PerformClick()
+        Assert.That({f.TextBox5.Text, f.TextBox6.Text, f.TextBox7.Text, f.TextBox8.Text}, [Is].EqualTo({"0", "0.5", "0", "67.7"}))
+    End Sub
+
+    <Test>
+    Public Sub OvenElementDrawerTakesTheHeightLeftUnderTheOven()
+        OpenElement("PictureBox25")
+        Dim f = Forms.Form10
+        Assert.That(f.PictureBox1.Width, [Is].EqualTo(102))
+        f.TextBox18.Text = "59.5"
+        Handler(f, "TextBox9_LostFocus")
+        Assert.That({f.TextBox5.Text, f.ComboBox3.Text, f.ComboBox4.Text, f.ComboBox5.Text}, [Is].EqualTo({"8.4", "0", "0", "0"}))
+        Assert.That(f.TextBox5.Enabled, [Is].False)
+    End Sub
+
+    <Test>
+    Public Sub Form20AddsAndEditsRows()
+        OpenElement("PictureBox2")
+        Dim f = Forms.Form10
+        Dim shown = Ui.Run(Sub() f.DodajStavkuToolStripMenuItem.PerformClick(), DialogResult.OK)
+        Assert.That(shown, [Is].EqualTo({"Krojna Lista je prazna. Nije moguce izvrsiti Dodavanje Stavki na praznoj listi."}))
+        f.ListView1.Items.Add(New ListViewItem({"72 x 56", "2", "Iverica", "Bela", "1", "", "", "", "", ""}))
+        AddRow("50", "20", "1", "Iverica", "Bela", "", "", "", "1")
+        Assert.That(Cells(f.ListView1.Items(1)), [Is].EqualTo({"50 x 20", "1", "Iverica", "Bela", "", "", "", "1", "", ""}))
+        ' Izmeni fills Form20 from the selected row; Button1 writes the changes back.
+        f.ListView1.SelectedItems.Clear()
+        f.ListView1.Items(1).Selected = True
+        f.IzmeniStavkuToolStripMenuItem.PerformClick()
+        Assert.That({Forms.Form20.TextBox1.Text, Forms.Form20.TextBox11.Text, Forms.Form20.TextBox8.Text, Forms.Form20.Label7.Text}, [Is].EqualTo({"50", "20", "1", "D Kant 2/22"}))
+        Forms.Form20.TextBox11.Text = "25"
+        Forms.Form20.TextBox2.Text = "3"
+        Forms.Form20.Button1.PerformClick()
+        Assert.That(Cells(f.ListView1.Items(1)), [Is].EqualTo({"50 x 25", "3", "Iverica", "Bela", "", "", "", "1", "", ""}))
+        Assert.That(f.ListView1.Items.Count, [Is].EqualTo(2))
+    End Sub
+
+    <Test>
+    Public Sub SummaryTabTotalsTheRowsAndCyclesItsUnits()
+        OpenElement("PictureBox2")
+        Dim f = Forms.Form10
+        f.TextBox1.Text = "60" : f.TextBox2.Text = "72"
+        f.ListView1.Items.Add(New ListViewItem({"72 x 56", "2", "Iverica", "Bela", "1", "", "", "", "", ""}))
+        AddRow("71.5", "29.5", "2", "MDF", "", "", "2", "", "", "2")
+        AddRow("70", "57", "1", "Lesonit")
+        f.TabControl1.SelectedIndex = 1
+        Handler(f, "TabControl1_Click")
+        Dim summary = f.ListView2.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text).ToArray()
+        Assert.That(summary, [Is].EqualTo({"60", "72", "56", "12282.5", "3990", "0", "144", "404", "0"}))
+        Assert.That(f.ListView2.Items(7).Text, [Is].EqualTo("D Kant 2/22"))
+        Handler(f, "ListView2_ColumnClick", New ColumnClickEventArgs(1))
+        Assert.That(f.Label37.Text, [Is].EqualTo("dm/dm²"))
+        Assert.That(f.ListView2.Items(3).SubItems(1).Text, [Is].EqualTo("122.825"))
+        Assert.That(f.ListView2.Items(6).SubItems(1).Text, [Is].EqualTo("14.4"))
+        For i As Integer = 1 To 3
+            Handler(f, "ListView2_ColumnClick", New ColumnClickEventArgs(1))
+        Next
+        Assert.That(f.ListView2.Columns(1).Text, [Is].EqualTo("Dimenzije (cm/cm²)"))
+        Assert.That(f.ListView2.Items(3).SubItems(1).Text, [Is].EqualTo("12282.5"))
+        f.TabControl1.SelectedIndex = 0
+    End Sub
+
+    <Test>
+    Public Sub ChoiceDialogsWriteBackAndCloseTheBackdrop()
+        OpenElement("PictureBox21")
+        Dim f = Forms.Form10
+        Assert.That(f.Panel23.Visible And f.ComboBox9.Text = "Klasicni" And f.ComboBox15.Text = "Ne")
+        Ui.Run(Sub() f.Button8.PerformClick(), New Action(Of Form)(Sub(d) CType(d, Form22).RadioButton1.PerformClick()))
+        Assert.That(f.ComboBox15.Text, [Is].EqualTo("Da"))
+        Ui.Run(Sub() Handler(f, "ComboBox13_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)), New Action(Of Form)(Sub(d) CType(d, Form23).RadioButton2.PerformClick()))
+        Assert.That(f.ComboBox13.Text, [Is].EqualTo("Upusten"))
+        Ui.Run(Sub() f.Button9.PerformClick(), New Action(Of Form)(Sub(d) d.Close()))
+        Assert.That(Application.OpenForms.OfType(Of Form26)().Any(), [Is].False)
+        OpenElement("PictureBox1")
+        f.ComboBox14.Text = "Upusten"
+        Ui.Run(Sub() Handler(f, "ComboBox14_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)), New Action(Of Form)(Sub(d) CType(d, Form23).RadioButton1.PerformClick()))
+        Assert.That(f.ComboBox14.Text, [Is].EqualTo("Prepusten"))
+        Assert.That(Application.OpenForms.OfType(Of Form26)().Any(), [Is].False)
+    End Sub
+
+End Class
