@@ -47,7 +47,8 @@ Partial Public Class Form10
         ' The logo is always scaled to 64x64, whatever size the PictureBox3 image is.
         logo = New Bitmap(imageToPrint, New Size(64, 64))
         picture1 = New Bitmap(imageToPrint1, PictureBox1.Width, PictureBox1.Height)
-        picture2 = New Bitmap(imageToPrint2, PictureBox2.Width, PictureBox2.Height)
+        ' The dishwasher has no mask picture (Form2 sets PictureBox2.Image to Nothing), so there is none to print.
+        picture2 = If(imageToPrint2 Is Nothing, Nothing, New Bitmap(imageToPrint2, PictureBox2.Width, PictureBox2.Height))
         ' The horizontal position comes from the unscaled image width, and fixed offsets are added
         ' when the logo is drawn.
         imgX = e.PageBounds.Right - imageToPrint.Width
@@ -201,7 +202,7 @@ Partial Public Class Form10
 
         e.Graphics.DrawString(CStr(pageNumber), ListView1.Font, Brushes.Black, (e.PageBounds.Width - pageNumberWidth) / 2, e.PageBounds.Bottom - ListView1.Font.Height * 2)
         ' The second picture is placed just under the last row drawn.
-        e.Graphics.DrawImage(picture2, 43, top + 11)
+        If picture2 IsNot Nothing Then e.Graphics.DrawImage(picture2, 43, top + 11)
         e.Graphics.DrawString("DraveTia Software", titleFont, Brushes.Black, 38, e.PageBounds.Top + 20)
         e.Graphics.DrawString("Krojna Lista - Pojedinacni element", subtitleFont, Brushes.Black, 38, e.PageBounds.Top + 40)
         e.Graphics.DrawString("Kupac:   " & My.Forms.Form7.TextBox12.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 60)

@@ -225,16 +225,128 @@ Partial Public Class Form10
         End If
     End Sub
 
-    Public Sub Button2_Click(sender As Object, e As EventArgs)
-
+    ''' <summary>
+    ''' Saves the cut list as a .klf file, one row a line with its 10 cells joined by "|", the format
+    ''' Form1's "Dodaj Krojnu Listu" reads. The dialog opens in the project folder (Form7.TextBox11).
+    ''' </summary>
+    Public Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If ListView1.Items.Count = 0 Then
+            MsgBox("Krojna Lista Pojedinacnog Elementa je prazna! Nije moguce Sacuvati praznu Krojnu Listu.", MsgBoxStyle.Exclamation)
+        Else
+            Dim saveFileDialog As New SaveFileDialog()
+            saveFileDialog.Filter = "KL fajl (*.klf)|*.klf"
+            saveFileDialog.FileName = "Krojna Lista Pojedinacno"
+            saveFileDialog.InitialDirectory = Form7.TextBox11.Text
+            If saveFileDialog.ShowDialog() = DialogResult.OK Then
+                Using objWriter As New StreamWriter(saveFileDialog.FileName)
+                    For Each item As ListViewItem In ListView1.Items
+                        objWriter.WriteLine(String.Join("|", item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text)))
+                    Next
+                End Using
+            End If
+        End If
     End Sub
 
-    Public Sub Button3_Click(sender As Object, e As EventArgs)
-
+    ''' <summary>
+    ''' Prints through a preview dialog only while Form1.ToolStripLabel1 is hidden, as Form16 does.
+    ''' </summary>
+    Public Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If Form1.ToolStripLabel1.Visible = False Then
+            Me.PrintPreviewDialog1.WindowState = FormWindowState.Maximized
+            Me.PrintPreviewDialog1.Document = Me.PrintDocument1
+            PrintDocument1.DefaultPageSettings.Landscape = False
+            Me.PrintPreviewDialog1.PrintPreviewControl.Columns = 1
+            Me.PrintPreviewDialog1.PrintPreviewControl.Rows = 2
+            Me.PrintPreviewDialog1.PrintPreviewControl.Zoom = 1.0
+            Me.PrintPreviewDialog1.ShowDialog()
+        Else
+            MsgBox("Registrujte DraveTia Software placenom verzijom kako bi omogucili ovu funkciju.", MsgBoxStyle.Exclamation)
+        End If
     End Sub
 
-    Public Sub Button7_Click(sender As Object, e As EventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        If ListView1.View = View.Details Then
+            PrintDetails(e)
+        End If
+    End Sub
 
+    Public Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        ' DefaultButton2 makes No the default, so pressing Enter does not wipe the list.
+        Dim s As MsgBoxResult = MsgBox("Da li ste sigurni da zelite da krenete ispocetka?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
+        If s = MsgBoxResult.Yes Then
+            ListView1.Items.Clear()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Ends the decor step and fills ListView1 with the element's parts, one row a part: "a x b" in
+    ''' cm rounded to 0.1, count, material, decor, then the edge band counts (long side 0,4, 2/22,
+    ''' 2/42, short side 0,4, 2/22, 2/42). A front is its opening less a 0.3 gap and 2 x kant both
+    ''' ways; a front equal to the one before it (doors side by side) adds to that row's count.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Panel15.Visible = False : Panel5.Visible = True : Label1.Text = "Unesite dimenzije Kuhinjskog Elementa" : ListView1.Items.Clear()
+        Dim W As Double = Val(TextBox1.Text) : Dim H As Double = Val(TextBox2.Text) : Dim D As Double = Val(TextBox3.Text) : Dim P As Double = Val(TextBox4.Text) : Dim t As Double = Val(ComboBox1.Text) : Dim r As Double = Val(ComboBox2.Text) : Dim k As Double = Val(kant.Text)
+        ' Tall elements have the 451 px picture (as in Button4_Click), wall elements no worktop (ComboBox2 "0"); the hood and the dishwasher get only fronts.
+        Dim visoki As Boolean = PictureBox1.Height = 451 : Dim viseci As Boolean = Not visoki And ComboBox2.Text = "0" : Dim samoFront As Boolean = Label11.Text = "Visina Aspiratora (cm)" Or Label2.Text = "Sirina Sudomasine (cm)"
+        ' Carcass height; the lower part of a wall element (TextBox4) is the opening of its lower doors.
+        Dim Hk As Double = If(viseci, H, H - P - r) : Dim donji As Double = If(viseci, P, 0)
+        ' Edge band cells 4 to 9: carcass "1|||||" (one long edge 0,4), fronts "|2|||2|" (all round 2/22), back none.
+        Dim zadnji As String = ""
+        Dim red = Sub(a As Double, b As Double, kom As Integer, materijal As String, dezen As String, kantovi As String, spoji As Boolean)
+                      Dim mera As String = Math.Round(a, 1) & " x " & Math.Round(b, 1)
+                      If spoji And mera & "|" & materijal & "|" & dezen = zadnji Then
+                          ListView1.Items(ListView1.Items.Count - 1).SubItems(1).Text = Val(ListView1.Items(ListView1.Items.Count - 1).SubItems(1).Text) + kom
+                      Else
+                          ListView1.Items.Add(New ListViewItem((mera & "|" & kom & "|" & materijal & "|" & dezen & "|" & kantovi).Split("|"c)))
+                      End If
+                      zadnji = If(spoji, mera & "|" & materijal & "|" & dezen, "")
+                  End Sub
+        ' A front takes the decor of its Panel15 field, or TextBox10 when that is empty; an opening without height gives none.
+        Dim front = Sub(visina As Double, sirina As Double, polje As TextBox)
+                        Dim dezen As String = If(polje.Text = "", TextBox10.Text, polje.Text)
+                        If visina > 0 Then red(visina - 0.3 - 2 * k, sirina - 0.3 - 2 * k, 1, If(dezen = "MDF", "MDF", "Iverica"), dezen, "|2|||2|", True)
+                    End Sub
+        ' Doors take TextBox11..13 one per door, or one per section of a tall element.
+        Dim vrataPolja() As TextBox = {TextBox11, TextBox12, TextBox13} : Dim j As Integer = 0
+        Dim vrata = Sub(visina As Double, n As Integer, sirina As Double, poDelu As Boolean)
+                        For v As Integer = 1 To n
+                            front(visina, sirina / n, vrataPolja(Math.Min(j, 2))) : If Not poDelu Then j = j + 1
+                        Next
+                        If poDelu And n > 0 Then j = j + 1
+                    End Sub
+
+        If Not samoFront Then
+            ' Bok: the two sides, carcass height by depth.
+            red(Hk, D, 2, "Iverica", TextBox10.Text, "1|||||", False)
+            ' Dno: the bottom between the sides.
+            red(W - 2 * t, D, 1, "Iverica", TextBox10.Text, "1|||||", False)
+            ' Vezna: the two rails of a base or tall element.
+            If Not viseci Then red(W - 2 * t, 10, 2, "Iverica", TextBox10.Text, "1|||||", False)
+            ' Plafon: the top of a wall element.
+            If viseci Then red(W - 2 * t, D, 1, "Iverica", TextBox10.Text, "1|||||", False)
+            ' Polica: as many shelves as ComboBox4 says.
+            If Val(ComboBox4.Text) > 0 Then red(W - 2 * t, D - 2, Val(ComboBox4.Text), "Iverica", TextBox10.Text, "1|||||", False)
+            ' Ledja: the hardboard back, without decor or edge.
+            red(Hk - 0.5, W - 0.5, 1, "Lesonit", "", "|||||", False)
+        End If
+        ' Fioka: one front per drawer of ComboBox6, as high as TextBox5..8 and as wide as the element, decor TextBox14..17.
+        Dim fioke() As TextBox = {TextBox5, TextBox6, TextBox7, TextBox8} : Dim fiokePolja() As TextBox = {TextBox14, TextBox15, TextBox16, TextBox17} : Dim ukupno As Double = 0
+        For i As Integer = 0 To Math.Min(Val(ComboBox6.Text), 4) - 1
+            front(Val(fioke(i).Text), W, fiokePolja(i)) : ukupno = ukupno + Val(fioke(i).Text)
+        Next
+        If visoki Then
+            ' Vrata of a tall element, from the floor up: TextBox20 and TextBox21, then the rest above TextBox22 (the microwave niche), with ComboBox12's counts; a section without doors is an appliance niche.
+            Dim broj() As String = (ComboBox12.Text & "/0/0").Split("/"c)
+            vrata(Val(TextBox20.Text), Val(broj(0)), W, True) : vrata(Val(TextBox21.Text), Val(broj(1)), W, True) : vrata(Hk - Val(TextBox20.Text) - Val(TextBox21.Text) - Val(TextBox22.Text), Val(broj(2)), W, True)
+        ElseIf ComboBox3.Text.Contains("A") Then
+            ' Vrata of a corner element: door A as wide as A (TextBox1), door B as wide as the return B (TextBox19).
+            vrata(Hk - donji - ukupno, 1, W, False) : If ComboBox3.Text.Contains("B") Then vrata(Hk - donji - ukupno, 1, Val(TextBox19.Text), False)
+        Else
+            ' Vrata: the doors of ComboBox3 side by side in the height left above the drawers (and above a wall element's lower part); after "/" the lower doors.
+            Dim broj() As String = (ComboBox3.Text & "/0").Split("/"c)
+            vrata(Hk - donji - ukupno, Val(broj(0)), W, False) : vrata(donji, Val(broj(1)), W, False)
+        End If
     End Sub
 
 End Class

@@ -16,9 +16,32 @@ Public Class ElementTests
         Handler(Forms.Form2, picture & "_Click")
     End Sub
 
-    Private Shared Function Cells(item As ListViewItem) As String()
-        Return item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray()
+    ''' <summary>The rows of a list, each its cells joined by "|".</summary>
+    Private Shared Function Rows(list As ListView) As String()
+        Return list.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToArray()
     End Function
+
+    ''' <summary>
+    ''' Opens an element, sets Form10 fields ("Name=Value"), goes to the decor step (Button4), sets
+    ''' them again (Button4 clears the decor fields) and confirms it (Button1). Returns the rows.
+    ''' </summary>
+    Private Shared Function Compute(picture As String, ParamArray fields() As String) As String()
+        OpenElement(picture)
+        Dim f = Forms.Form10
+        For pass As Integer = 1 To 2
+            For Each field As String In fields
+                f.Controls.Find(field.Split("="c)(0), True)(0).Text = field.Split("="c)(1)
+            Next
+            If pass = 1 Then f.Button4.PerformClick()
+        Next
+        f.Button1.PerformClick()
+        Return Rows(f.ListView1)
+    End Function
+
+    Private Shared ReadOnly Example() As String = {"68.2 x 56|2|Iverica|Bela|1|||||", "56.4 x 56|1|Iverica|Bela|1|||||", "56.4 x 10|2|Iverica|Bela|1|||||",
+        "67.7 x 59.5|1|Lesonit|||||||", "14.4 x 59.4|1|Iverica|Bela||2|||2|", "52.6 x 29.4|2|Iverica|Hrast||2|||2|"}
+
+    Private Const Trial As String = "Registrujte DraveTia Software placenom verzijom kako bi omogucili ovu funkciju."
 
     ''' <summary>Adds a row through Form20 ("Dodaj Stavku" needs a selected row).</summary>
     Private Shared Sub AddRow(a As String, b As String, ParamArray cells() As String)
@@ -87,7 +110,7 @@ Public Class ElementTests
         Assert.That(shown, [Is].EqualTo({"Krojna Lista je prazna. Nije moguce izvrsiti Dodavanje Stavki na praznoj listi."}))
         f.ListView1.Items.Add(New ListViewItem({"72 x 56", "2", "Iverica", "Bela", "1", "", "", "", "", ""}))
         AddRow("50", "20", "1", "Iverica", "Bela", "", "", "", "1")
-        Assert.That(Cells(f.ListView1.Items(1)), [Is].EqualTo({"50 x 20", "1", "Iverica", "Bela", "", "", "", "1", "", ""}))
+        Assert.That(Rows(f.ListView1)(1), [Is].EqualTo("50 x 20|1|Iverica|Bela||||1||"))
         ' Izmeni fills Form20 from the selected row; Button1 writes the changes back.
         f.ListView1.SelectedItems.Clear()
         f.ListView1.Items(1).Selected = True
@@ -96,7 +119,7 @@ Public Class ElementTests
         Forms.Form20.TextBox11.Text = "25"
         Forms.Form20.TextBox2.Text = "3"
         Forms.Form20.Button1.PerformClick()
-        Assert.That(Cells(f.ListView1.Items(1)), [Is].EqualTo({"50 x 25", "3", "Iverica", "Bela", "", "", "", "1", "", ""}))
+        Assert.That(Rows(f.ListView1)(1), [Is].EqualTo("50 x 25|3|Iverica|Bela||||1||"))
         Assert.That(f.ListView1.Items.Count, [Is].EqualTo(2))
     End Sub
 
@@ -141,6 +164,91 @@ Public Class ElementTests
         Ui.Run(Sub() Handler(f, "ComboBox14_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)), New Action(Of Form)(Sub(d) CType(d, Form23).RadioButton1.PerformClick()))
         Assert.That(f.ComboBox14.Text, [Is].EqualTo("Prepusten"))
         Assert.That(Application.OpenForms.OfType(Of Form26)().Any(), [Is].False)
+    End Sub
+
+    <Test>
+    Public Sub ComputeGivesTheWorkedExample()
+        Assert.That(Compute("PictureBox1", "TextBox1=60", "TextBox5=15", "TextBox11=Hrast", "TextBox12=Hrast"), [Is].EqualTo(Example))
+        Dim f = Forms.Form10
+        Assert.That(f.Panel15.Visible Or Not f.Panel5.Visible, [Is].False)
+        Assert.That(f.Label1.Text, [Is].EqualTo("Unesite dimenzije Kuhinjskog Elementa"))
+    End Sub
+
+    <Test>
+    Public Sub ComputeAppliesTheRulesToTheOtherFamilies()
+        ' Wall "1/1" with a lower part of 20: a top instead of rails, a shelf, upper and lower doors.
+        Assert.That(Compute("PictureBox16", "TextBox1=60", "TextBox2=72", "TextBox4=20", "ComboBox4=1", "TextBox12=Siva"), [Is].EqualTo({
+            "72 x 35|2|Iverica|Bela|1|||||", "56.4 x 35|1|Iverica|Bela|1|||||", "56.4 x 35|1|Iverica|Bela|1|||||", "56.4 x 33|1|Iverica|Bela|1|||||",
+            "71.5 x 59.5|1|Lesonit|||||||", "51.4 x 59.4|1|Iverica|Bela||2|||2|", "19.4 x 59.4|1|Iverica|Siva||2|||2|"}))
+        ' Tall with oven ("1/0/1"): lower door, the oven opening as a niche, upper door over the rest.
+        Assert.That(Compute("PictureBox22", "TextBox1=60", "TextBox2=210", "ComboBox2=3.8", "ComboBox4=", "TextBox20=80", "TextBox21=60", "TextBox12=Orah"), [Is].EqualTo({
+            "196.2 x 56|2|Iverica|Bela|1|||||", "56.4 x 56|1|Iverica|Bela|1|||||", "56.4 x 10|2|Iverica|Bela|1|||||", "195.7 x 59.5|1|Lesonit|||||||",
+            "79.4 x 59.4|1|Iverica|Bela||2|||2|", "55.6 x 59.4|1|Iverica|Orah||2|||2|"}))
+        ' Corner "1A/1B": carcass of width A, door A and the return door B.
+        Assert.That(Compute("PictureBox19", "TextBox1=90", "TextBox19=60"), [Is].EqualTo({
+            "68.2 x 56|2|Iverica|Bela|1|||||", "86.4 x 56|1|Iverica|Bela|1|||||", "86.4 x 10|2|Iverica|Bela|1|||||", "67.7 x 89.5|1|Lesonit|||||||",
+            "67.6 x 89.4|1|Iverica|Bela||2|||2|", "67.6 x 59.4|1|Iverica|Bela||2|||2|"}))
+        ' Hood and dishwasher: fronts only; an MDF decor makes an MDF front.
+        Assert.That(Compute("PictureBox26", "TextBox1=60", "TextBox2=40", "TextBox4=15"), [Is].EqualTo({"24.4 x 59.4|1|Iverica|Bela||2|||2|"}))
+        Assert.That(Compute("PictureBox24", "TextBox1=60", "TextBox11=MDF"), [Is].EqualTo({"67.6 x 59.4|1|MDF|MDF||2|||2|"}))
+    End Sub
+
+    <Test>
+    Public Sub SavedListReadsBackIntoTheKitchenList()
+        Dim folder As String = Ui.NewFolder()
+        Forms.Form7.TextBox11.Text = folder
+        Compute("PictureBox1", "TextBox1=60", "TextBox5=15", "TextBox11=Hrast", "TextBox12=Hrast")
+        Dim f = Forms.Form10
+        Ui.Run(Sub() f.SacuvajToolStripMenuItem.PerformClick(), "Element1.klf")
+        Dim file As String = Path.Combine(folder, "Element1.klf")
+        Assert.That(IO.File.ReadAllLines(file), [Is].EqualTo(Example))
+        Forms.Form8.ListView1.Items.Clear()
+        Ui.Run(Sub() Handler(Forms.Form1, "DodajKrojnuListuToolStripMenuItem_Click"), file)
+        Assert.That(Rows(Forms.Form8.ListView1), [Is].EqualTo(Example))
+        ' Obrisi asks first: No keeps the list, Yes clears it; an empty list is not saved.
+        Ui.Run(Sub() f.ObrisiToolStripMenuItem.PerformClick(), DialogResult.No)
+        Assert.That(f.ListView1.Items.Count, [Is].EqualTo(6))
+        Dim shown = Ui.Run(Sub() f.Button7.PerformClick(), DialogResult.Yes)
+        Assert.That(shown, [Is].EqualTo({"Da li ste sigurni da zelite da krenete ispocetka?"}))
+        Assert.That(f.ListView1.Items.Count, [Is].EqualTo(0))
+        shown = Ui.Run(Sub() f.Button2.PerformClick(), DialogResult.OK)
+        Assert.That(shown, [Is].EqualTo({"Krojna Lista Pojedinacnog Elementa je prazna! Nije moguce Sacuvati praznu Krojnu Listu."}))
+    End Sub
+
+    <Test>
+    Public Sub PrintCsvAndExcelAreRefusedInTrialAndOtherwiseGetTheRows()
+        ' The dishwasher has no mask picture, which the print must survive.
+        Compute("PictureBox24", "TextBox1=60", "TextBox11=MDF")
+        Dim f = Forms.Form10
+        Dim shown = Ui.Run(Sub()
+                               f.Button3.PerformClick()
+                               f.SacuvajKaocsvToolStripMenuItem.PerformClick()
+                               f.PrikaziPodatkeUExceluToolStripMenuItem.PerformClick()
+                           End Sub, DialogResult.OK, DialogResult.OK, DialogResult.OK)
+        Assert.That(shown, [Is].EqualTo({Trial, Trial, Trial}))
+        Dim lines() As String = {"Dimenzije (cm),Kom,Materijal,Dezen,""D Kant 0,4"",D Kant 2/22,D Kant 2/42,""K Kant 0,4"",K Kant 2/22,K Kant 2/42", "67.6 x 59.4,1,MDF,MDF,,2,,,2,"}
+        Forms.Form1.ToolStripLabel1.Visible = False
+        Try
+            Dim pages As Integer = 0
+            Ui.Run(Sub() f.StampajToolStripMenuItem.PerformClick(), New Action(Of Form)(
+                Sub(d)
+                    Dim document = CType(d, PrintPreviewDialog).Document
+                    Dim preview As New Drawing.Printing.PreviewPrintController()
+                    document.PrintController = preview
+                    document.Print()
+                    pages = preview.GetPreviewPageInfo().Length
+                    document.PrintController = Nothing
+                    d.Close()
+                End Sub))
+            Assert.That(pages, [Is].EqualTo(1))
+            Dim csv As String = Path.Combine(Ui.NewFolder(), "lista.csv")
+            Ui.Run(Sub() f.SacuvajKaocsvToolStripMenuItem.PerformClick(), csv, DialogResult.OK)
+            Assert.That(IO.File.ReadAllLines(csv), [Is].EqualTo(lines))
+            f.PrikaziPodatkeUExceluToolStripMenuItem.PerformClick()
+            Assert.That(IO.File.ReadAllLines(Path.Combine(Path.GetTempPath(), "Excel.Application.csv")), [Is].EqualTo(lines))
+        Finally
+            Forms.Form1.ToolStripLabel1.Visible = True
+        End Try
     End Sub
 
 End Class
