@@ -117,7 +117,7 @@ Partial Public Class Form10
 
     End Sub
 
-    Private Function EscapeCsv(ByVal value As String) As String
+    Friend Shared Function EscapeCsv(ByVal value As String) As String
         ' Add quotes and escape delimiters if necessary
         If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCrLf) Then
             ' Inner quotes are doubled before wrapping, so a"b becomes "a""b".

@@ -386,15 +386,6 @@ Partial Public Class Form16
             End If
         End If
     End Sub
-    Private Function EscapeCsv(ByVal value As String) As String
-        ' The same quoting as Form10's CSV export.
-        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCrLf) Then
-            value = value.Replace("""", """""")
-            value = """" & value & """"
-        End If
-        Return value
-    End Function
-
     Public Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click, SacuvajKaoscvToolStripMenuItem.Click
         ' Export runs only while Form1's trial label is hidden, as in Form10.
         If Not Form1.ToolStripLabel1.Visible Then
@@ -409,13 +400,13 @@ Partial Public Class Form16
                     Using writer As New System.IO.StreamWriter(saveFileDialog.FileName, False, System.Text.Encoding.UTF8)
                         Dim headers As New List(Of String)
                         For Each column As ColumnHeader In ListView1.Columns
-                            headers.Add(EscapeCsv(column.Text))
+                            headers.Add(Form10.EscapeCsv(column.Text))
                         Next
                         writer.WriteLine(String.Join(",", headers))
                         For Each item As ListViewItem In ListView1.Items
                             Dim fields As New List(Of String)
                             For i As Integer = 0 To item.SubItems.Count - 1
-                                fields.Add(EscapeCsv(item.SubItems(i).Text))
+                                fields.Add(Form10.EscapeCsv(item.SubItems(i).Text))
                             Next
                             writer.WriteLine(String.Join(",", fields))
                         Next

@@ -152,15 +152,6 @@ Public Class Form8
         ListView1.Sort()
     End Sub
 
-    Private Function EscapeCsv(ByVal value As String) As String
-        ' Add quotes and escape delimiters if necessary
-        If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCrLf) Then
-            value = value.Replace("""", """""")
-            value = """" & value & """"
-        End If
-        Return value
-    End Function
-
     Public Sub Button5_Click_1(sender As Object, e As EventArgs)
         ' Export runs only while this label on Form1 is hidden, as in Form10.
         If Not Form1.ToolStripLabel1.Visible Then
@@ -181,15 +172,15 @@ Public Class Form8
 
                         Dim headers As New List(Of String)
                         For Each column As ColumnHeader In ListView1.Columns
-                            headers.Add(EscapeCsv(column.Text))
+                            headers.Add(Form10.EscapeCsv(column.Text))
                         Next
                         writer.WriteLine(String.Join(",", headers))
 
                         For Each item As ListViewItem In ListView1.Items
                             Dim fields As New List(Of String)
-                            fields.Add(EscapeCsv(item.Text))
+                            fields.Add(Form10.EscapeCsv(item.Text))
                             For i As Integer = 1 To item.SubItems.Count - 1
-                                fields.Add(EscapeCsv(item.SubItems(i).Text))
+                                fields.Add(Form10.EscapeCsv(item.SubItems(i).Text))
                             Next
                             writer.WriteLine(String.Join(",", fields))
                         Next
