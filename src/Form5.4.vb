@@ -3,6 +3,15 @@ Imports System.Drawing.Printing
 Partial Public Class Form5
     Inherits System.Windows.Forms.Form
 
+    ' Image.Save(path) hands the path to GDI+ as it stands, which reads "\" as a folder separator only
+    ' on Windows; the file itself is written by System.IO, as every other file of the project is.
+    ' A slot without a picture fails in Save, before any file is written.
+    Private Sub SacuvajBmp(ByVal slika As Bitmap, ByVal putanja As String)
+        Dim tok As New System.IO.MemoryStream
+        slika.Save(tok, System.Drawing.Imaging.ImageFormat.Bmp)
+        System.IO.File.WriteAllBytes(putanja, tok.ToArray())
+    End Sub
+
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
         ' Any failing statement is skipped and the next one runs. If a picture box is empty, New
@@ -25,7 +34,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_1.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_1.bmp")
         End If
-        EL_1.Save(Form7.TextBox11.Text + "\Elementi\EL_1.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_1, Form7.TextBox11.Text + "\Elementi\EL_1.bmp")
         EL_1.Dispose()
 
         'MODEL 2:
@@ -36,7 +45,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_2.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_2.bmp")
         End If
-        EL_2.Save(Form7.TextBox11.Text + "\Elementi\EL_2.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_2, Form7.TextBox11.Text + "\Elementi\EL_2.bmp")
         EL_2.Dispose()
 
         'MODEL 3:
@@ -47,7 +56,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_3.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_3.bmp")
         End If
-        EL_3.Save(Form7.TextBox11.Text + "\Elementi\EL_3.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_3, Form7.TextBox11.Text + "\Elementi\EL_3.bmp")
         EL_3.Dispose()
 
         'MODEL 4:
@@ -58,7 +67,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_4.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_4.bmp")
         End If
-        EL_4.Save(Form7.TextBox11.Text + "\Elementi\EL_4.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_4, Form7.TextBox11.Text + "\Elementi\EL_4.bmp")
         EL_4.Dispose()
 
         'MODEL 5:
@@ -69,7 +78,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_5.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_5.bmp")
         End If
-        EL_5.Save(Form7.TextBox11.Text + "\Elementi\EL_5.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_5, Form7.TextBox11.Text + "\Elementi\EL_5.bmp")
         EL_5.Dispose()
 
         'MODEL 6:
@@ -80,7 +89,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_6.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_6.bmp")
         End If
-        EL_6.Save(Form7.TextBox11.Text + "\Elementi\EL_6.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_6, Form7.TextBox11.Text + "\Elementi\EL_6.bmp")
         EL_6.Dispose()
 
 
@@ -92,7 +101,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_7.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_7.bmp")
         End If
-        EL_7.Save(Form7.TextBox11.Text + "\Elementi\EL_7.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_7, Form7.TextBox11.Text + "\Elementi\EL_7.bmp")
         EL_7.Dispose()
 
         'MODEL 1:
@@ -103,7 +112,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_8.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_8.bmp")
         End If
-        EL_8.Save(Form7.TextBox11.Text + "\Elementi\EL_8.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_8, Form7.TextBox11.Text + "\Elementi\EL_8.bmp")
         EL_8.Dispose()
 
         'MODEL 2:
@@ -114,7 +123,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_9.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_9.bmp")
         End If
-        EL_9.Save(Form7.TextBox11.Text + "\Elementi\EL_9.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_9, Form7.TextBox11.Text + "\Elementi\EL_9.bmp")
         EL_9.Dispose()
 
         'MODEL 3:
@@ -124,7 +133,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_10.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_10.bmp")
         End If
-        EL_10.Save(Form7.TextBox11.Text + "\Elementi\EL_10.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_10, Form7.TextBox11.Text + "\Elementi\EL_10.bmp")
         EL_10.Dispose()
 
         'MODEL 4:
@@ -134,7 +143,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_11.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_11.bmp")
         End If
-        EL_11.Save(Form7.TextBox11.Text + "\Elementi\EL_11.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_11, Form7.TextBox11.Text + "\Elementi\EL_11.bmp")
         EL_11.Dispose()
 
         'MODEL 5:
@@ -144,7 +153,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_12.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_12.bmp")
         End If
-        EL_12.Save(Form7.TextBox11.Text + "\Elementi\EL_12.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_12, Form7.TextBox11.Text + "\Elementi\EL_12.bmp")
         EL_12.Dispose()
 
         'MODEL 6:
@@ -155,7 +164,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_13.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_13.bmp")
         End If
-        EL_13.Save(Form7.TextBox11.Text + "\Elementi\EL_13.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_13, Form7.TextBox11.Text + "\Elementi\EL_13.bmp")
         EL_13.Dispose()
 
 
@@ -167,7 +176,7 @@ Partial Public Class Form5
         If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_14.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_14.bmp")
         End If
-        EL_14.Save(Form7.TextBox11.Text + "\Elementi\EL_14.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+        SacuvajBmp(EL_14, Form7.TextBox11.Text + "\Elementi\EL_14.bmp")
         EL_14.Dispose()
 
     End Sub

@@ -136,17 +136,10 @@ Public Class ProjectTests
     Private Shared Function OpenForm5(folder As String) As Form5
         Forms.Form7.TextBox11.Text = folder
         Directory.CreateDirectory(folder & "\Elementi")
-        ' Mono hands Image.Save's path to libgdiplus without MONO_IOMAP, so Button4's "\"-joined
-        ' EL_n.bmp names are linked to the files Windows would write.
-        For n = 1 To 14
-            symlink(Path.Combine(folder, "Elementi", "EL_" & n & ".bmp"), folder & "\Elementi\EL_" & n & ".bmp")
-        Next
         Forms.Form5.MdiParent = Forms.Form1
         Forms.Form5.Show()
         Return Forms.Form5
     End Function
-
-    Private Declare Function symlink Lib "libc" (target As String, link As String) As Integer
 
     Private Shared Sub CloseForm5()
         Ui.Run(Sub() Forms.Form5.Close(), DialogResult.No)
