@@ -426,32 +426,30 @@ Partial Public Class Form1
         Form5.Button3_Click_1(sender, e)
     End Sub
 
-    Private Sub KuhinjskiElementiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KuhinjskiElementiToolStripMenuItem.Click, ToolStripButton1.Click
+    ''' <summary>
+    ''' Shows Form2 on the tab of the chosen "Elementi" item; the menu order is Form2's tab order.
+    ''' </summary>
+    Private Sub PrikaziForm2(tab As Integer)
         Form2.MdiParent = Me
         Form2.Show()
         Form2.Location = New Point(0, 0)
-        Form2.TabControl1.SelectedIndex = 0
+        Form2.TabControl1.SelectedIndex = tab
+    End Sub
+
+    Private Sub KuhinjskiElementiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KuhinjskiElementiToolStripMenuItem.Click, ToolStripButton1.Click
+        PrikaziForm2(0)
     End Sub
 
     Private Sub ViseciElementiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ViseciElementiToolStripMenuItem.Click
-        Form2.MdiParent = Me
-        Form2.Show()
-        Form2.Location = New Point(0, 0)
-        Form2.TabControl1.SelectedIndex = 1
+        PrikaziForm2(1)
     End Sub
 
     Private Sub VertikalniElementiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VertikalniElementiToolStripMenuItem.Click
-        Form2.MdiParent = Me
-        Form2.Show()
-        Form2.Location = New Point(0, 0)
-        Form2.TabControl1.SelectedIndex = 2
+        PrikaziForm2(2)
     End Sub
 
     Private Sub UgradniElementiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UgradniElementiToolStripMenuItem.Click
-        Form2.MdiParent = Me
-        Form2.Show()
-        Form2.Location = New Point(0, 0)
-        Form2.TabControl1.SelectedIndex = 3
+        PrikaziForm2(3)
     End Sub
 
 End Class
