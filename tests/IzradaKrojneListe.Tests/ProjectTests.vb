@@ -28,10 +28,14 @@ Public Class ProjectTests
         f4.Button1.PerformClick()
         Assert.That(f4.IsDisposed AndAlso Forms.Form5.Visible AndAlso Forms.Form5.MdiParent Is Forms.Form1)
         Assert.That(Forms.Form5.Location, [Is].EqualTo(New Point(0, 0)))
-        ' Form2_Load is not wired in this branch: the fields are checked as Form2.vb:106-121 reads them.
+        ' Form2_Load of a new Form2 copies the customer and the dimensions from Form7.
         Assert.That(f7.IsDisposed, [Is].False)
-        Assert.That({f7.TextBox12.Text, f7.TextBox13.Text, f7.TextBox14.Text}, [Is].EqualTo({"Petar Petrovic", "Glavna 1", "011 123"}))
-        Assert.That({f7.TextBox2.Text, f7.TextBox3.Text, f7.TextBox9.Text, f7.TextBox8.Text, f7.TextBox5.Text, f7.TextBox4.Text, f7.TextBox22.Text, f7.TextBox6.Text, f7.TextBox10.Text}, [Is].EqualTo(entered))
+        Forms.Form2.Close()
+        Forms.Form1.KuhinjskiElementiToolStripMenuItem.PerformClick()
+        Dim f2 = Forms.Form2
+        Assert.That({f2.TextBox6.Text, f2.TextBox7.Text, f2.TextBox8.Text}, [Is].EqualTo({"Petar Petrovic", "Glavna 1", "011 123"}))
+        Assert.That({f2.TextBox1.Text, f2.TextBox2.Text, f2.TextBox3.Text, f2.TextBox4.Text, f2.ComboBox1.Text, f2.ComboBox3.Text, f2.ComboBox4.Text, f2.ComboBox2.Text, f2.TextBox5.Text}, [Is].EqualTo(entered))
+        f2.Close()
         CloseForm5()
     End Sub
 
