@@ -378,11 +378,11 @@ Partial Public Class Form1
         Form17.TopMost = True
         Panel7.Controls.Add(Form17)
         Form17.Show()
-        ' Form17 starts centred on the screen; inside Panel7 it belongs at the panel's corner.
-        Form17.Location = New Point(0, 0)
         IstorijaToolStripMenuItem.Enabled = False
         ToolStrip3.Visible = True
         Panel4.Visible = True
+        ' Form17 starts centred on the screen once Panel4 shows; inside Panel7 it belongs at the panel's corner.
+        Form17.Location = New Point(0, 0)
     End Sub
 
     ''' <summary>

@@ -94,6 +94,9 @@ Public Class Form1Tests
         Assert.That(f1.Label2.Text, [Is].EqualTo("Konverter"))
         Assert.That(f1.ToolStripKalkulator.Visible And f1.ToolStrip3.Visible And f1.Panel4.Visible)
         Assert.That(f1.ToolStripistorija.Visible Or f1.ToolStripocisti.Visible Or f1.ToolStripKonverter.Visible Or f1.IstorijaToolStripMenuItem.Enabled, [Is].False)
+        Application.DoEvents() ' Form17 shows in Panel7 on its first opening and converts.
+        Forms.Form17.TextBox1.Text = "250"
+        Assert.That(Forms.Form17.Location = Point.Empty And Forms.Form17.TextBox2.Text = "2.5")
 
         f1.KalendarToolStripMenuItem.PerformClick()
         Assert.That(f1.Panel7.Controls.Cast(Of Control)(), [Is].EqualTo({Forms.Form25}))
