@@ -319,21 +319,14 @@ Partial Public Class Form1
         System.IO.File.WriteAllText(Form7.TextBox11.Text & "\Beleske.klf", rtb1.Text)
     End Sub
 
-    ''' <summary>
-    ''' Printing is refused in the trial, as Form16.Button4_Click refuses it, and set up the same way.
-    ''' </summary>
     Private Sub ToolStripButton11_Click(sender As Object, e As EventArgs) Handles ToolStripButton11.Click
-        If ToolStripLabel1.Visible = False Then
-            Me.PrintPreviewDialog1.WindowState = FormWindowState.Maximized
-            Me.PrintPreviewDialog1.Document = Me.PrintDocument3
-            PrintDocument3.DefaultPageSettings.Landscape = False
-            Me.PrintPreviewDialog1.PrintPreviewControl.Columns = 1
-            Me.PrintPreviewDialog1.PrintPreviewControl.Rows = 2
-            Me.PrintPreviewDialog1.PrintPreviewControl.Zoom = 1.0
-            Me.PrintPreviewDialog1.ShowDialog()
-        Else
-            MsgBox("Registrujte DraveTia Software placenom verzijom kako bi omogucili ovu funkciju.", MsgBoxStyle.Exclamation)
-        End If
+        Me.PrintPreviewDialog1.WindowState = FormWindowState.Maximized
+        Me.PrintPreviewDialog1.Document = Me.PrintDocument3
+        PrintDocument3.DefaultPageSettings.Landscape = False
+        Me.PrintPreviewDialog1.PrintPreviewControl.Columns = 1
+        Me.PrintPreviewDialog1.PrintPreviewControl.Rows = 2
+        Me.PrintPreviewDialog1.PrintPreviewControl.Zoom = 1.0
+        Me.PrintPreviewDialog1.ShowDialog()
     End Sub
 
     Private Sub PrintDocument3_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage

@@ -33,31 +33,24 @@ Public Class Form1Tests
     End Sub
 
     <Test>
-    Public Sub NotePrintIsRefusedInTrialAndPrintsAllPagesWhenRegistered()
+    Public Sub NotePrintsAllPagesInTrial()
         Dim f1 = Forms.Form1
         f1.rtb1.Text = String.Join(vbCrLf, Enumerable.Range(1, 150).Select(Function(i) "Red " & i))
-        Dim shown = Ui.Run(Sub() f1.ToolStripButton11.PerformClick(), DialogResult.OK)
-        Assert.That(shown, [Is].EqualTo({"Registrujte DraveTia Software placenom verzijom kako bi omogucili ovu funkciju."}))
-        f1.ToolStripLabel1.Visible = False
-        Try
-            Dim previewed As Printing.PrintDocument = Nothing
-            shown = Ui.Run(Sub() f1.ToolStripButton11.PerformClick(),
+        Dim previewed As Printing.PrintDocument = Nothing
+        Dim shown = Ui.Run(Sub() f1.ToolStripButton11.PerformClick(),
                            New Action(Of Form)(Sub(f)
                                                    previewed = CType(f, PrintPreviewDialog).Document
                                                    f.Close()
                                                End Sub))
-            Assert.That(shown, [Is].Empty)
-            Assert.That(previewed, [Is].SameAs(f1.PrintDocument3))
-            ' A second job after the preview prints the whole text again.
-            Dim controller As New Printing.PreviewPrintController()
-            previewed.PrintController = controller
-            previewed.Print()
-            previewed.PrintController = Nothing
-            Assert.That(controller.GetPreviewPageInfo().Length, [Is].EqualTo(3))
-        Finally
-            f1.ToolStripLabel1.Visible = True
-            f1.rtb1.Text = ""
-        End Try
+        Assert.That(shown, [Is].Empty)
+        Assert.That(previewed, [Is].SameAs(f1.PrintDocument3))
+        ' A second job after the preview prints the whole text again.
+        Dim controller As New Printing.PreviewPrintController()
+        previewed.PrintController = controller
+        previewed.Print()
+        previewed.PrintController = Nothing
+        Assert.That(controller.GetPreviewPageInfo().Length, [Is].EqualTo(3))
+        f1.rtb1.Text = ""
     End Sub
 
     <Test>
