@@ -126,6 +126,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton13_Click(sender As Object, e As EventArgs) Handles ToolStripButton13.Click
+        If Form7.TextBox11.Text = "" Then MsgBox("Izaberite folder projekta.", MsgBoxStyle.Exclamation) : Exit Sub
         ' The saved note lives in the project folder held in Form7.TextBox11. If that file exists,
         ' it is deleted. Unsaved text is only cleared from the box.
         If System.IO.File.Exists(Form7.TextBox11.Text & "\Beleske.klf") = True Then
@@ -306,6 +307,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton12_Click(sender As Object, e As EventArgs) Handles ToolStripButton12.Click
+        If Form7.TextBox11.Text = "" Then MsgBox("Izaberite folder projekta.", MsgBoxStyle.Exclamation) : Exit Sub
         If System.IO.File.Exists(Form7.TextBox11.Text & "\Beleske.klf") = True Then
             rtb1.Text = System.IO.File.ReadAllText(Form7.TextBox11.Text & "\Beleske.klf")
         End If
@@ -316,6 +318,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton10_Click(sender As Object, e As EventArgs) Handles ToolStripButton10.Click
+        If Form7.TextBox11.Text = "" Then MsgBox("Izaberite folder projekta.", MsgBoxStyle.Exclamation) : Exit Sub
         System.IO.File.WriteAllText(Form7.TextBox11.Text & "\Beleske.klf", rtb1.Text)
     End Sub
 

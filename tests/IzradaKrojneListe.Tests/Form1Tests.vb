@@ -29,6 +29,14 @@ Public Class Form1Tests
         f1.rtb1.Text = "x"
         f1.ToolStripButton12.PerformClick()
         Assert.That(f1.rtb1.Text, [Is].EqualTo("x"))
+        ' With no project folder the note is neither saved, opened nor deleted.
+        Forms.Form7.TextBox11.Text = ""
+        Dim refused = Ui.Run(Sub()
+                                 f1.ToolStripButton10.PerformClick()
+                                 f1.ToolStripButton12.PerformClick()
+                                 f1.ToolStripButton13.PerformClick()
+                             End Sub)
+        Assert.That(refused, [Is].EqualTo(Enumerable.Repeat("Izaberite folder projekta.", 3)))
         f1.rtb1.Text = ""
     End Sub
 
