@@ -10,6 +10,8 @@ Partial Public Class Form1
         ToolStrip1.Enabled = True
         ' No licence is registered, so the program runs as the trial and its paid functions stay refused.
         ToolStripLabel1.Visible = True
+        ' In the overflow the label would read as hidden, so a narrow window would end the trial.
+        ToolStripLabel1.Overflow = ToolStripItemOverflow.Never
     End Sub
 
     Private Sub ToolStripKalkulator_Click(sender As Object, e As EventArgs) Handles ToolStripKalkulator.Click

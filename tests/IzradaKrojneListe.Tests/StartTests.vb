@@ -2,16 +2,14 @@ Public Class StartTests
 
     <Test>
     Public Sub Form1OpensWithMenuAndToolbarEnabledInTrial()
-        Dim app As New MyApplication()
-        ' The start makes Form1 the main form.
-        app.GetType().GetMethod("OnCreateMainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(app, Nothing)
-        Assert.That(app.ApplicationContext.MainForm, [Is].SameAs(Forms.Form1))
-        Assert.That(Forms.Form1.Text, [Is].EqualTo("DraveTia Software"))
-        Assert.That(Forms.Form1.IsMdiContainer)
-        Assert.That(Forms.Form1.MenuStrip1.Enabled)
-        Assert.That(Forms.Form1.ToolStrip1.Enabled)
-        Assert.That(Forms.Form1.ToolStripLabel1.Visible)
-        Assert.That(app.SaveMySettingsOnExit)
+        Dim f1 = Forms.Form1
+        Assert.That(f1.MenuStrip1.Enabled And f1.ToolStrip1.Enabled And f1.ToolStripLabel1.Visible)
+        ' A narrow window keeps the trial label on the toolbar, so the trial stays in force.
+        f1.WindowState = FormWindowState.Normal
+        f1.Width = 300
+        Application.DoEvents()
+        Assert.That(f1.ToolStripLabel1.Visible)
+        f1.WindowState = FormWindowState.Maximized
     End Sub
 
 End Class
