@@ -1,6 +1,7 @@
 Public Class Form19
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If TextBox4.Text = "" Then MsgBox("Unesite Ukupnu cenu!", MsgBoxStyle.Exclamation) : Exit Sub
         ' Writes the fields back into the row Form16 opened for editing.
         Dim LV As ListViewItem = Form16.ListView1.SelectedItems(0)
         LV.Text = TextBox1.Text
@@ -11,6 +12,7 @@ Public Class Form19
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If TextBox4.Text = "" Then MsgBox("Unesite Ukupnu cenu!", MsgBoxStyle.Exclamation) : Exit Sub
         Dim lvItem As New ListViewItem(TextBox1.Text)
         lvItem.SubItems.Add(TextBox2.Text)
         lvItem.SubItems.Add(TextBox3.Text)
@@ -28,6 +30,10 @@ Public Class Form19
         Form16.Label7.Text = total
         Form16.Label1.Text = "0"
         Me.Close()
+    End Sub
+
+    Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
+        If e.KeyChar <> ChrW(Keys.Back) Then e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = ".")
     End Sub
 
 End Class

@@ -50,6 +50,12 @@ Public Class CostTests
         Assert.That(Forms.Form19.Label2.Text, [Is].EqualTo("Izmena Stavke"))
         Assert.That(Forms.Form19.TextBox1.Text, [Is].EqualTo("Povrsina"))
         Forms.Form19.TextBox2.Text = "2"
+        ' An empty total is refused and Form19 stays open; its filter keeps "," out.
+        Forms.Form19.TextBox4.Text = ""
+        Assert.That(Ui.Run(Sub() Forms.Form19.Button1.PerformClick()), [Is].EqualTo({"Unesite Ukupnu cenu!"}))
+        Dim comma As New KeyPressEventArgs(","c)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.Form19.TextBox4, {comma})
+        Assert.That(comma.Handled And Forms.Form19.Visible)
         Forms.Form19.TextBox4.Text = "12.5"
         Forms.Form19.Button1.PerformClick()
         Assert.That(f16.ListView1.Items(0).SubItems(1).Text, [Is].EqualTo("2"))
