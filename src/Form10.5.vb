@@ -127,6 +127,31 @@ Partial Public Class Form10
         Return value
     End Function
 
+    ''' <summary>Writes a list as CSV: a line of the column headers, then one line a row.</summary>
+    Friend Shared Sub WriteCsv(list As ListView, file As String)
+        Using writer As New StreamWriter(file, False, System.Text.Encoding.UTF8)
+            writer.WriteLine(String.Join(",", list.Columns.Cast(Of ColumnHeader)().Select(Function(c) EscapeCsv(c.Text))))
+            For Each item As ListViewItem In list.Items
+                writer.WriteLine(String.Join(",", item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) EscapeCsv(c.Text))))
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>Shows a list in a new Excel workbook: the column headers in row 1, the rows from row 2.</summary>
+    Friend Shared Sub FillExcel(list As ListView)
+        Dim oExcel As Object = CreateObject("Excel.Application")
+        Dim oSheet As Object = oExcel.Workbooks.Add.Sheets(1)
+        For i As Integer = 0 To list.Columns.Count - 1
+            oSheet.Cells(1, i + 1).Value = list.Columns(i).Text
+        Next
+        For i As Integer = 0 To list.Items.Count - 1
+            For j As Integer = 0 To list.Items(i).SubItems.Count - 1
+                oSheet.Cells(i + 2, j + 1).Value = list.Items(i).SubItems(j).Text
+            Next
+        Next
+        oExcel.Visible = True
+    End Sub
+
     Private Sub SacuvajKaocsvToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SacuvajKaocsvToolStripMenuItem.Click
         ' Export runs only while this label on Form1 is hidden; otherwise the registration message
         ' is shown.

@@ -397,20 +397,7 @@ Partial Public Class Form16
                 saveFileDialog.Title = "Sačuvaj kao CSV fajl"
                 saveFileDialog.FileName = "Troskovi.csv"
                 If saveFileDialog.ShowDialog() = DialogResult.OK Then
-                    Using writer As New System.IO.StreamWriter(saveFileDialog.FileName, False, System.Text.Encoding.UTF8)
-                        Dim headers As New List(Of String)
-                        For Each column As ColumnHeader In ListView1.Columns
-                            headers.Add(Form10.EscapeCsv(column.Text))
-                        Next
-                        writer.WriteLine(String.Join(",", headers))
-                        For Each item As ListViewItem In ListView1.Items
-                            Dim fields As New List(Of String)
-                            For i As Integer = 0 To item.SubItems.Count - 1
-                                fields.Add(Form10.EscapeCsv(item.SubItems(i).Text))
-                            Next
-                            writer.WriteLine(String.Join(",", fields))
-                        Next
-                    End Using
+                    Form10.WriteCsv(ListView1, saveFileDialog.FileName)
                     MessageBox.Show("Troskovi izrade kuhinje su uspesno sacuvani kao CSV fajl.", "DraveTia Software",
                                     MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
@@ -422,22 +409,7 @@ Partial Public Class Form16
 
     Public Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click, PrikaziPodatkeUExceluToolStripMenuItem.Click
         If Not Form1.ToolStripLabel1.Visible Then
-            Dim oExcel As Object
-            Dim oBook As Object
-            Dim oSheet As Object
-            oExcel = CreateObject("Excel.Application")
-            oBook = oExcel.Workbooks.Add
-            oSheet = oBook.Sheets(1)
-            ' Row 1 holds the column headers and the rows start at row 2, as in Form10.
-            For i As Integer = 0 To ListView1.Columns.Count - 1
-                oSheet.Cells(1, i + 1).Value = ListView1.Columns(i).Text
-            Next
-            For i As Integer = 0 To ListView1.Items.Count - 1
-                For j As Integer = 0 To ListView1.Items(i).SubItems.Count - 1
-                    oSheet.Cells(i + 2, j + 1).Value = ListView1.Items(i).SubItems(j).Text
-                Next
-            Next
-            oExcel.Visible = True
+            Form10.FillExcel(ListView1)
         Else
             MsgBox("Registrujte DraveTia Software placenom verzijom kako bi omogucili ovu funkciju.", MsgBoxStyle.Exclamation)
         End If

@@ -166,27 +166,7 @@ Public Class Form8
                 saveFileDialog.FileName = "Krojna Lista.csv" ' Default file name
 
                 If saveFileDialog.ShowDialog() = DialogResult.OK Then
-
-                    ' A header line of the column texts, then one line a row, fields escaped.
-                    Using writer As New System.IO.StreamWriter(saveFileDialog.FileName, False, System.Text.Encoding.UTF8)
-
-                        Dim headers As New List(Of String)
-                        For Each column As ColumnHeader In ListView1.Columns
-                            headers.Add(Form10.EscapeCsv(column.Text))
-                        Next
-                        writer.WriteLine(String.Join(",", headers))
-
-                        For Each item As ListViewItem In ListView1.Items
-                            Dim fields As New List(Of String)
-                            fields.Add(Form10.EscapeCsv(item.Text))
-                            For i As Integer = 1 To item.SubItems.Count - 1
-                                fields.Add(Form10.EscapeCsv(item.SubItems(i).Text))
-                            Next
-                            writer.WriteLine(String.Join(",", fields))
-                        Next
-
-                    End Using
-
+                    Form10.WriteCsv(ListView1, saveFileDialog.FileName)
                     MessageBox.Show("Krojna Lista je uspesno sacuvana kao CSV fajl.", "DraveTia Software",
                                     MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
@@ -228,28 +208,7 @@ Public Class Form8
 
     Public Sub Button8_Click(sender As Object, e As EventArgs)
         If Not Form1.ToolStripLabel1.Visible Then
-
-            Dim oExcel As Object
-            Dim oBook As Object
-            Dim oSheet As Object
-            'Start a new workbook in Excel.
-            oExcel = CreateObject("Excel.Application")
-            oBook = oExcel.Workbooks.Add
-            oSheet = oBook.Sheets(1)
-
-            'Copy the column headers to row 1, the rows from row 2.
-            For i As Integer = 0 To ListView1.Columns.Count - 1
-                oSheet.Cells(1, i + 1).Value = ListView1.Columns(i).Text
-            Next
-            For i As Integer = 0 To ListView1.Items.Count - 1
-                For j As Integer = 0 To ListView1.Items(i).SubItems.Count - 1
-                    oSheet.Cells(i + 2, j + 1).Value = ListView1.Items(i).SubItems(j).Text
-                Next
-            Next
-
-            'Make Excel visible.
-            oExcel.Visible = True
-
+            Form10.FillExcel(ListView1)
         Else
 
             MsgBox("Registrujte DraveTia Software placenom verzijom kako bi omogucili ovu funkciju.", MsgBoxStyle.Exclamation)
