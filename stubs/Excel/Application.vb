@@ -7,14 +7,8 @@ Public Class Application
 
     Public ReadOnly Property Workbooks As New Workbooks
 
-    Private _visible As Boolean
-
-    Public Property Visible As Boolean
-        Get
-            Return _visible
-        End Get
+    Public WriteOnly Property Visible As Boolean
         Set(value As Boolean)
-            _visible = value
             If value Then
                 Dim path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "Excel.Application.csv")
                 File.WriteAllText(path, Workbooks.Last.Sheets(1).ToCsv())
@@ -89,12 +83,7 @@ Public Class Range
         _cell = cell
     End Sub
 
-    Public Property Value As Object
-        Get
-            Dim v As Object = Nothing
-            _sheet.Values.TryGetValue(_cell, v)
-            Return v
-        End Get
+    Public WriteOnly Property Value As Object
         Set(v As Object)
             _sheet.Values(_cell) = v
         End Set
