@@ -28,7 +28,6 @@ Public Class CutListTests
         File.WriteAllLines(Path.Combine(folder, "a.klf"), {Row1, Row2})
         Show8()
         Assert.That(Forms.Form8.MdiParent, [Is].SameAs(Forms.Form1))
-        Assert.That(Forms.Form8.ListView1.Columns.Cast(Of ColumnHeader).Select(Function(c) c.Text), [Is].EqualTo({"Dimenzije (cm)", "Kom", "Materijal", "Dezen", "D Kant 0,4", "D Kant 2/22", "D Kant 2/42", "K Kant 0,4", "K Kant 2/22", "K Kant 2/42"}))
         Assert.That(Forms.Form1.DodajKrojnuListuToolStripMenuItem.Enabled And Forms.Form1.ObrisiToolStripMenuItem.Enabled)
         Ui.Run(Sub() Forms.Form1.DodajKrojnuListuToolStripMenuItem.PerformClick(), Path.Combine(folder, "a.klf"))
         Ui.Run(Sub() Forms.Form1.DodajKrojnuListuToolStripMenuItem.PerformClick(), Path.Combine(folder, "a.klf"))

@@ -121,6 +121,9 @@ Public Class ElementTests
         Forms.Form20.Button1.PerformClick()
         Assert.That(Rows(f.ListView1)(1), [Is].EqualTo("50 x 25|3|Iverica|Bela||||1||"))
         Assert.That(f.ListView1.Items.Count, [Is].EqualTo(2))
+        ' Obrisi Stavku asks first; Yes removes the selected row.
+        Ui.Run(Sub() f.ObrisiStavkuToolStripMenuItem.PerformClick(), DialogResult.Yes)
+        Assert.That(Rows(f.ListView1), [Is].EqualTo({"72 x 56|2|Iverica|Bela|1|||||"}))
     End Sub
 
     <Test>

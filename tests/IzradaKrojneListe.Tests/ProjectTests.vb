@@ -87,7 +87,7 @@ Public Class ProjectTests
     Public Sub PngSaveWritesAPictureOfPanel1()
         Dim f5 = OpenForm5(Ui.NewFolder())
         Drop(f5.PictureBox4, f5.PictureBox2)
-        Dim png = Forms.Form7.TextBox11.Text & "\kuhinja.png"
+        Dim png = Path.Combine(Forms.Form7.TextBox11.Text, "kuhinja.png")
         Dim shown = Ui.Run(Sub() Forms.Form1.SacuvajModelToolStripMenuItem.PerformClick(), png, DialogResult.OK)
         Assert.That(shown, [Is].EqualTo({"Slika kuhinjskih elemenata je uspesno sacuvana."}))
         Using b As New Bitmap(png)
