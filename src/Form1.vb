@@ -10,6 +10,8 @@ Partial Public Class Form1
         ToolStrip1.Enabled = True
         ' No licence is registered, so the program runs as the trial and its paid functions stay refused.
         ToolStripLabel1.Visible = True
+        ' In the overflow the label would read as hidden, so a narrow window would end the trial.
+        ToolStripLabel1.Overflow = ToolStripItemOverflow.Never
     End Sub
 
     Private Sub ToolStripKalkulator_Click(sender As Object, e As EventArgs) Handles ToolStripKalkulator.Click
@@ -126,6 +128,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton13_Click(sender As Object, e As EventArgs) Handles ToolStripButton13.Click
+        If Form7.TextBox11.Text = "" Then MsgBox("Izaberite folder projekta.", MsgBoxStyle.Exclamation) : Exit Sub
         ' The saved note lives in the project folder held in Form7.TextBox11. If that file exists,
         ' it is deleted. Unsaved text is only cleared from the box.
         If System.IO.File.Exists(Form7.TextBox11.Text & "\Beleske.klf") = True Then
@@ -306,6 +309,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton12_Click(sender As Object, e As EventArgs) Handles ToolStripButton12.Click
+        If Form7.TextBox11.Text = "" Then MsgBox("Izaberite folder projekta.", MsgBoxStyle.Exclamation) : Exit Sub
         If System.IO.File.Exists(Form7.TextBox11.Text & "\Beleske.klf") = True Then
             rtb1.Text = System.IO.File.ReadAllText(Form7.TextBox11.Text & "\Beleske.klf")
         End If
@@ -316,24 +320,18 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton10_Click(sender As Object, e As EventArgs) Handles ToolStripButton10.Click
+        If Form7.TextBox11.Text = "" Then MsgBox("Izaberite folder projekta.", MsgBoxStyle.Exclamation) : Exit Sub
         System.IO.File.WriteAllText(Form7.TextBox11.Text & "\Beleske.klf", rtb1.Text)
     End Sub
 
-    ''' <summary>
-    ''' Printing is refused in the trial, as Form16.Button4_Click refuses it, and set up the same way.
-    ''' </summary>
     Private Sub ToolStripButton11_Click(sender As Object, e As EventArgs) Handles ToolStripButton11.Click
-        If ToolStripLabel1.Visible = False Then
-            Me.PrintPreviewDialog1.WindowState = FormWindowState.Maximized
-            Me.PrintPreviewDialog1.Document = Me.PrintDocument3
-            PrintDocument3.DefaultPageSettings.Landscape = False
-            Me.PrintPreviewDialog1.PrintPreviewControl.Columns = 1
-            Me.PrintPreviewDialog1.PrintPreviewControl.Rows = 2
-            Me.PrintPreviewDialog1.PrintPreviewControl.Zoom = 1.0
-            Me.PrintPreviewDialog1.ShowDialog()
-        Else
-            MsgBox("Registrujte DraveTia Software placenom verzijom kako bi omogucili ovu funkciju.", MsgBoxStyle.Exclamation)
-        End If
+        Me.PrintPreviewDialog1.WindowState = FormWindowState.Maximized
+        Me.PrintPreviewDialog1.Document = Me.PrintDocument3
+        PrintDocument3.DefaultPageSettings.Landscape = False
+        Me.PrintPreviewDialog1.PrintPreviewControl.Columns = 1
+        Me.PrintPreviewDialog1.PrintPreviewControl.Rows = 2
+        Me.PrintPreviewDialog1.PrintPreviewControl.Zoom = 1.0
+        Me.PrintPreviewDialog1.ShowDialog()
     End Sub
 
     Private Sub PrintDocument3_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
@@ -378,11 +376,11 @@ Partial Public Class Form1
         Form17.TopMost = True
         Panel7.Controls.Add(Form17)
         Form17.Show()
-        ' Form17 starts centred on the screen; inside Panel7 it belongs at the panel's corner.
-        Form17.Location = New Point(0, 0)
         IstorijaToolStripMenuItem.Enabled = False
         ToolStrip3.Visible = True
         Panel4.Visible = True
+        ' Form17 starts centred on the screen once Panel4 shows; inside Panel7 it belongs at the panel's corner.
+        Form17.Location = New Point(0, 0)
     End Sub
 
     ''' <summary>

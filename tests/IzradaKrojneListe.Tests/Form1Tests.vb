@@ -29,35 +29,36 @@ Public Class Form1Tests
         f1.rtb1.Text = "x"
         f1.ToolStripButton12.PerformClick()
         Assert.That(f1.rtb1.Text, [Is].EqualTo("x"))
+        ' With no project folder the note is neither saved, opened nor deleted.
+        Forms.Form7.TextBox11.Text = ""
+        Dim refused = Ui.Run(Sub()
+                                 f1.ToolStripButton10.PerformClick()
+                                 f1.ToolStripButton12.PerformClick()
+                                 f1.ToolStripButton13.PerformClick()
+                             End Sub)
+        Assert.That(refused, [Is].EqualTo(Enumerable.Repeat("Izaberite folder projekta.", 3)))
         f1.rtb1.Text = ""
     End Sub
 
     <Test>
-    Public Sub NotePrintIsRefusedInTrialAndPrintsAllPagesWhenRegistered()
+    Public Sub NotePrintsAllPagesInTrial()
         Dim f1 = Forms.Form1
         f1.rtb1.Text = String.Join(vbCrLf, Enumerable.Range(1, 150).Select(Function(i) "Red " & i))
-        Dim shown = Ui.Run(Sub() f1.ToolStripButton11.PerformClick(), DialogResult.OK)
-        Assert.That(shown, [Is].EqualTo({"Registrujte DraveTia Software placenom verzijom kako bi omogucili ovu funkciju."}))
-        f1.ToolStripLabel1.Visible = False
-        Try
-            Dim previewed As Printing.PrintDocument = Nothing
-            shown = Ui.Run(Sub() f1.ToolStripButton11.PerformClick(),
+        Dim previewed As Printing.PrintDocument = Nothing
+        Dim shown = Ui.Run(Sub() f1.ToolStripButton11.PerformClick(),
                            New Action(Of Form)(Sub(f)
                                                    previewed = CType(f, PrintPreviewDialog).Document
                                                    f.Close()
                                                End Sub))
-            Assert.That(shown, [Is].Empty)
-            Assert.That(previewed, [Is].SameAs(f1.PrintDocument3))
-            ' A second job after the preview prints the whole text again.
-            Dim controller As New Printing.PreviewPrintController()
-            previewed.PrintController = controller
-            previewed.Print()
-            previewed.PrintController = Nothing
-            Assert.That(controller.GetPreviewPageInfo().Length, [Is].EqualTo(3))
-        Finally
-            f1.ToolStripLabel1.Visible = True
-            f1.rtb1.Text = ""
-        End Try
+        Assert.That(shown, [Is].Empty)
+        Assert.That(previewed, [Is].SameAs(f1.PrintDocument3))
+        ' A second job after the preview prints the whole text again.
+        Dim controller As New Printing.PreviewPrintController()
+        previewed.PrintController = controller
+        previewed.Print()
+        previewed.PrintController = Nothing
+        Assert.That(controller.GetPreviewPageInfo().Length, [Is].EqualTo(3))
+        f1.rtb1.Text = ""
     End Sub
 
     <Test>
@@ -94,6 +95,9 @@ Public Class Form1Tests
         Assert.That(f1.Label2.Text, [Is].EqualTo("Konverter"))
         Assert.That(f1.ToolStripKalkulator.Visible And f1.ToolStrip3.Visible And f1.Panel4.Visible)
         Assert.That(f1.ToolStripistorija.Visible Or f1.ToolStripocisti.Visible Or f1.ToolStripKonverter.Visible Or f1.IstorijaToolStripMenuItem.Enabled, [Is].False)
+        Application.DoEvents() ' Form17 shows in Panel7 on its first opening and converts.
+        Forms.Form17.TextBox1.Text = "250"
+        Assert.That(Forms.Form17.Location = Point.Empty And Forms.Form17.TextBox2.Text = "2.5")
 
         f1.KalendarToolStripMenuItem.PerformClick()
         Assert.That(f1.Panel7.Controls.Cast(Of Control)(), [Is].EqualTo({Forms.Form25}))
