@@ -289,8 +289,8 @@ Partial Public Class Form10
         Dim W As Double = Val(TextBox1.Text) : Dim H As Double = Val(TextBox2.Text) : Dim D As Double = Val(TextBox3.Text) : Dim P As Double = Val(TextBox4.Text) : Dim t As Double = Val(ComboBox1.Text) : Dim r As Double = Val(ComboBox2.Text) : Dim k As Double = Val(kant.Text)
         ' Tall elements have the 451 px picture (as in Button4_Click), wall elements no worktop (ComboBox2 "0"); the hood and the dishwasher get only fronts.
         Dim visoki As Boolean = PictureBox1.Height = 451 : Dim viseci As Boolean = Not visoki And ComboBox2.Text = "0" : Dim samoFront As Boolean = Label11.Text = "Visina Aspiratora (cm)" Or Label2.Text = "Sirina Sudomasine (cm)"
-        ' Carcass height; the lower part of a wall element (TextBox4) is the opening of its lower doors.
-        Dim Hk As Double = If(viseci, H, H - P - r) : Dim donji As Double = If(viseci, P, 0)
+        ' Carcass height (a tall element has no worktop); the lower part of a wall element (TextBox4) is the opening of its lower doors.
+        Dim Hk As Double = If(viseci, H, H - P - If(visoki, 0, r)) : Dim donji As Double = If(viseci, P, 0)
         ' Edge band cells 4 to 9: carcass "1|||||" (one long edge 0,4), fronts "|2|||2|" (all round 2/22), back none.
         Dim zadnji As String = ""
         Dim red = Sub(a As Double, b As Double, kom As Integer, materijal As String, dezen As String, kantovi As String, spoji As Boolean)
@@ -325,15 +325,17 @@ Partial Public Class Form10
             If Not viseci Then red(W - 2 * t, 10, 2, "Iverica", TextBox10.Text, "1|||||", False)
             ' Plafon: the top of a wall element.
             If viseci Then red(W - 2 * t, D, 1, "Iverica", TextBox10.Text, "1|||||", False)
-            ' Polica: as many shelves as ComboBox4 says.
-            If Val(ComboBox4.Text) > 0 Then red(W - 2 * t, D - 2, Val(ComboBox4.Text), "Iverica", TextBox10.Text, "1|||||", False)
+            ' Polica: as many shelves as ComboBox4 says, for a tall element ComboBox10 and ComboBox11 (lower and upper part).
+            Dim police As Double = If(visoki, Val(ComboBox10.Text) + Val(ComboBox11.Text), Val(ComboBox4.Text))
+            If police > 0 Then red(W - 2 * t, D - 2, police, "Iverica", TextBox10.Text, "1|||||", False)
             ' Ledja: the hardboard back, without decor or edge.
             red(Hk - 0.5, W - 0.5, 1, "Lesonit", "", "|||||", False)
         End If
-        ' Fioka: one front per drawer of ComboBox6, as high as TextBox5..8 and as wide as the element, decor TextBox14..17.
+        ' Fioka: one front per drawer of ComboBox6, as high as TextBox5..8 and as wide as the element, decor TextBox14..17; two drawers with two doors ("Fioka Leva"/"Fioka Desna") sit side by side at TextBox5, each half the width.
         Dim fioke() As TextBox = {TextBox5, TextBox6, TextBox7, TextBox8} : Dim fiokePolja() As TextBox = {TextBox14, TextBox15, TextBox16, TextBox17} : Dim ukupno As Double = 0
+        Dim uz As Integer = If(ComboBox3.Text = "2" And ComboBox6.Text = "2", 2, 1)
         For i As Integer = 0 To Math.Min(Val(ComboBox6.Text), 4) - 1
-            front(Val(fioke(i).Text), W, fiokePolja(i)) : ukupno = ukupno + Val(fioke(i).Text)
+            front(Val(fioke(i \ uz).Text), W / uz, fiokePolja(i)) : If i Mod uz = 0 Then ukupno = ukupno + Val(fioke(i \ uz).Text)
         Next
         If visoki Then
             ' Vrata of a tall element, from the floor up: TextBox20 and TextBox21, then the rest above TextBox22 (the microwave niche), with ComboBox12's counts; a section without doors is an appliance niche.

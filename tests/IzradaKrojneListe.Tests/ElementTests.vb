@@ -181,9 +181,12 @@ Public Class ElementTests
             "72 x 35|2|Iverica|Bela|1|||||", "56.4 x 35|1|Iverica|Bela|1|||||", "56.4 x 35|1|Iverica|Bela|1|||||", "56.4 x 33|1|Iverica|Bela|1|||||",
             "71.5 x 59.5|1|Lesonit|||||||", "51.4 x 59.4|1|Iverica|Bela||2|||2|", "19.4 x 59.4|1|Iverica|Siva||2|||2|"}))
         ' Tall with oven ("1/0/1"): lower door, the oven opening as a niche, upper door over the rest.
-        Assert.That(Compute("PictureBox22", "TextBox1=60", "TextBox2=210", "ComboBox2=3.8", "ComboBox4=", "TextBox20=80", "TextBox21=60", "TextBox12=Orah"), [Is].EqualTo({
-            "196.2 x 56|2|Iverica|Bela|1|||||", "56.4 x 56|1|Iverica|Bela|1|||||", "56.4 x 10|2|Iverica|Bela|1|||||", "195.7 x 59.5|1|Lesonit|||||||",
-            "79.4 x 59.4|1|Iverica|Bela||2|||2|", "55.6 x 59.4|1|Iverica|Orah||2|||2|"}))
+        Assert.That(Compute("PictureBox22", "TextBox1=60", "TextBox2=210", "TextBox20=80", "TextBox21=60", "TextBox12=Orah"), [Is].EqualTo({
+            "200 x 56|2|Iverica|Bela|1|||||", "56.4 x 56|1|Iverica|Bela|1|||||", "56.4 x 10|2|Iverica|Bela|1|||||", "199.5 x 59.5|1|Lesonit|||||||",
+            "79.4 x 59.4|1|Iverica|Bela||2|||2|", "59.4 x 59.4|1|Iverica|Orah||2|||2|"}))
+        ' Two drawers beside two doors ("Fioka Leva"/"Fioka Desna"): half-width fronts at TextBox5, each with its decor.
+        Assert.That(Compute("PictureBox3", "TextBox1=60", "TextBox5=15", "TextBox14=Orah", "TextBox15=Siva").Skip(4), [Is].EqualTo({
+            "14.4 x 29.4|1|Iverica|Orah||2|||2|", "14.4 x 29.4|1|Iverica|Siva||2|||2|", "52.6 x 29.4|2|Iverica|Bela||2|||2|"}))
         ' Corner "1A/1B": carcass of width A, door A and the return door B.
         Assert.That(Compute("PictureBox19", "TextBox1=90", "TextBox19=60"), [Is].EqualTo({
             "68.2 x 56|2|Iverica|Bela|1|||||", "86.4 x 56|1|Iverica|Bela|1|||||", "86.4 x 10|2|Iverica|Bela|1|||||", "67.7 x 89.5|1|Lesonit|||||||",
@@ -191,6 +194,17 @@ Public Class ElementTests
         ' Hood and dishwasher: fronts only; an MDF decor makes an MDF front.
         Assert.That(Compute("PictureBox26", "TextBox1=60", "TextBox2=40", "TextBox4=15"), [Is].EqualTo({"24.4 x 59.4|1|Iverica|Bela||2|||2|"}))
         Assert.That(Compute("PictureBox24", "TextBox1=60", "TextBox11=MDF"), [Is].EqualTo({"67.6 x 59.4|1|MDF|MDF||2|||2|"}))
+    End Sub
+
+    <Test>
+    Public Sub TallElementIgnoresTheElementBefore()
+        ' No worktop, and the shelves of both parts (ComboBox10 + ComboBox11), after a wall element with shelves as after a base element.
+        For Each before As String In {"PictureBox16", "PictureBox1"}
+            Compute(before, "TextBox1=60", "TextBox2=72", "ComboBox4=2")
+            Assert.That(Compute("PictureBox21", "TextBox1=60", "TextBox2=210", "TextBox20=80", "TextBox21=60", "ComboBox10=2", "ComboBox11=1", "TextBox11=Orah", "TextBox13=Orah"), [Is].EqualTo({
+                "200 x 56|2|Iverica|Bela|1|||||", "56.4 x 56|1|Iverica|Bela|1|||||", "56.4 x 10|2|Iverica|Bela|1|||||", "56.4 x 54|3|Iverica|Bela|1|||||", "199.5 x 59.5|1|Lesonit|||||||",
+                "79.4 x 59.4|1|Iverica|Orah||2|||2|", "59.4 x 59.4|1|Iverica|Bela||2|||2|", "59.4 x 59.4|1|Iverica|Orah||2|||2|"}), before)
+        Next
     End Sub
 
     <Test>
