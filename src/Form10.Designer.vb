@@ -776,8 +776,8 @@ Partial Class Form10
         Me.Panel19.Controls.Add(Me.TextBox20)
         Me.Panel19.Controls.Add(Me.Label49)
         Me.Panel19.Controls.Add(Me.TextBox21)
-        Me.Panel19.Controls.Add(Me.Label53)
         Me.Panel19.Controls.Add(Me.TextBox22)
+        Me.Panel19.Controls.Add(Me.Label53)
         Me.Panel19.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel19.Location = New System.Drawing.Point(0, 55)
         Me.Panel19.Name = "Panel19"
@@ -1317,7 +1317,7 @@ Partial Class Form10
         'Form10
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(895, 545)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Panel11)

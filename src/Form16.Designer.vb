@@ -1071,7 +1071,7 @@ Partial Class Form16
         'Form16
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(724, 452)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Panel9)

@@ -143,6 +143,8 @@ Public Class CostTests
         Assert.That(Forms.Form1.OtvoriToolStripMenuItem.Enabled, [Is].False)
         Handler("PictureBox12_Click", f16.PictureBox12, EventArgs.Empty)
         Assert.That(f16.Panel19.Visible And Not f16.Panel1.Visible)
+        ' The shop list and the selected shop's frame fit the panel's fixed size.
+        Assert.That(f16.Panel20.Bottom <= f16.Panel19.Height And f16.PictureBox13.Right <= f16.Panel19.Width)
 
         Handler("Label3_Click", f16.Label3, EventArgs.Empty)
         Handler("Label4_Click", f16.Label9, EventArgs.Empty)

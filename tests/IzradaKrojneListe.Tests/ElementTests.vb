@@ -85,6 +85,8 @@ Public Class ElementTests
         Assert.That(f.Left, [Is].EqualTo(Forms.Form2.Left + Forms.Form2.Width))
         Assert.That({f.ComboBox3.Text, f.ComboBox6.Text, f.TextBox5.Text, f.TextBox8.Text}, [Is].EqualTo({"0", "4", "0", "68.2"}))
         Assert.That(f.TextBox8.Enabled, [Is].False)
+        ' The buttons lie beside the boxes the preset places, not under them.
+        Assert.That(f.minus1.Right <= f.TextBox5.Left And f.TextBox5.Right <= f.plus1.Left And f.minus3.Right <= f.TextBox7.Left And f.TextBox7.Right <= f.plus3.Left)
         f.plus1.PerformClick()
         f.plus2.PerformClick()
         f.minus1.PerformClick()
