@@ -457,9 +457,9 @@ Partial Public Class Form5
         ' slots cannot be dragged.
         If Not IsNothing(PB.Image) AndAlso e.Button = Windows.Forms.MouseButtons.Left Then
             Source = PB  'to have information in the drop event about which objeckt is draged
-            ' The data is the Image itself, which is what lets GetDataPresent(DataFormats.Bitmap)
-            ' succeed in the drag handlers. Only Copy and Move are offered to targets.
-            PB.DoDragDrop(PB.Image, DragDropEffects.Copy Or DragDropEffects.Move)
+            ' The Image goes under DataFormats.Bitmap, which the drag handlers ask for (Mono offers a bare
+            ' Image only as "System.Drawing.Bitmap"). Only Copy and Move are offered to targets.
+            PB.DoDragDrop(New DataObject(DataFormats.Bitmap, PB.Image), DragDropEffects.Copy Or DragDropEffects.Move)
 
             For Each Picture In Panel1.Controls.OfType(Of PictureBox)()
 

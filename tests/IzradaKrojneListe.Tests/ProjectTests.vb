@@ -40,6 +40,27 @@ Public Class ProjectTests
     End Sub
 
     <Test>
+    Public Sub PaletteDragPlacesAnElementThatShows()
+        Dim f5 = OpenForm5(Ui.NewFolder())
+        Dim xplat = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI")
+        Dim msg = xplat.Assembly.GetType("System.Windows.Forms.Msg")
+        Dim n = 0
+        Dim t As New Timer With {.Interval = 100, .Enabled = True}
+        ' Mono's drag loop, run inside DoEvents where timers tick: the pointer moves onto a slot and the left button is let go there.
+        AddHandler t.Tick, Sub()
+                               n += 1
+                               Cursor.Position = f5.PictureBox13.PointToScreen(New Point(50, n))
+                               If n = 3 Then xplat.GetMethod("PostMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, {f5.PictureBox13.Handle, [Enum].ToObject(msg, &H202), IntPtr.Zero, IntPtr.Zero})
+                           End Sub
+        f5.BeginInvoke(Sub() Raise(f5.PictureBox2, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+        Application.DoEvents()
+        t.Dispose()
+        Assert.That(OnScreen(f5.PictureBox13), [Is].EqualTo(CType(f5.PictureBox2.Image, Bitmap).GetPixel(0, 0)))
+        Assert.That(f5.PictureBox13.Image, [Is].SameAs(f5.PictureBox2.Image))
+        CloseForm5()
+    End Sub
+
+    <Test>
     Public Sub PlacedElementIsSavedAndLoadedAgain()
         Dim f5 = OpenForm5(Ui.NewFolder())
         Drop(f5.PictureBox4, f5.PictureBox2)
@@ -148,6 +169,18 @@ Public Class ProjectTests
     Private Shared Sub CloseForm5()
         Ui.Run(Sub() Forms.Form5.Close(), DialogResult.No)
     End Sub
+
+    ''' <summary>The colour the user sees at the top left of a control, once it is painted.</summary>
+    Private Shared Function OnScreen(c As Control) As Color
+        For i = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Next
+        Using b As New Bitmap(1, 1), g = Graphics.FromImage(b)
+            g.CopyFromScreen(c.PointToScreen(Point.Empty), Point.Empty, b.Size)
+            Return b.GetPixel(0, 0)
+        End Using
+    End Function
 
     Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
         GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {e})
