@@ -112,8 +112,8 @@ Public Class ProjectTests
         Dim shown = Ui.Run(Sub() Forms.Form1.SacuvajModelToolStripMenuItem.PerformClick(), png, DialogResult.OK)
         Assert.That(shown, [Is].EqualTo({"Slika kuhinjskih elemenata je uspesno sacuvana."}))
         Using b As New Bitmap(png)
-            ' Mono's DrawToBitmap paints the panel without its children, so only the size is checked.
             Assert.That(b.Size, [Is].EqualTo(f5.Panel1.Size))
+            Assert.That(b.GetPixel(f5.PictureBox4.Left, f5.PictureBox4.Top), [Is].EqualTo(CType(f5.PictureBox2.Image, Bitmap).GetPixel(0, 0)))
         End Using
         CloseForm5()
     End Sub
