@@ -403,6 +403,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub NoviProjekatdaPokreceOdPocetkaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NoviProjekatdaPokreceOdPocetkaToolStripMenuItem.Click, ToolStripButton4.Click
+        ' A new project loads a new Form5; the open one asks its save question for the old folder first.
+        Form5.Close()
+        Form6.Close()
         Form7.MdiParent = Me
         Form7.Show()
         Form7.Location = New Point(0, 0)

@@ -144,6 +144,24 @@ Public Class ProjectTests
     End Sub
 
     <Test>
+    Public Sub NewProjectStartsWithAnEmptyKitchen()
+        Dim f5 = OpenForm5(Ui.NewFolder())
+        Dim first = Forms.Form7.TextBox11.Text & "\Elementi\EL_1.bmp"
+        Drop(f5.PictureBox4, f5.PictureBox2)
+        Forms.Form1.IzradiKrojnuListuToolStripMenuItem.PerformClick()
+        Dim f6 = Forms.Form6
+        File.Delete(first)
+        ' Form5's own question saves the old kitchen into the old folder.
+        Ui.Run(Sub() Forms.Form1.NoviProjekatdaPokreceOdPocetkaToolStripMenuItem.PerformClick(), DialogResult.Yes)
+        Assert.That(f5.IsDisposed AndAlso f6.IsDisposed AndAlso File.Exists(first))
+        Forms.Form7.TextBox11.Text = Ui.NewFolder()
+        Forms.Form7.Button2.PerformClick()
+        Forms.Form1.MdiChildren.OfType(Of Form4)().Single().Button1.PerformClick()
+        Assert.That(Forms.Form5.PictureBox4.Image, [Is].Null)
+        CloseForm5()
+    End Sub
+
+    <Test>
     Public Sub CornerElementsAreRefusedForIKuhinja()
         Dim f5 = OpenForm5(Ui.NewFolder())
         Forms.Form7.TextBox1.Text = "I Kuhinja"
