@@ -92,17 +92,6 @@ Partial Public Class Form5
         ' Keeps TabControl1 one pixel taller than TabControl2.
         TabControl1.Height = TabControl2.Height + 1
         Dim Sirina1, Sirina As Integer
-        ' The panel width is the wider of the two rows plus 5, matching the 5 pixel left margin
-        ' used below. It is measured before the second row's widths are copied at 296, so the
-        ' second row still counts with its designer widths. For example, rows summing to 600 and
-        ' 620 give a width of 625.
-        Sirina1 = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Sirina = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Sirina <= Sirina1 Then
-            Panel1.Width = Sirina1
-        Else
-            Panel1.Width = Sirina
-        End If
 
 
         ComboBox1.Items.Add("Donji Kuhinjski Elementi - Uski")
@@ -334,6 +323,17 @@ Partial Public Class Form5
         PictureBox18.Left = PictureBox16.Left + PictureBox16.Width
         PictureBox25.Left = PictureBox18.Left + PictureBox18.Width
         PictureBox42.Left = PictureBox25.Left + PictureBox25.Width
+
+        ' The panel width is the wider of the two rows plus 5, matching the 5 pixel left margin,
+        ' measured once the loaded pictures have set the widths. For example, rows summing to 600
+        ' and 620 give a width of 625.
+        Sirina1 = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Sirina = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If Sirina <= Sirina1 Then
+            Panel1.Width = Sirina1
+        Else
+            Panel1.Width = Sirina
+        End If
 
         ' Keeps the bottom row drawn above the second row wherever the two overlap.
         PictureBox4.BringToFront()

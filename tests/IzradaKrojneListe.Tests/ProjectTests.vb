@@ -63,15 +63,16 @@ Public Class ProjectTests
     <Test>
     Public Sub PlacedElementIsSavedAndLoadedAgain()
         Dim f5 = OpenForm5(Ui.NewFolder())
-        Drop(f5.PictureBox4, f5.PictureBox2)
-        Assert.That(f5.PictureBox4.Image, [Is].SameAs(f5.PictureBox2.Image))
+        Drop(f5.PictureBox4, f5.PictureBox5)
+        Assert.That(f5.PictureBox4.Image, [Is].SameAs(f5.PictureBox5.Image))
         Assert.That(f5.Label42.Text = "0" AndAlso f5.Button3.Visible AndAlso Forms.Form1.IzradiKrojnuListuToolStripMenuItem.Enabled)
         Assert.That(Ui.Run(Sub() f5.Close(), DialogResult.Yes).Single(), Does.StartWith("Uneli ste izmene"))
         Dim dir = Forms.Form7.TextBox11.Text & "\Elementi\"
         Assert.That(File.Exists(dir & "EL_1.bmp") AndAlso Not File.Exists(dir & "EL_2.bmp"))
 
         f5 = OpenForm5(Forms.Form7.TextBox11.Text)
-        Assert.That(f5.PictureBox4.Image.Size, [Is].EqualTo(New Size(100, 197)))
+        Assert.That(f5.PictureBox4.Image.Size, [Is].EqualTo(New Size(200, 197)))
+        Assert.That(f5.Panel1.Width, [Is].EqualTo(805))
         Assert.That(f5.PictureBox10.Image, [Is].Null)
         Assert.That(f5.Label2.Text = "Ima" AndAlso f5.Button1.Visible AndAlso f5.Button3.Visible)
         CloseForm5()
