@@ -414,6 +414,9 @@ Partial Public Class Form1
     Private Sub PrikazKuhinjeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrikazKuhinjeToolStripMenuItem.Click
         Form5.MdiParent = Me
         Form5.Show()
+        ' Mono shows a hidden MDI child under the others yet first in Controls, where BringToFront alone does nothing.
+        Form5.SendToBack()
+        Form5.BringToFront()
         Form5.Location = New Point(0, 0)
     End Sub
 

@@ -140,6 +140,7 @@ Public Class ProjectTests
 
         Forms.Form1.PrikazKuhinjeToolStripMenuItem.PerformClick()
         Assert.That(f5.Visible)
+        Assert.That(OnScreen(f5.Dva).ToArgb(), [Is].EqualTo(f5.Dva.BackColor.ToArgb()))
         f6.Close()
         CloseForm5()
     End Sub
