@@ -401,6 +401,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub NoviProjekatdaPokreceOdPocetkaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NoviProjekatdaPokreceOdPocetkaToolStripMenuItem.Click, ToolStripButton4.Click
+        ' A new project loads a new Form5; the open one asks its save question for the old folder first.
+        Form5.Close()
+        Form6.Close()
         Form7.MdiParent = Me
         Form7.Show()
         Form7.Location = New Point(0, 0)
@@ -409,6 +412,9 @@ Partial Public Class Form1
     Private Sub PrikazKuhinjeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrikazKuhinjeToolStripMenuItem.Click
         Form5.MdiParent = Me
         Form5.Show()
+        ' Mono shows a hidden MDI child under the others yet first in Controls, where BringToFront alone does nothing.
+        Form5.SendToBack()
+        Form5.BringToFront()
         Form5.Location = New Point(0, 0)
     End Sub
 

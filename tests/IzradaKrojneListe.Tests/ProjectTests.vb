@@ -40,17 +40,39 @@ Public Class ProjectTests
     End Sub
 
     <Test>
+    Public Sub PaletteDragPlacesAnElementThatShows()
+        Dim f5 = OpenForm5(Ui.NewFolder())
+        Dim xplat = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI")
+        Dim msg = xplat.Assembly.GetType("System.Windows.Forms.Msg")
+        Dim n = 0
+        Dim t As New Timer With {.Interval = 100, .Enabled = True}
+        ' Mono's drag loop, run inside DoEvents where timers tick: the pointer moves onto a slot and the left button is let go there.
+        AddHandler t.Tick, Sub()
+                               n += 1
+                               Cursor.Position = f5.PictureBox13.PointToScreen(New Point(50, n))
+                               If n = 3 Then xplat.GetMethod("PostMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, {f5.PictureBox13.Handle, [Enum].ToObject(msg, &H202), IntPtr.Zero, IntPtr.Zero})
+                           End Sub
+        f5.BeginInvoke(Sub() Raise(f5.PictureBox2, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+        Application.DoEvents()
+        t.Dispose()
+        Assert.That(OnScreen(f5.PictureBox13), [Is].EqualTo(CType(f5.PictureBox2.Image, Bitmap).GetPixel(0, 0)))
+        Assert.That(f5.PictureBox13.Image, [Is].SameAs(f5.PictureBox2.Image))
+        CloseForm5()
+    End Sub
+
+    <Test>
     Public Sub PlacedElementIsSavedAndLoadedAgain()
         Dim f5 = OpenForm5(Ui.NewFolder())
-        Drop(f5.PictureBox4, f5.PictureBox2)
-        Assert.That(f5.PictureBox4.Image, [Is].SameAs(f5.PictureBox2.Image))
+        Drop(f5.PictureBox4, f5.PictureBox5)
+        Assert.That(f5.PictureBox4.Image, [Is].SameAs(f5.PictureBox5.Image))
         Assert.That(f5.Label42.Text = "0" AndAlso f5.Button3.Visible AndAlso Forms.Form1.IzradiKrojnuListuToolStripMenuItem.Enabled)
         Assert.That(Ui.Run(Sub() f5.Close(), DialogResult.Yes).Single(), Does.StartWith("Uneli ste izmene"))
         Dim dir = Forms.Form7.TextBox11.Text & "\Elementi\"
         Assert.That(File.Exists(dir & "EL_1.bmp") AndAlso Not File.Exists(dir & "EL_2.bmp"))
 
         f5 = OpenForm5(Forms.Form7.TextBox11.Text)
-        Assert.That(f5.PictureBox4.Image.Size, [Is].EqualTo(New Size(100, 197)))
+        Assert.That(f5.PictureBox4.Image.Size, [Is].EqualTo(New Size(200, 197)))
+        Assert.That(f5.Panel1.Width, [Is].EqualTo(805))
         Assert.That(f5.PictureBox10.Image, [Is].Null)
         Assert.That(f5.Label2.Text = "Ima" AndAlso f5.Button1.Visible AndAlso f5.Button3.Visible)
         CloseForm5()
@@ -91,8 +113,8 @@ Public Class ProjectTests
         Dim shown = Ui.Run(Sub() Forms.Form1.SacuvajModelToolStripMenuItem.PerformClick(), png, DialogResult.OK)
         Assert.That(shown, [Is].EqualTo({"Slika kuhinjskih elemenata je uspesno sacuvana."}))
         Using b As New Bitmap(png)
-            ' Mono's DrawToBitmap paints the panel without its children, so only the size is checked.
             Assert.That(b.Size, [Is].EqualTo(f5.Panel1.Size))
+            Assert.That(b.GetPixel(f5.PictureBox4.Left, f5.PictureBox4.Top), [Is].EqualTo(CType(f5.PictureBox2.Image, Bitmap).GetPixel(0, 0)))
         End Using
         CloseForm5()
     End Sub
@@ -118,7 +140,26 @@ Public Class ProjectTests
 
         Forms.Form1.PrikazKuhinjeToolStripMenuItem.PerformClick()
         Assert.That(f5.Visible)
+        Assert.That(OnScreen(f5.Dva).ToArgb(), [Is].EqualTo(f5.Dva.BackColor.ToArgb()))
         f6.Close()
+        CloseForm5()
+    End Sub
+
+    <Test>
+    Public Sub NewProjectStartsWithAnEmptyKitchen()
+        Dim f5 = OpenForm5(Ui.NewFolder())
+        Dim first = Forms.Form7.TextBox11.Text & "\Elementi\EL_1.bmp"
+        Drop(f5.PictureBox4, f5.PictureBox2)
+        Forms.Form1.IzradiKrojnuListuToolStripMenuItem.PerformClick()
+        Dim f6 = Forms.Form6
+        File.Delete(first)
+        ' Form5's own question saves the old kitchen into the old folder.
+        Ui.Run(Sub() Forms.Form1.NoviProjekatdaPokreceOdPocetkaToolStripMenuItem.PerformClick(), DialogResult.Yes)
+        Assert.That(f5.IsDisposed AndAlso f6.IsDisposed AndAlso File.Exists(first))
+        Forms.Form7.TextBox11.Text = Ui.NewFolder()
+        Forms.Form7.Button2.PerformClick()
+        Forms.Form1.MdiChildren.OfType(Of Form4)().Single().Button1.PerformClick()
+        Assert.That(Forms.Form5.PictureBox4.Image, [Is].Null)
         CloseForm5()
     End Sub
 
@@ -148,6 +189,18 @@ Public Class ProjectTests
     Private Shared Sub CloseForm5()
         Ui.Run(Sub() Forms.Form5.Close(), DialogResult.No)
     End Sub
+
+    ''' <summary>The colour the user sees at the top left of a control, once it is painted.</summary>
+    Private Shared Function OnScreen(c As Control) As Color
+        For i = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Next
+        Using b As New Bitmap(1, 1), g = Graphics.FromImage(b)
+            g.CopyFromScreen(c.PointToScreen(Point.Empty), Point.Empty, b.Size)
+            Return b.GetPixel(0, 0)
+        End Using
+    End Function
 
     Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
         GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {e})
