@@ -27,7 +27,8 @@ Friend Module Ui
                 If busy Then Return
                 busy = True
                 Try
-                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    ' The last one opened first: it is the one that waits (a message box over a dialog).
+                    For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
                         If Not f.Modal OrElse Not f.Visible Then Continue For
                         Dim answer As Object = If(queue.Count > 0, queue.Dequeue(), Nothing)
                         Reply(f, answer, shown)
