@@ -119,14 +119,14 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_1.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_1.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
 
             PictureBox4.Image = bmp2
 
-            ' Marks that at least one element picture was found. Read at 383; nothing in this form
-            ' sets it back.
-            Label2.Text = "Ima"
+            ' Marks that at least one element picture was loaded (a file that cannot be read leaves
+            ' bmp2 empty). Read at 415; nothing in this form sets it back.
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox4.Image = Nothing
         End If
@@ -135,10 +135,10 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_2.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_2.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
             PictureBox10.Image = bmp2
-            Label2.Text = "Ima"
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox10.Image = Nothing
         End If
@@ -147,10 +147,10 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_3.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_3.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
             PictureBox11.Image = bmp2
-            Label2.Text = "Ima"
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox11.Image = Nothing
         End If
@@ -159,10 +159,10 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_4.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_4.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
             PictureBox12.Image = bmp2
-            Label2.Text = "Ima"
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox12.Image = Nothing
         End If
@@ -171,10 +171,10 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_5.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_5.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
             PictureBox17.Image = bmp2
-            Label2.Text = "Ima"
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox17.Image = Nothing
         End If
@@ -183,10 +183,10 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_6.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_6.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
             PictureBox26.Image = bmp2
-            Label2.Text = "Ima"
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox26.Image = Nothing
         End If
@@ -195,10 +195,10 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_7.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_7.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
             PictureBox43.Image = bmp2
-            Label2.Text = "Ima"
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox43.Image = Nothing
         End If
@@ -207,10 +207,10 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_8.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_8.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
             PictureBox13.Image = bmp2
-            Label2.Text = "Ima"
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox13.Image = Nothing
         End If
@@ -219,10 +219,10 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_9.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_9.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
             PictureBox14.Image = bmp2
-            Label2.Text = "Ima"
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox14.Image = Nothing
         End If
@@ -231,10 +231,10 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_10.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_10.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
             PictureBox15.Image = bmp2
-            Label2.Text = "Ima"
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox15.Image = Nothing
         End If
@@ -243,10 +243,10 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_11.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_11.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
             PictureBox16.Image = bmp2
-            Label2.Text = "Ima"
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox16.Image = Nothing
         End If
@@ -255,10 +255,10 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_12.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_12.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
             PictureBox18.Image = bmp2
-            Label2.Text = "Ima"
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox18.Image = Nothing
         End If
@@ -267,10 +267,10 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_13.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_13.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
             PictureBox25.Image = bmp2
-            Label2.Text = "Ima"
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox25.Image = Nothing
         End If
@@ -279,10 +279,10 @@ Partial Public Class Form5
         If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_14.bmp") = True Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_14.bmp", FileMode.Open)
 
-            Dim bmp2 As Bitmap = Image.FromStream(iFS)
+            Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
             iFS.Close()
             PictureBox42.Image = bmp2
-            Label2.Text = "Ima"
+            If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox42.Image = Nothing
         End If
