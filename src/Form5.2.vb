@@ -169,20 +169,20 @@ Partial Public Class Form5
             PrilagodiSirinuPanela(Panel1)
             SortControlsBySizeAndBringToFront()
             Dim PraznaSlika = SakrijPrazneSlike(Panel1)
-            Dim bmp As Bitmap = New Bitmap(Panel1.Width, Panel1.Height)
-            ' DrawToBitmap renders the control itself rather than copying the screen, so windows
-            ' lying over the form do not appear in the PNG.
-            Panel1.DrawToBitmap(bmp, New Rectangle(0, 0, Panel1.Width, Panel1.Height))
-            ' Mono's DrawToBitmap leaves out the child controls, so the shown slots are drawn in, back to front.
-            Using g As Graphics = Graphics.FromImage(bmp)
-                For Each pb In Panel1.Controls.OfType(Of PictureBox)().Reverse().Where(Function(p) p.Visible)
-                    g.DrawImage(pb.Image, pb.Bounds)
-                Next
-            End Using
-            VratiSakrivene(PraznaSlika)
+            Using bmp As Bitmap = New Bitmap(Panel1.Width, Panel1.Height)
+                ' DrawToBitmap renders the control itself rather than copying the screen, so windows
+                ' lying over the form do not appear in the PNG.
+                Panel1.DrawToBitmap(bmp, New Rectangle(0, 0, Panel1.Width, Panel1.Height))
+                ' Mono's DrawToBitmap leaves out the child controls, so the shown slots are drawn in, back to front.
+                Using g As Graphics = Graphics.FromImage(bmp)
+                    For Each pb In Panel1.Controls.OfType(Of PictureBox)().Reverse().Where(Function(p) p.Visible)
+                        g.DrawImage(pb.Image, pb.Bounds)
+                    Next
+                End Using
+                VratiSakrivene(PraznaSlika)
 
-            bmp.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Png)
-            bmp.Dispose()
+                bmp.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Png)
+            End Using
             MessageBox.Show("Slika kuhinjskih elemenata je uspesno sacuvana.", "DraveTia Software", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
 
