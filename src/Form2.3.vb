@@ -195,11 +195,10 @@ Partial Public Class Form2
         ' The remainder below depends on ComboBox2, TextBox4 and TextBox2 already holding the
         ' copied main data, so it must stay after the "Get main data" block.
         Form10.TextBox6.Enabled = False
-        ' The strings are converted to Double before subtracting, and Val only sees the finished
-        ' number. Empty or non-numeric text in any of these fields throws InvalidCastException
-        ' rather than counting as 0. Parsing follows the current culture's decimal separator.
+        ' Val reads each field with "." as the decimal separator whatever the culture, and reads
+        ' empty or non-numeric text as far as it is a number (0 if not at all).
         ' Example: 72 - 10 - 1.8 - 0 = 60.2.
-        Form10.TextBox6.Text = CStr(Val(Form10.TextBox2.Text - Form10.TextBox4.Text - Form10.ComboBox2.Text - Form10.TextBox5.Text))
+        Form10.TextBox6.Text = CStr(Val(Form10.TextBox2.Text) - Val(Form10.TextBox4.Text) - Val(Form10.ComboBox2.Text) - Val(Form10.TextBox5.Text))
         Form10.TextBox7.Text = "0"
         Form10.TextBox8.Text = "0"
         Form10.TextBox7.Enabled = False
@@ -293,7 +292,7 @@ Partial Public Class Form2
         ' same remainder as the two-part layout until TextBox6 is edited. Example: 72 - 10 - 1.8 -
         ' 0 - 0 = 60.2. Moving this above the "0" assignments would subtract whatever the previous
         ' click left there.
-        Form10.TextBox7.Text = CStr(Val(Form10.TextBox2.Text - Form10.TextBox4.Text - Form10.ComboBox2.Text - Form10.TextBox5.Text - Form10.TextBox6.Text))
+        Form10.TextBox7.Text = CStr(Val(Form10.TextBox2.Text) - Val(Form10.TextBox4.Text) - Val(Form10.ComboBox2.Text) - Val(Form10.TextBox5.Text) - Val(Form10.TextBox6.Text))
         Form10.TextBox8.Text = "0"
         Form10.TextBox6.Enabled = True
         Form10.TextBox7.Enabled = False

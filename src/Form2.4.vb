@@ -101,10 +101,9 @@ Partial Public Class Form2
         Form10.TextBox6.Text = "0"
         Form10.TextBox7.Text = "0"
         ' Runs after TextBox5, TextBox6, TextBox7 and ComboBox2 are set, so it uses this cabinet's
-        ' values and not the previous ones. Each operand must be numeric text, because the
-        ' subtraction converts every string to a number first. Example: 80 - 10 - 2 - 0 - 0 - 0
-        ' gives 68.
-        Form10.TextBox8.Text = Val(Form10.TextBox2.Text - Form10.TextBox4.Text - Form10.ComboBox2.Text - Form10.TextBox5.Text - Form10.TextBox6.Text - Form10.TextBox7.Text)
+        ' values and not the previous ones. Val reads each field as far as it is a number, with "."
+        ' as the decimal separator. Example: 80 - 10 - 2 - 0 - 0 - 0 gives 68.
+        Form10.TextBox8.Text = Val(Form10.TextBox2.Text) - Val(Form10.TextBox4.Text) - Val(Form10.ComboBox2.Text) - Val(Form10.TextBox5.Text) - Val(Form10.TextBox6.Text) - Val(Form10.TextBox7.Text)
         Form10.TextBox6.Enabled = True
         Form10.TextBox7.Enabled = True
         Form10.TextBox8.Enabled = False

@@ -105,6 +105,23 @@ Public Class ElementTests
     End Sub
 
     <Test>
+    Public Sub DrawerBasesReadAStrayDotInTheKitchenDataAsTheNumberBeforeIt()
+        ' The kitchen data filter lets a second "." through, and OK only checks for empty fields.
+        Dim boxes() As String = {"TextBox6", "TextBox7", "TextBox8"}
+        Dim pictures() As String = {"PictureBox5", "PictureBox7", "PictureBox6"}
+        For i As Integer = 0 To 2
+            Forms.Form1.KuhinjskiElementiToolStripMenuItem.PerformClick()
+            With Forms.Form2
+                .TextBox1.Text = "82" : .TextBox2.Text = "56" : .TextBox3.Text = "35" : .TextBox4.Text = "10.."
+                .ComboBox1.Text = "1.8" : .ComboBox3.Text = "3.8" : .ComboBox4.Text = "ABS 2 mm" : .ComboBox2.Text = "Iverica" : .TextBox5.Text = "Bela"
+            End With
+            Handler(Forms.Form2, "Button1_Click")
+            Handler(Forms.Form2, pictures(i) & "_Click")
+            Assert.That(Forms.Form10.Controls.Find(boxes(i), True)(0).Text, [Is].EqualTo("68.2"), pictures(i))
+        Next
+    End Sub
+
+    <Test>
     Public Sub Form20AddsAndEditsRows()
         OpenElement("PictureBox2")
         Dim f = Forms.Form10
