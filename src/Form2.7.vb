@@ -285,9 +285,9 @@ Partial Public Class Form2
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
 
-        ' Accepts only digits and '.', so '.' is the only decimal separator that can be typed. The
-        ' same filter is used on TextBox2, TextBox3, TextBox4, ComboBox1 and ComboBox3.
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = ".")
+        ' Accepts only digits, '.' and Backspace, so '.' is the only decimal separator that can be
+        ' typed. The same filter is used on TextBox2, TextBox3, TextBox4, ComboBox1 and ComboBox3.
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Back))
 
     End Sub
 
@@ -297,7 +297,7 @@ Partial Public Class Form2
 
     Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
 
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = ".")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Back))
 
     End Sub
 
@@ -307,7 +307,7 @@ Partial Public Class Form2
 
     Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
 
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = ".")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Back))
 
     End Sub
 
@@ -317,7 +317,7 @@ Partial Public Class Form2
 
     Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
 
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = ".")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Back))
 
     End Sub
 
@@ -327,7 +327,7 @@ Partial Public Class Form2
 
     Private Sub ComboBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox1.KeyPress
 
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = ".")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Back))
 
     End Sub
 
@@ -337,7 +337,7 @@ Partial Public Class Form2
 
     Private Sub ComboBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox3.KeyPress
 
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = ".")
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = ChrW(Keys.Back))
 
     End Sub
 

@@ -122,6 +122,19 @@ Public Class ElementTests
     End Sub
 
     <Test>
+    Public Sub KitchenDataFieldsTakeBackspace()
+        Forms.Form1.KuhinjskiElementiToolStripMenuItem.PerformClick()
+        For Each field As String In {"TextBox1", "TextBox2", "TextBox3", "TextBox4", "ComboBox1", "ComboBox3"}
+            Dim e As New KeyPressEventArgs(ChrW(Keys.Back))
+            Handler(Forms.Form2, field & "_KeyPress", e)
+            Assert.That(e.Handled, [Is].False, field)
+            e = New KeyPressEventArgs("x"c)
+            Handler(Forms.Form2, field & "_KeyPress", e)
+            Assert.That(e.Handled, field)
+        Next
+    End Sub
+
+    <Test>
     Public Sub Form20AddsAndEditsRows()
         OpenElement("PictureBox2")
         Dim f = Forms.Form10
