@@ -99,8 +99,9 @@ Partial Public Class Form16
                 Dim separators As Char() = {"|"c}
                 ' Each line needs at least four '|'-separated fields (name, quantity, price,
                 ' total). Fields past the fourth are ignored. An empty line or one with fewer
-                ' fields throws when readim(1) to readim(3) are read.
+                ' fields is skipped.
                 readim = text.Split(separators)
+                If readim.Length < 4 Then Continue For
                 Dim lvItem As New ListViewItem(readim(0))
                 lvItem.SubItems.Add(readim(1))
                 lvItem.SubItems.Add(readim(2))
@@ -365,6 +366,8 @@ Partial Public Class Form16
                 Dim text = readerim
                 Dim separators As Char() = {"|"c}
                 readim = text.Split(separators)
+                ' As in Load, a line with fewer than four fields is skipped.
+                If readim.Length < 4 Then Continue For
                 Dim lvItem As New ListViewItem(readim(0))
                 lvItem.SubItems.Add(readim(1))
                 lvItem.SubItems.Add(readim(2))

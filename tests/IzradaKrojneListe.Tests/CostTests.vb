@@ -39,6 +39,13 @@ Public Class CostTests
         Assert.That(Forms.Form16.Label7.Text, [Is].EqualTo("25.5"))
         Assert.That(Forms.Form16.Label1.Text, [Is].EqualTo("1"))
         CloseCosts()
+
+        ' A blank line, such as one left at the end by hand editing, is skipped.
+        File.WriteAllLines(Path.Combine(folder, "Troskovi.klf"), {"Ploca|2|10|20", "", "Okvirna Cena|||20", ""})
+        OpenCosts(folder)
+        Assert.That(Forms.Form16.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text), [Is].EqualTo({"Ploca"}))
+        Assert.That(Forms.Form16.Label7.Text, [Is].EqualTo("20"))
+        CloseCosts()
     End Sub
 
     <Test>
@@ -110,6 +117,11 @@ Public Class CostTests
         Assert.That(Forms.Form16.ListView1.Items(0).Text, [Is].EqualTo("Ploca"))
         Assert.That(Forms.Form16.ListView1.Items.Count, [Is].EqualTo(1))
         Assert.That(Forms.Form16.Label7.Text, [Is].EqualTo("20"))
+        ' Lines without the four fields are skipped, and the rest still load.
+        File.WriteAllLines(copy, {"Ploca|2|10|20", "Rad|1", "Staklo|1|6|6", "Okvirna Cena|||26", ""})
+        Ui.Run(Sub() Forms.Form1.OtvoriToolStripMenuItem.PerformClick(), copy)
+        Assert.That(Forms.Form16.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text), [Is].EqualTo({"Ploca", "Staklo"}))
+        Assert.That(Forms.Form16.Label7.Text, [Is].EqualTo("26"))
         CloseCosts()
     End Sub
 
