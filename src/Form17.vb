@@ -59,45 +59,45 @@ Public Class Form17
                 ' is 250 / 100 = 2.5. If either combo holds text not in its list, no branch
                 ' matches and TextBox2 keeps its previous value.
                 If ComboBox1.Text = "mm" And ComboBox2.Text = "mm" Then
-                    ' The arithmetic converts TextBox1.Text to Double before Val runs, so Val only
-                    ' receives the finished number.
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    ' Val reads the text with "." as the decimal point, the only separator the key
+                    ' filter lets through, and a lone "." as 0.
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 1000)
+                    TextBox2.Text = Val(TextBox1.Text) / 1000
                 End If
 
                 If ComboBox1.Text = "cm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 End If
 
                 If ComboBox1.Text = "dm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 End If
 
                 If ComboBox1.Text = "m" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1000)
+                    TextBox2.Text = Val(TextBox1.Text) * 1000
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 End If
 
             ElseIf ComboBox3.Text = "Povrsina" Then
@@ -109,45 +109,45 @@ Public Class Form17
                     ' Area factors are the squares of the length factors: 1 m is 100 cm, so 1
                     ' square metre is 100 × 100 = 10000 square centimetres, and 2.5 square metres
                     ' gives 25000.
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 10000)
+                    TextBox2.Text = Val(TextBox1.Text) / 10000
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
                     ' 1 square metre is 1000 × 1000 = 1000000 square millimetres, so 1500000
                     ' square millimetres gives 1.5.
-                    TextBox2.Text = Val(TextBox1.Text / 1000000)
+                    TextBox2.Text = Val(TextBox1.Text) / 1000000
                 End If
 
                 If ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 10000)
+                    TextBox2.Text = Val(TextBox1.Text) / 10000
                 End If
 
                 If ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 10000)
+                    TextBox2.Text = Val(TextBox1.Text) * 10000
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 End If
 
                 If ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1000000)
+                    TextBox2.Text = Val(TextBox1.Text) * 1000000
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 10000)
+                    TextBox2.Text = Val(TextBox1.Text) * 10000
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 End If
             End If
         End If
@@ -232,85 +232,85 @@ Public Class Form17
             If ComboBox3.Text = "Duzina" Then
 
                 If ComboBox1.Text = "mm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 1000)
+                    TextBox2.Text = Val(TextBox1.Text) / 1000
                 End If
 
                 If ComboBox1.Text = "cm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 End If
 
                 If ComboBox1.Text = "dm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 End If
 
                 If ComboBox1.Text = "m" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1000)
+                    TextBox2.Text = Val(TextBox1.Text) * 1000
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 End If
 
             ElseIf ComboBox3.Text = "Povrsina" Then
 
                 If ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 10000)
+                    TextBox2.Text = Val(TextBox1.Text) / 10000
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 1000000)
+                    TextBox2.Text = Val(TextBox1.Text) / 1000000
                 End If
 
                 If ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 10000)
+                    TextBox2.Text = Val(TextBox1.Text) / 10000
                 End If
 
                 If ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 10000)
+                    TextBox2.Text = Val(TextBox1.Text) * 10000
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 End If
 
                 If ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1000000)
+                    TextBox2.Text = Val(TextBox1.Text) * 1000000
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 10000)
+                    TextBox2.Text = Val(TextBox1.Text) * 10000
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 End If
             End If
         End If
@@ -334,86 +334,86 @@ Public Class Form17
             If ComboBox3.Text = "Duzina" Then
 
                 If ComboBox1.Text = "mm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 1000)
+                    TextBox2.Text = Val(TextBox1.Text) / 1000
                 End If
 
                 If ComboBox1.Text = "cm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 End If
 
                 If ComboBox1.Text = "dm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 End If
 
 
                 If ComboBox1.Text = "m" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1000)
+                    TextBox2.Text = Val(TextBox1.Text) * 1000
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 End If
 
             ElseIf ComboBox3.Text = "Povrsina" Then
 
                 If ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 10000)
+                    TextBox2.Text = Val(TextBox1.Text) / 10000
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 1000000)
+                    TextBox2.Text = Val(TextBox1.Text) / 1000000
                 End If
 
                 If ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 10000)
+                    TextBox2.Text = Val(TextBox1.Text) / 10000
                 End If
 
                 If ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 10000)
+                    TextBox2.Text = Val(TextBox1.Text) * 10000
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 End If
 
                 If ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1000000)
+                    TextBox2.Text = Val(TextBox1.Text) * 1000000
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 10000)
+                    TextBox2.Text = Val(TextBox1.Text) * 10000
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 End If
             End If
         End If

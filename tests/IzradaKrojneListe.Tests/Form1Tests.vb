@@ -98,6 +98,12 @@ Public Class Form1Tests
         Application.DoEvents() ' Form17 shows in Panel7 on its first opening and converts.
         Forms.Form17.TextBox1.Text = "250"
         Assert.That(Forms.Form17.Location = Point.Empty And Forms.Form17.TextBox2.Text = "2.5")
+        ' A decimal point typed first reads as 0, also when a unit is picked next.
+        Forms.Form17.TextBox1.Text = "."
+        Forms.Form17.Button1.PerformClick()
+        Assert.That(Forms.Form17.TextBox2.Text, [Is].EqualTo("0"))
+        Forms.Form17.TextBox1.Text = ".5"
+        Assert.That(Forms.Form17.TextBox2.Text, [Is].EqualTo("0.0005"))
 
         f1.KalendarToolStripMenuItem.PerformClick()
         Assert.That(f1.Panel7.Controls.Cast(Of Control)(), [Is].EqualTo({Forms.Form25}))
