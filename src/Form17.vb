@@ -155,7 +155,7 @@ Public Class Form17
 
     ''' <summary>
     ''' Switching mode rebuilds both unit lists so only units of the chosen kind can be selected,
-    ''' then resets them to cm to m.
+    ''' then resets them to cm to m and highlights Button2 and Button8 to match.
     ''' </summary>
     Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         If ComboBox3.Text = "Duzina" Then
@@ -192,6 +192,10 @@ Public Class Form17
             ComboBox1.Text = "cm" & Chr(178)
             ComboBox2.Text = "m" & Chr(178)
         End If
+        For Each b As Button In {Button1, Button2, Button3, Button4, Button5, Button6, Button7, Button8}
+            b.BackColor = If(b Is Button2 Or b Is Button8, Color.DimGray, Color.Gainsboro)
+            b.ForeColor = If(b Is Button2 Or b Is Button8, Color.White, Color.Black)
+        Next
         ' Both boxes are cleared after the units change, so no value typed under the old mode is
         ' shown converted under the new one. Clearing TextBox1 also raises TextChanged, which
         ' blanks TextBox2 by itself.

@@ -104,6 +104,9 @@ Public Class Form1Tests
         Assert.That(Forms.Form17.TextBox2.Text, [Is].EqualTo("0"))
         Forms.Form17.TextBox1.Text = ".5"
         Assert.That(Forms.Form17.TextBox2.Text, [Is].EqualTo("0.0005"))
+        ' Switching mode resets the units to cm and m, and the highlight goes with them.
+        Forms.Form17.Button10.PerformClick()
+        Assert.That({Forms.Form17.Button1, Forms.Form17.Button2, Forms.Form17.Button8}.Select(Function(b) b.BackColor), [Is].EqualTo({Color.Gainsboro, Color.DimGray, Color.DimGray}))
 
         f1.KalendarToolStripMenuItem.PerformClick()
         Assert.That(f1.Panel7.Controls.Cast(Of Control)(), [Is].EqualTo({Forms.Form25}))
