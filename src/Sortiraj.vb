@@ -31,14 +31,15 @@ Public Class Sortiraj
     Public Function Compare(x As Object, y As Object) As Integer Implements IComparer.Compare
         Dim rezultat As Integer
         ' A pair is compared as dates only when both texts parse as dates, then as numbers only
-        ' when both are numeric, otherwise as text.
+        ' when both are numeric, otherwise as text. Numbers are read with the current culture, as
+        ' IsNumeric reads them.
         If (IsDate(CType(x, ListViewItem).SubItems(col).Text) And IsDate(CType(y, ListViewItem).SubItems(col).Text)) Then
             Dim datum1 As Date = Date.Parse(CType(x, ListViewItem).SubItems(col).Text)
             Dim datum2 As Date = Date.Parse(CType(y, ListViewItem).SubItems(col).Text)
             rezultat = Date.Compare(datum1, datum2)
         Else
             If (IsNumeric(CType(x, ListViewItem).SubItems(col).Text) And IsNumeric(CType(y, ListViewItem).SubItems(col).Text)) Then
-                rezultat = Val(CType(x, ListViewItem).SubItems(col).Text).CompareTo(Val(CType(y, ListViewItem).SubItems(col).Text))
+                rezultat = CDbl(CType(x, ListViewItem).SubItems(col).Text).CompareTo(CDbl(CType(y, ListViewItem).SubItems(col).Text))
             Else
                 rezultat = String.Compare(CType(x, ListViewItem).SubItems(col).Text, CType(y, ListViewItem).SubItems(col).Text)
             End If

@@ -129,6 +129,19 @@ Public Class CutListTests
         Assert.That(firsts(), [Is].EqualTo("acb"))
         click(2)
         Assert.That(firsts(), [Is].EqualTo("bca"))
+        ' Under a culture with a decimal comma, numbers sort by their decimals too.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("hr-HR")
+        Try
+            Forms.Form8.ListView1.Items.Clear()
+            For Each row As String In {"a|1|x|y|40,75", "b|1|x|y|40,5", "c|1|x|y|40,25"}
+                Forms.Form8.ListView1.Items.Add(New ListViewItem(row.Split("|"c)))
+            Next
+            click(4)
+            Assert.That(firsts(), [Is].EqualTo("cba"))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
 End Class
