@@ -126,6 +126,7 @@ Partial Public Class Form16
         topMargin = e.PageBounds.Top
         ' Draw a picture on top.
         e.Graphics.DrawImage(resizedImage, leftMargin + 83, topMargin + 24)
+        resizedImage.Dispose()
 
         ' Turn on NoWrap for both column headers and items.
         sf.FormatFlags = StringFormatFlags.NoWrap
@@ -208,6 +209,7 @@ Partial Public Class Form16
                 e.Graphics.DrawString("Kupac:   " + Form7.TextBox12.Text, font2, Brushes.Black, 40, e.PageBounds.Top + 60)
                 e.Graphics.DrawString("Adresa:  " + Form7.TextBox13.Text, font2, Brushes.Black, 40, e.PageBounds.Top + 72)
                 e.Graphics.DrawString("Kontakt: " + Form7.TextBox14.Text, font2, Brushes.Black, 40, e.PageBounds.Top + 85)
+                font.Dispose() : font1.Dispose() : font2.Dispose()
 
                 Exit Sub
             End If
@@ -285,6 +287,7 @@ Partial Public Class Form16
 
         ' Clean up.
         sf.Dispose()
+        font.Dispose() : font1.Dispose() : font2.Dispose()
 
         ' In case we want to run the print job again right away,
         ' set our static variables back to default

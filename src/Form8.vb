@@ -128,6 +128,7 @@ Public Class Form8
             itemnum += 1
         Loop
         sf.Dispose()
+        font.Dispose() : font2.Dispose()
         If Not e.HasMorePages Then
             itemnum = 0
             pagenum = 0
