@@ -59,45 +59,45 @@ Public Class Form17
                 ' is 250 / 100 = 2.5. If either combo holds text not in its list, no branch
                 ' matches and TextBox2 keeps its previous value.
                 If ComboBox1.Text = "mm" And ComboBox2.Text = "mm" Then
-                    ' The arithmetic converts TextBox1.Text to Double before Val runs, so Val only
-                    ' receives the finished number.
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    ' Val reads the text with "." as the decimal point, the only separator the key
+                    ' filter lets through, and a lone "." as 0.
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 1000)
+                    TextBox2.Text = Val(TextBox1.Text) / 1000
                 End If
 
                 If ComboBox1.Text = "cm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 End If
 
                 If ComboBox1.Text = "dm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 End If
 
                 If ComboBox1.Text = "m" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1000)
+                    TextBox2.Text = Val(TextBox1.Text) * 1000
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 End If
 
             ElseIf ComboBox3.Text = "Povrsina" Then
@@ -109,45 +109,45 @@ Public Class Form17
                     ' Area factors are the squares of the length factors: 1 m is 100 cm, so 1
                     ' square metre is 100 × 100 = 10000 square centimetres, and 2.5 square metres
                     ' gives 25000.
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 10000)
+                    TextBox2.Text = Val(TextBox1.Text) / 10000
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
                     ' 1 square metre is 1000 × 1000 = 1000000 square millimetres, so 1500000
                     ' square millimetres gives 1.5.
-                    TextBox2.Text = Val(TextBox1.Text / 1000000)
+                    TextBox2.Text = Val(TextBox1.Text) / 1000000
                 End If
 
                 If ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 10000)
+                    TextBox2.Text = Val(TextBox1.Text) / 10000
                 End If
 
                 If ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 10000)
+                    TextBox2.Text = Val(TextBox1.Text) * 10000
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 End If
 
                 If ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1000000)
+                    TextBox2.Text = Val(TextBox1.Text) * 1000000
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 10000)
+                    TextBox2.Text = Val(TextBox1.Text) * 10000
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 End If
             End If
         End If
@@ -155,7 +155,7 @@ Public Class Form17
 
     ''' <summary>
     ''' Switching mode rebuilds both unit lists so only units of the chosen kind can be selected,
-    ''' then resets them to cm to m.
+    ''' then resets them to cm to m and highlights Button2 and Button8 to match.
     ''' </summary>
     Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         If ComboBox3.Text = "Duzina" Then
@@ -192,6 +192,10 @@ Public Class Form17
             ComboBox1.Text = "cm" & Chr(178)
             ComboBox2.Text = "m" & Chr(178)
         End If
+        For Each b As Button In {Button1, Button2, Button3, Button4, Button5, Button6, Button7, Button8}
+            b.BackColor = If(b Is Button2 Or b Is Button8, Color.DimGray, Color.Gainsboro)
+            b.ForeColor = If(b Is Button2 Or b Is Button8, Color.White, Color.Black)
+        Next
         ' Both boxes are cleared after the units change, so no value typed under the old mode is
         ' shown converted under the new one. Clearing TextBox1 also raises TextChanged, which
         ' blanks TextBox2 by itself.
@@ -232,85 +236,85 @@ Public Class Form17
             If ComboBox3.Text = "Duzina" Then
 
                 If ComboBox1.Text = "mm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 1000)
+                    TextBox2.Text = Val(TextBox1.Text) / 1000
                 End If
 
                 If ComboBox1.Text = "cm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 End If
 
                 If ComboBox1.Text = "dm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 End If
 
                 If ComboBox1.Text = "m" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1000)
+                    TextBox2.Text = Val(TextBox1.Text) * 1000
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 End If
 
             ElseIf ComboBox3.Text = "Povrsina" Then
 
                 If ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 10000)
+                    TextBox2.Text = Val(TextBox1.Text) / 10000
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 1000000)
+                    TextBox2.Text = Val(TextBox1.Text) / 1000000
                 End If
 
                 If ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 10000)
+                    TextBox2.Text = Val(TextBox1.Text) / 10000
                 End If
 
                 If ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 10000)
+                    TextBox2.Text = Val(TextBox1.Text) * 10000
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 End If
 
                 If ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1000000)
+                    TextBox2.Text = Val(TextBox1.Text) * 1000000
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 10000)
+                    TextBox2.Text = Val(TextBox1.Text) * 10000
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 End If
             End If
         End If
@@ -334,86 +338,86 @@ Public Class Form17
             If ComboBox3.Text = "Duzina" Then
 
                 If ComboBox1.Text = "mm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "mm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 1000)
+                    TextBox2.Text = Val(TextBox1.Text) / 1000
                 End If
 
                 If ComboBox1.Text = "cm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 ElseIf ComboBox1.Text = "cm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 End If
 
                 If ComboBox1.Text = "dm" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "dm" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text / 10)
+                    TextBox2.Text = Val(TextBox1.Text) / 10
                 End If
 
 
                 If ComboBox1.Text = "m" And ComboBox2.Text = "mm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1000)
+                    TextBox2.Text = Val(TextBox1.Text) * 1000
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "cm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "dm" Then
-                    TextBox2.Text = Val(TextBox1.Text * 10)
+                    TextBox2.Text = Val(TextBox1.Text) * 10
                 ElseIf ComboBox1.Text = "m" And ComboBox2.Text = "m" Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 End If
 
             ElseIf ComboBox3.Text = "Povrsina" Then
 
                 If ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 10000)
+                    TextBox2.Text = Val(TextBox1.Text) / 10000
                 ElseIf ComboBox1.Text = "mm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 1000000)
+                    TextBox2.Text = Val(TextBox1.Text) / 1000000
                 End If
 
                 If ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 ElseIf ComboBox1.Text = "cm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 10000)
+                    TextBox2.Text = Val(TextBox1.Text) / 10000
                 End If
 
                 If ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 10000)
+                    TextBox2.Text = Val(TextBox1.Text) * 10000
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 ElseIf ComboBox1.Text = "dm" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text / 100)
+                    TextBox2.Text = Val(TextBox1.Text) / 100
                 End If
 
                 If ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "mm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1000000)
+                    TextBox2.Text = Val(TextBox1.Text) * 1000000
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "cm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 10000)
+                    TextBox2.Text = Val(TextBox1.Text) * 10000
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "dm" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 100)
+                    TextBox2.Text = Val(TextBox1.Text) * 100
                 ElseIf ComboBox1.Text = "m" & Chr(178) And ComboBox2.Text = "m" & Chr(178) Then
-                    TextBox2.Text = Val(TextBox1.Text * 1)
+                    TextBox2.Text = Val(TextBox1.Text) * 1
                 End If
             End If
         End If
