@@ -19,10 +19,12 @@ Partial Public Class Form10
         Dim padding As Single
         Dim rect As Rectangle
         Dim left1, left2, top As Integer
-        ' Both counters are Static, so they survive between PrintPage calls of one print job. They
-        ' are cleared only at the end of the page that finishes both lists, which lets the next
-        ' job start again at page 1 and item 0.
+        ' The counters are Static, so they survive between PrintPage calls of one print job:
+        ' firstItem and firstItem2 are the first rows of ListView1 and ListView2 still to print.
+        ' They are cleared only at the end of the page that finishes both lists, which lets the
+        ' next job start again at page 1 and item 0.
         Static firstItem As Integer = 0
+        Static firstItem2 As Integer = 0
         Static pageNumber As Integer = 0
 
         titleFont = New Font("Arial", 12)
@@ -86,7 +88,7 @@ Partial Public Class Form10
                 ' header are drawn here because the Return skips the drawing at the end of this
                 ' method.
                 If top + .Bounds.Height > e.MarginBounds.Bottom Then
-                    firstItem = row - 1
+                    firstItem = row
                     e.HasMorePages = True
                     ' A new StringFormat is made on every call, so it is disposed before each
                     ' early return as well as at the end.
@@ -94,9 +96,9 @@ Partial Public Class Form10
                     e.Graphics.DrawString(CStr(pageNumber), ListView1.Font, Brushes.Black, (e.PageBounds.Width - pageNumberWidth) / 2, e.PageBounds.Bottom - ListView1.Font.Height * 2)
                     e.Graphics.DrawString("DraveTia Software", titleFont, Brushes.Black, 38, e.PageBounds.Top + 20)
                     e.Graphics.DrawString("Krojna Lista - Pojedinacni element", subtitleFont, Brushes.Black, 38, e.PageBounds.Top + 40)
-                    e.Graphics.DrawString("Kupac:   " & My.Forms.Form2.TextBox6.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 60)
-                    e.Graphics.DrawString("Adresa:  " & My.Forms.Form2.TextBox7.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 72)
-                    e.Graphics.DrawString("Kontakt: " & My.Forms.Form2.TextBox8.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 85)
+                    e.Graphics.DrawString("Kupac:   " & My.Forms.Form7.TextBox12.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 60)
+                    e.Graphics.DrawString("Adresa:  " & My.Forms.Form7.TextBox13.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 72)
+                    e.Graphics.DrawString("Kontakt: " & My.Forms.Form7.TextBox14.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 85)
                     Return
                 End If
                 imageWidth = 0
@@ -154,19 +156,21 @@ Partial Public Class Form10
         top = CInt(top + headerHeight)
 
         'SECOND LIST - ROWS
-        For row As Integer = firstItem To ListView2.Items.Count - 1
+        For row As Integer = firstItem2 To ListView2.Items.Count - 1
             With ListView2.Items(row)
                 left2 = e.MarginBounds.X - 60
                 If top + .Bounds.Height > e.MarginBounds.Bottom Then
-                    firstItem = row - 1
+                    ' ListView1 is finished, so the next page goes on with ListView2 alone.
+                    firstItem = ListView1.Items.Count
+                    firstItem2 = row
                     e.HasMorePages = True
                     format.Dispose()
                     e.Graphics.DrawString(CStr(pageNumber), ListView2.Font, Brushes.Black, (e.PageBounds.Width - pageNumberWidth) / 2, e.PageBounds.Bottom - ListView2.Font.Height * 2)
                     e.Graphics.DrawString("DraveTia Software", titleFont, Brushes.Black, 38, e.PageBounds.Top + 20)
                     e.Graphics.DrawString("Krojna Lista - Pojedinacni element", subtitleFont, Brushes.Black, 38, e.PageBounds.Top + 40)
-                    e.Graphics.DrawString("Kupac:   " & My.Forms.Form2.TextBox6.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 60)
-                    e.Graphics.DrawString("Adresa:  " & My.Forms.Form2.TextBox7.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 72)
-                    e.Graphics.DrawString("Kontakt: " & My.Forms.Form2.TextBox8.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 85)
+                    e.Graphics.DrawString("Kupac:   " & My.Forms.Form7.TextBox12.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 60)
+                    e.Graphics.DrawString("Adresa:  " & My.Forms.Form7.TextBox13.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 72)
+                    e.Graphics.DrawString("Kontakt: " & My.Forms.Form7.TextBox14.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 85)
                     Return
                 End If
                 imageWidth = 0
@@ -212,6 +216,7 @@ Partial Public Class Form10
         ' This reset runs only when no row overflowed. Every page-break path returns earlier, so
         ' the counters carry over to the next page.
         firstItem = 0
+        firstItem2 = 0
         pageNumber = 0
     End Sub
 

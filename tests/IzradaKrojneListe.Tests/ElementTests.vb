@@ -270,4 +270,70 @@ Public Class ElementTests
         End Try
     End Sub
 
+    ''' <summary>Prints Form10 through its preview (licence on) and returns the pages.</summary>
+    Private Shared Function PrintedPages() As List(Of Bitmap)
+        Dim pages As New List(Of Bitmap)
+        Forms.Form1.ToolStripLabel1.Visible = False
+        Try
+            Ui.Run(Sub() Forms.Form10.StampajToolStripMenuItem.PerformClick(), New Action(Of Form)(
+                Sub(d)
+                    Dim document = CType(d, PrintPreviewDialog).Document
+                    Dim preview As New Drawing.Printing.PreviewPrintController()
+                    document.PrintController = preview
+                    document.Print()
+                    pages.AddRange(preview.GetPreviewPageInfo().Select(Function(p) CType(p.Image, Bitmap)))
+                    document.PrintController = Nothing
+                    d.Close()
+                End Sub))
+        Finally
+            Forms.Form1.ToolStripLabel1.Visible = True
+        End Try
+        Return pages
+    End Function
+
+    ''' <summary>
+    ''' The grid lines crossed at x 42, just inside the tables' left edge (margin 100 - 60) and left
+    ''' of any cell text: a table of n rows draws n + 2 (header top, header bottom, each row's bottom).
+    ''' </summary>
+    Private Shared Function GridLines(page As Bitmap) As Integer
+        Dim gray As Integer = Color.DarkGray.ToArgb()
+        Return Enumerable.Range(1, page.Height - 1).Count(Function(y) page.GetPixel(42, y).ToArgb() = gray AndAlso page.GetPixel(42, y - 1).ToArgb() <> gray)
+    End Function
+
+    <Test>
+    Public Sub LongPrintShowsEveryRowOnceAndTheSameCustomerOnEachPage()
+        OpenElement("PictureBox24")
+        Dim f = Forms.Form10
+        For i As Integer = 1 To 70
+            f.ListView1.Items.Add(New ListViewItem({"50 x 20", "1", "Iverica", "Bela", "1", "", "", "", "", ""}))
+        Next
+        f.TabControl1.SelectedIndex = 1
+        Handler(f, "TabControl1_Click")
+        f.TabControl1.SelectedIndex = 0
+        Assert.That(f.ListView2.Items.Count, [Is].EqualTo(9))
+        ' The customer as the project holds it, shortened in Form2's copy.
+        Forms.Form7.TextBox12.Text = "Marko Markovic"
+        Forms.Form2.TextBox6.Text = "Marko"
+        Try
+            ' The cut list runs onto page 2, where the summary follows it in full.
+            Dim pages = PrintedPages()
+            Dim lines = pages.Select(AddressOf GridLines).ToArray()
+            Assert.That(pages.Count, [Is].EqualTo(2))
+            Assert.That(lines.Sum(), [Is].EqualTo(70 + 2 + 9 + 2 + 2))
+            Dim header As Func(Of Bitmap, Integer()) = Function(p) (From y In Enumerable.Range(55, 45) From x In Enumerable.Range(0, 400) Select p.GetPixel(x, y).ToArgb()).ToArray()
+            Assert.That(header(pages(1)), [Is].EqualTo(header(pages(0))))
+            ' The cut list ends four rows short of a full page, so the summary runs onto page 2,
+            ' which carries on with the summary alone.
+            Dim rows As Integer = lines(0) - 2 - 4
+            While f.ListView1.Items.Count > rows
+                f.ListView1.Items.RemoveAt(0)
+            End While
+            lines = PrintedPages().Select(AddressOf GridLines).ToArray()
+            Assert.That(lines.Length, [Is].EqualTo(2))
+            Assert.That(lines.Sum(), [Is].EqualTo(rows + 2 + 9 + 2 + 2 + 2))
+        Finally
+            Forms.Form7.TextBox12.Text = ""
+        End Try
+    End Sub
+
 End Class
