@@ -44,7 +44,8 @@ Partial Public Class Form10
         ' height of 13 at 96 DPI gives 23.
         headerHeight = CSng(ListView1.Font.Height + 10 * (dpiX / 96))
         format = New StringFormat()
-        pageNumberWidth = e.Graphics.MeasureString(CStr(pageNumber), ListView1.Font).Width
+        ' pageNumber is raised further down, so the number this page shows is pageNumber + 1.
+        pageNumberWidth = e.Graphics.MeasureString(CStr(pageNumber + 1), ListView1.Font).Width
 
         ' The logo is always scaled to 64x64, whatever size the PictureBox3 image is.
         logo = New Bitmap(imageToPrint, New Size(64, 64))
@@ -56,6 +57,9 @@ Partial Public Class Form10
         imgX = e.PageBounds.Right - imageToPrint.Width
         imgY = e.PageBounds.Top
         e.Graphics.DrawImage(logo, imgX + 83, imgY + 24)
+        ' The logo is drawn only here, and picture1 is never drawn, so both are released now.
+        logo.Dispose()
+        picture1.Dispose()
 
         format.FormatFlags = StringFormatFlags.NoWrap
         format.Trimming = StringTrimming.EllipsisCharacter
@@ -90,8 +94,8 @@ Partial Public Class Form10
                 If top + .Bounds.Height > e.MarginBounds.Bottom Then
                     firstItem = row
                     e.HasMorePages = True
-                    ' A new StringFormat is made on every call, so it is disposed before each
-                    ' early return as well as at the end.
+                    ' A new StringFormat, three fonts and picture2 are made on every call, so they
+                    ' are disposed before each early return as well as at the end.
                     format.Dispose()
                     e.Graphics.DrawString(CStr(pageNumber), ListView1.Font, Brushes.Black, (e.PageBounds.Width - pageNumberWidth) / 2, e.PageBounds.Bottom - ListView1.Font.Height * 2)
                     e.Graphics.DrawString("DraveTia Software", titleFont, Brushes.Black, 38, e.PageBounds.Top + 20)
@@ -99,6 +103,10 @@ Partial Public Class Form10
                     e.Graphics.DrawString("Kupac:   " & My.Forms.Form7.TextBox12.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 60)
                     e.Graphics.DrawString("Adresa:  " & My.Forms.Form7.TextBox13.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 72)
                     e.Graphics.DrawString("Kontakt: " & My.Forms.Form7.TextBox14.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 85)
+                    titleFont.Dispose()
+                    subtitleFont.Dispose()
+                    infoFont.Dispose()
+                    If picture2 IsNot Nothing Then picture2.Dispose()
                     Return
                 End If
                 imageWidth = 0
@@ -159,7 +167,7 @@ Partial Public Class Form10
         For row As Integer = firstItem2 To ListView2.Items.Count - 1
             With ListView2.Items(row)
                 left2 = e.MarginBounds.X - 60
-                If top + .Bounds.Height > e.MarginBounds.Bottom Then
+                If top + 10 + .Bounds.Height > e.MarginBounds.Bottom Then
                     ' ListView1 is finished, so the next page goes on with ListView2 alone.
                     firstItem = ListView1.Items.Count
                     firstItem2 = row
@@ -171,14 +179,18 @@ Partial Public Class Form10
                     e.Graphics.DrawString("Kupac:   " & My.Forms.Form7.TextBox12.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 60)
                     e.Graphics.DrawString("Adresa:  " & My.Forms.Form7.TextBox13.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 72)
                     e.Graphics.DrawString("Kontakt: " & My.Forms.Form7.TextBox14.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 85)
+                    titleFont.Dispose()
+                    subtitleFont.Dispose()
+                    infoFont.Dispose()
+                    If picture2 IsNot Nothing Then picture2.Dispose()
                     Return
                 End If
                 imageWidth = 0
                 If ListView2.SmallImageList IsNot Nothing Then
                     If Not String.IsNullOrEmpty(.ImageKey) Then
-                        e.Graphics.DrawImage(ListView2.SmallImageList.Images(.ImageKey), left2, top)
+                        e.Graphics.DrawImage(ListView2.SmallImageList.Images(.ImageKey), left2, top + 10)
                     ElseIf .ImageIndex >= 0 Then
-                        e.Graphics.DrawImage(ListView2.SmallImageList.Images(.ImageIndex), left2, top)
+                        e.Graphics.DrawImage(ListView2.SmallImageList.Images(.ImageIndex), left2, top + 10)
                     End If
                     imageWidth = ListView2.SmallImageList.ImageSize.Width
                 End If
@@ -213,6 +225,10 @@ Partial Public Class Form10
         e.Graphics.DrawString("Adresa:  " & My.Forms.Form7.TextBox13.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 72)
         e.Graphics.DrawString("Kontakt: " & My.Forms.Form7.TextBox14.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 85)
         format.Dispose()
+        titleFont.Dispose()
+        subtitleFont.Dispose()
+        infoFont.Dispose()
+        If picture2 IsNot Nothing Then picture2.Dispose()
         ' This reset runs only when no row overflowed. Every page-break path returns earlier, so
         ' the counters carry over to the next page.
         firstItem = 0
