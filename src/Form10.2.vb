@@ -239,18 +239,22 @@ Partial Public Class Form10
     Private Sub plus1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles plus1.Click
         ' Moves 0.5 into TextBox5 from the first disabled field, checked in the order 6, 7, 8, so
         ' their sum stays the same. When TextBox6 is disabled and ComboBox3 is not "0", only
-        ' TextBox5 grows.
+        ' TextBox5 grows. Like the minus handlers, it stops with a beep (and ends the repeat) when the
+        ' field it takes from has less than 0.5 left, so that field never goes negative.
         If TextBox6.Enabled = False And ComboBox3.Text <> "0" Then
             ' Arithmetic on .Text depends on implicit conversion between String and Double in the
             ' current culture. Text that is not numeric makes the conversion throw.
             TextBox5.Text = TextBox5.Text + 0.5
         ElseIf TextBox6.Enabled = False And ComboBox3.Text = "0" Then
+            If TextBox6.Text < 0.5 Then Timer1.Enabled = False : Beep() : Exit Sub
             TextBox5.Text = TextBox5.Text + 0.5
             TextBox6.Text = Val(TextBox6.Text - 0.5)
         ElseIf TextBox7.Enabled = False Then
+            If TextBox7.Text < 0.5 Then Timer1.Enabled = False : Beep() : Exit Sub
             TextBox5.Text = TextBox5.Text + 0.5
             TextBox7.Text = Val(TextBox7.Text - 0.5)
         ElseIf TextBox8.Enabled = False Then
+            If TextBox8.Text < 0.5 Then Timer1.Enabled = False : Beep() : Exit Sub
             TextBox5.Text = TextBox5.Text + 0.5
             TextBox8.Text = Val(TextBox8.Text - 0.5)
         End If
@@ -280,9 +284,11 @@ Partial Public Class Form10
     Private Sub plus2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles plus2.Click
         ' TextBox6 borrows only from TextBox7 or TextBox8, never from TextBox5.
         If TextBox7.Enabled = False Then
+            If TextBox7.Text < 0.5 Then Timer3.Enabled = False : Beep() : Exit Sub
             TextBox6.Text = TextBox6.Text + 0.5
             TextBox7.Text = Val(TextBox7.Text - 0.5)
         ElseIf TextBox8.Enabled = False Then
+            If TextBox8.Text < 0.5 Then Timer3.Enabled = False : Beep() : Exit Sub
             TextBox6.Text = TextBox6.Text + 0.5
             TextBox8.Text = Val(TextBox8.Text - 0.5)
         End If
@@ -306,6 +312,7 @@ Partial Public Class Form10
     Private Sub plus3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles plus3.Click
         ' TextBox7 can trade only with TextBox8, and only while TextBox8 is disabled.
         If TextBox8.Enabled = False Then
+            If TextBox8.Text < 0.5 Then Timer5.Enabled = False : Beep() : Exit Sub
             TextBox7.Text = TextBox7.Text + 0.5
             TextBox8.Text = Val(TextBox8.Text - 0.5)
         End If
@@ -373,12 +380,15 @@ Partial Public Class Form10
         If TextBox6.Enabled = False And ComboBox3.Text <> "0" Then
             TextBox5.Text = TextBox5.Text + 0.5
         ElseIf TextBox6.Enabled = False And ComboBox3.Text = "0" Then
+            If TextBox6.Text < 0.5 Then Timer1.Enabled = False : Beep() : Exit Sub
             TextBox5.Text = TextBox5.Text + 0.5
             TextBox6.Text = Val(TextBox6.Text - 0.5)
         ElseIf TextBox7.Enabled = False Then
+            If TextBox7.Text < 0.5 Then Timer1.Enabled = False : Beep() : Exit Sub
             TextBox5.Text = TextBox5.Text + 0.5
             TextBox7.Text = Val(TextBox7.Text - 0.5)
         ElseIf TextBox8.Enabled = False Then
+            If TextBox8.Text < 0.5 Then Timer1.Enabled = False : Beep() : Exit Sub
             TextBox5.Text = TextBox5.Text + 0.5
             TextBox8.Text = Val(TextBox8.Text - 0.5)
         End If
@@ -411,9 +421,11 @@ Partial Public Class Form10
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         If TextBox7.Enabled = False Then
+            If TextBox7.Text < 0.5 Then Timer3.Enabled = False : Beep() : Exit Sub
             TextBox6.Text = TextBox6.Text + 0.5
             TextBox7.Text = Val(TextBox7.Text - 0.5)
         ElseIf TextBox8.Enabled = False Then
+            If TextBox8.Text < 0.5 Then Timer3.Enabled = False : Beep() : Exit Sub
             TextBox6.Text = TextBox6.Text + 0.5
             TextBox8.Text = Val(TextBox8.Text - 0.5)
         End If
@@ -440,6 +452,7 @@ Partial Public Class Form10
     ''' </summary>
     Private Sub Timer5_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer5.Tick
         If TextBox8.Enabled = False Then
+            If TextBox8.Text < 0.5 Then Timer5.Enabled = False : Beep() : Exit Sub
             TextBox7.Text = TextBox7.Text + 0.5
             TextBox8.Text = Val(TextBox8.Text - 0.5)
         End If
