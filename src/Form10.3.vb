@@ -466,8 +466,8 @@ Partial Public Class Form10
     End Sub
 
     Private Sub DodajStavkuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DodajStavkuToolStripMenuItem.Click
-        ' Proceeds only when at least one row is selected.
-        If ListView1.SelectedItems.Count > 0 Then
+        ' Proceeds only when the list has at least one row; no row needs to be selected.
+        If ListView1.Items.Count > 0 Then
             ' Form20 is a shared default instance that keeps earlier input, so every field is
             ' cleared before reuse.
             Form20.TextBox1.Text = ""

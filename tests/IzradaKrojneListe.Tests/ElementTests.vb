@@ -43,7 +43,7 @@ Public Class ElementTests
 
     Private Const Trial As String = "Registrujte DraveTia Software placenom verzijom kako bi omogucili ovu funkciju."
 
-    ''' <summary>Adds a row through Form20 ("Dodaj Stavku" needs a selected row).</summary>
+    ''' <summary>Adds a row through Form20 ("Dodaj Stavku" needs a row in the list).</summary>
     Private Shared Sub AddRow(a As String, b As String, ParamArray cells() As String)
         Dim f10 = Forms.Form10
         f10.ListView1.Items(f10.ListView1.Items.Count - 1).Selected = True
