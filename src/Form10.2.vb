@@ -19,10 +19,12 @@ Partial Public Class Form10
         Dim padding As Single
         Dim rect As Rectangle
         Dim left1, left2, top As Integer
-        ' Both counters are Static, so they survive between PrintPage calls of one print job. They
-        ' are cleared only at the end of the page that finishes both lists, which lets the next
-        ' job start again at page 1 and item 0.
+        ' The counters are Static, so they survive between PrintPage calls of one print job:
+        ' firstItem and firstItem2 are the first rows of ListView1 and ListView2 still to print.
+        ' They are cleared only at the end of the page that finishes both lists, which lets the
+        ' next job start again at page 1 and item 0.
         Static firstItem As Integer = 0
+        Static firstItem2 As Integer = 0
         Static pageNumber As Integer = 0
 
         titleFont = New Font("Arial", 12)
@@ -42,7 +44,8 @@ Partial Public Class Form10
         ' height of 13 at 96 DPI gives 23.
         headerHeight = CSng(ListView1.Font.Height + 10 * (dpiX / 96))
         format = New StringFormat()
-        pageNumberWidth = e.Graphics.MeasureString(CStr(pageNumber), ListView1.Font).Width
+        ' pageNumber is raised further down, so the number this page shows is pageNumber + 1.
+        pageNumberWidth = e.Graphics.MeasureString(CStr(pageNumber + 1), ListView1.Font).Width
 
         ' The logo is always scaled to 64x64, whatever size the PictureBox3 image is.
         logo = New Bitmap(imageToPrint, New Size(64, 64))
@@ -54,6 +57,9 @@ Partial Public Class Form10
         imgX = e.PageBounds.Right - imageToPrint.Width
         imgY = e.PageBounds.Top
         e.Graphics.DrawImage(logo, imgX + 83, imgY + 24)
+        ' The logo is drawn only here, and picture1 is never drawn, so both are released now.
+        logo.Dispose()
+        picture1.Dispose()
 
         format.FormatFlags = StringFormatFlags.NoWrap
         format.Trimming = StringTrimming.EllipsisCharacter
@@ -86,17 +92,21 @@ Partial Public Class Form10
                 ' header are drawn here because the Return skips the drawing at the end of this
                 ' method.
                 If top + .Bounds.Height > e.MarginBounds.Bottom Then
-                    firstItem = row - 1
+                    firstItem = row
                     e.HasMorePages = True
-                    ' A new StringFormat is made on every call, so it is disposed before each
-                    ' early return as well as at the end.
+                    ' A new StringFormat, three fonts and picture2 are made on every call, so they
+                    ' are disposed before each early return as well as at the end.
                     format.Dispose()
                     e.Graphics.DrawString(CStr(pageNumber), ListView1.Font, Brushes.Black, (e.PageBounds.Width - pageNumberWidth) / 2, e.PageBounds.Bottom - ListView1.Font.Height * 2)
                     e.Graphics.DrawString("DraveTia Software", titleFont, Brushes.Black, 38, e.PageBounds.Top + 20)
                     e.Graphics.DrawString("Krojna Lista - Pojedinacni element", subtitleFont, Brushes.Black, 38, e.PageBounds.Top + 40)
-                    e.Graphics.DrawString("Kupac:   " & My.Forms.Form2.TextBox6.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 60)
-                    e.Graphics.DrawString("Adresa:  " & My.Forms.Form2.TextBox7.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 72)
-                    e.Graphics.DrawString("Kontakt: " & My.Forms.Form2.TextBox8.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 85)
+                    e.Graphics.DrawString("Kupac:   " & My.Forms.Form7.TextBox12.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 60)
+                    e.Graphics.DrawString("Adresa:  " & My.Forms.Form7.TextBox13.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 72)
+                    e.Graphics.DrawString("Kontakt: " & My.Forms.Form7.TextBox14.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 85)
+                    titleFont.Dispose()
+                    subtitleFont.Dispose()
+                    infoFont.Dispose()
+                    If picture2 IsNot Nothing Then picture2.Dispose()
                     Return
                 End If
                 imageWidth = 0
@@ -154,27 +164,33 @@ Partial Public Class Form10
         top = CInt(top + headerHeight)
 
         'SECOND LIST - ROWS
-        For row As Integer = firstItem To ListView2.Items.Count - 1
+        For row As Integer = firstItem2 To ListView2.Items.Count - 1
             With ListView2.Items(row)
                 left2 = e.MarginBounds.X - 60
-                If top + .Bounds.Height > e.MarginBounds.Bottom Then
-                    firstItem = row - 1
+                If top + 10 + .Bounds.Height > e.MarginBounds.Bottom Then
+                    ' ListView1 is finished, so the next page goes on with ListView2 alone.
+                    firstItem = ListView1.Items.Count
+                    firstItem2 = row
                     e.HasMorePages = True
                     format.Dispose()
                     e.Graphics.DrawString(CStr(pageNumber), ListView2.Font, Brushes.Black, (e.PageBounds.Width - pageNumberWidth) / 2, e.PageBounds.Bottom - ListView2.Font.Height * 2)
                     e.Graphics.DrawString("DraveTia Software", titleFont, Brushes.Black, 38, e.PageBounds.Top + 20)
                     e.Graphics.DrawString("Krojna Lista - Pojedinacni element", subtitleFont, Brushes.Black, 38, e.PageBounds.Top + 40)
-                    e.Graphics.DrawString("Kupac:   " & My.Forms.Form2.TextBox6.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 60)
-                    e.Graphics.DrawString("Adresa:  " & My.Forms.Form2.TextBox7.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 72)
-                    e.Graphics.DrawString("Kontakt: " & My.Forms.Form2.TextBox8.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 85)
+                    e.Graphics.DrawString("Kupac:   " & My.Forms.Form7.TextBox12.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 60)
+                    e.Graphics.DrawString("Adresa:  " & My.Forms.Form7.TextBox13.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 72)
+                    e.Graphics.DrawString("Kontakt: " & My.Forms.Form7.TextBox14.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 85)
+                    titleFont.Dispose()
+                    subtitleFont.Dispose()
+                    infoFont.Dispose()
+                    If picture2 IsNot Nothing Then picture2.Dispose()
                     Return
                 End If
                 imageWidth = 0
                 If ListView2.SmallImageList IsNot Nothing Then
                     If Not String.IsNullOrEmpty(.ImageKey) Then
-                        e.Graphics.DrawImage(ListView2.SmallImageList.Images(.ImageKey), left2, top)
+                        e.Graphics.DrawImage(ListView2.SmallImageList.Images(.ImageKey), left2, top + 10)
                     ElseIf .ImageIndex >= 0 Then
-                        e.Graphics.DrawImage(ListView2.SmallImageList.Images(.ImageIndex), left2, top)
+                        e.Graphics.DrawImage(ListView2.SmallImageList.Images(.ImageIndex), left2, top + 10)
                     End If
                     imageWidth = ListView2.SmallImageList.ImageSize.Width
                 End If
@@ -209,27 +225,36 @@ Partial Public Class Form10
         e.Graphics.DrawString("Adresa:  " & My.Forms.Form7.TextBox13.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 72)
         e.Graphics.DrawString("Kontakt: " & My.Forms.Form7.TextBox14.Text, infoFont, Brushes.Black, 40, e.PageBounds.Top + 85)
         format.Dispose()
+        titleFont.Dispose()
+        subtitleFont.Dispose()
+        infoFont.Dispose()
+        If picture2 IsNot Nothing Then picture2.Dispose()
         ' This reset runs only when no row overflowed. Every page-break path returns earlier, so
         ' the counters carry over to the next page.
         firstItem = 0
+        firstItem2 = 0
         pageNumber = 0
     End Sub
 
     Private Sub plus1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles plus1.Click
         ' Moves 0.5 into TextBox5 from the first disabled field, checked in the order 6, 7, 8, so
         ' their sum stays the same. When TextBox6 is disabled and ComboBox3 is not "0", only
-        ' TextBox5 grows.
+        ' TextBox5 grows. Like the minus handlers, it stops with a beep (and ends the repeat) when the
+        ' field it takes from has less than 0.5 left, so that field never goes negative.
         If TextBox6.Enabled = False And ComboBox3.Text <> "0" Then
             ' Arithmetic on .Text depends on implicit conversion between String and Double in the
             ' current culture. Text that is not numeric makes the conversion throw.
             TextBox5.Text = TextBox5.Text + 0.5
         ElseIf TextBox6.Enabled = False And ComboBox3.Text = "0" Then
+            If TextBox6.Text < 0.5 Then Timer1.Enabled = False : Beep() : Exit Sub
             TextBox5.Text = TextBox5.Text + 0.5
             TextBox6.Text = Val(TextBox6.Text - 0.5)
         ElseIf TextBox7.Enabled = False Then
+            If TextBox7.Text < 0.5 Then Timer1.Enabled = False : Beep() : Exit Sub
             TextBox5.Text = TextBox5.Text + 0.5
             TextBox7.Text = Val(TextBox7.Text - 0.5)
         ElseIf TextBox8.Enabled = False Then
+            If TextBox8.Text < 0.5 Then Timer1.Enabled = False : Beep() : Exit Sub
             TextBox5.Text = TextBox5.Text + 0.5
             TextBox8.Text = Val(TextBox8.Text - 0.5)
         End If
@@ -259,9 +284,11 @@ Partial Public Class Form10
     Private Sub plus2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles plus2.Click
         ' TextBox6 borrows only from TextBox7 or TextBox8, never from TextBox5.
         If TextBox7.Enabled = False Then
+            If TextBox7.Text < 0.5 Then Timer3.Enabled = False : Beep() : Exit Sub
             TextBox6.Text = TextBox6.Text + 0.5
             TextBox7.Text = Val(TextBox7.Text - 0.5)
         ElseIf TextBox8.Enabled = False Then
+            If TextBox8.Text < 0.5 Then Timer3.Enabled = False : Beep() : Exit Sub
             TextBox6.Text = TextBox6.Text + 0.5
             TextBox8.Text = Val(TextBox8.Text - 0.5)
         End If
@@ -285,6 +312,7 @@ Partial Public Class Form10
     Private Sub plus3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles plus3.Click
         ' TextBox7 can trade only with TextBox8, and only while TextBox8 is disabled.
         If TextBox8.Enabled = False Then
+            If TextBox8.Text < 0.5 Then Timer5.Enabled = False : Beep() : Exit Sub
             TextBox7.Text = TextBox7.Text + 0.5
             TextBox8.Text = Val(TextBox8.Text - 0.5)
         End If
@@ -352,12 +380,15 @@ Partial Public Class Form10
         If TextBox6.Enabled = False And ComboBox3.Text <> "0" Then
             TextBox5.Text = TextBox5.Text + 0.5
         ElseIf TextBox6.Enabled = False And ComboBox3.Text = "0" Then
+            If TextBox6.Text < 0.5 Then Timer1.Enabled = False : Beep() : Exit Sub
             TextBox5.Text = TextBox5.Text + 0.5
             TextBox6.Text = Val(TextBox6.Text - 0.5)
         ElseIf TextBox7.Enabled = False Then
+            If TextBox7.Text < 0.5 Then Timer1.Enabled = False : Beep() : Exit Sub
             TextBox5.Text = TextBox5.Text + 0.5
             TextBox7.Text = Val(TextBox7.Text - 0.5)
         ElseIf TextBox8.Enabled = False Then
+            If TextBox8.Text < 0.5 Then Timer1.Enabled = False : Beep() : Exit Sub
             TextBox5.Text = TextBox5.Text + 0.5
             TextBox8.Text = Val(TextBox8.Text - 0.5)
         End If
@@ -390,9 +421,11 @@ Partial Public Class Form10
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         If TextBox7.Enabled = False Then
+            If TextBox7.Text < 0.5 Then Timer3.Enabled = False : Beep() : Exit Sub
             TextBox6.Text = TextBox6.Text + 0.5
             TextBox7.Text = Val(TextBox7.Text - 0.5)
         ElseIf TextBox8.Enabled = False Then
+            If TextBox8.Text < 0.5 Then Timer3.Enabled = False : Beep() : Exit Sub
             TextBox6.Text = TextBox6.Text + 0.5
             TextBox8.Text = Val(TextBox8.Text - 0.5)
         End If
@@ -419,6 +452,7 @@ Partial Public Class Form10
     ''' </summary>
     Private Sub Timer5_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer5.Tick
         If TextBox8.Enabled = False Then
+            If TextBox8.Text < 0.5 Then Timer5.Enabled = False : Beep() : Exit Sub
             TextBox7.Text = TextBox7.Text + 0.5
             TextBox8.Text = Val(TextBox8.Text - 0.5)
         End If
