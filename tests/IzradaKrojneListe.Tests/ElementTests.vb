@@ -276,20 +276,9 @@ Public Class ElementTests
                            End Sub, DialogResult.OK, DialogResult.OK, DialogResult.OK)
         Assert.That(shown, [Is].EqualTo({Trial, Trial, Trial}))
         Dim lines() As String = {"Dimenzije (cm),Kom,Materijal,Dezen,""D Kant 0,4"",D Kant 2/22,D Kant 2/42,""K Kant 0,4"",K Kant 2/22,K Kant 2/42", "67.6 x 59.4,1,MDF,MDF,,2,,,2,"}
+        Assert.That(PrintedPages().Count, [Is].EqualTo(1))
         Forms.Form1.ToolStripLabel1.Visible = False
         Try
-            Dim pages As Integer = 0
-            Ui.Run(Sub() f.StampajToolStripMenuItem.PerformClick(), New Action(Of Form)(
-                Sub(d)
-                    Dim document = CType(d, PrintPreviewDialog).Document
-                    Dim preview As New Drawing.Printing.PreviewPrintController()
-                    document.PrintController = preview
-                    document.Print()
-                    pages = preview.GetPreviewPageInfo().Length
-                    document.PrintController = Nothing
-                    d.Close()
-                End Sub))
-            Assert.That(pages, [Is].EqualTo(1))
             Dim csv As String = Path.Combine(Ui.NewFolder(), "lista.csv")
             Ui.Run(Sub() f.SacuvajKaocsvToolStripMenuItem.PerformClick(), csv, DialogResult.OK)
             Assert.That(IO.File.ReadAllLines(csv), [Is].EqualTo(lines))
