@@ -1,7 +1,3 @@
-Imports System.Data.OleDb
-Imports System.Text
-Imports System.IO
-
 Partial Public Class Form10
     Inherits System.Windows.Forms.Form
 

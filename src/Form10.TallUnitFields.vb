@@ -1,9 +1,3 @@
-Imports System
-Imports System.Drawing.Point
-Imports System.Drawing.Drawing2D
-Imports VB = Microsoft.VisualBasic
-Imports System.Drawing
-Imports System.Drawing.Printing
 Partial Public Class Form10
     Inherits System.Windows.Forms.Form
 
@@ -500,10 +494,10 @@ Partial Public Class Form10
 
             ' Shown modelessly, so this form stays usable while Form20 is open. TopMost keeps
             ' Form20 above it.
-            CType(My.Forms.Form20, Form).Show()
+            Form20.Show()
             Me.MinimizeBox = False
         Else
-            VB.MsgBox("Krojna Lista je prazna. Nije moguce izvrsiti Dodavanje Stavki na praznoj listi.", MsgBoxStyle.Exclamation)
+            MsgBox("Krojna Lista je prazna. Nije moguce izvrsiti Dodavanje Stavki na praznoj listi.", MsgBoxStyle.Exclamation)
         End If
     End Sub
 End Class

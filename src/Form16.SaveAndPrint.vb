@@ -1,6 +1,3 @@
-Imports System.Drawing.Printing
-Imports System.IO
-
 Partial Public Class Form16
     Inherits System.Windows.Forms.Form
 

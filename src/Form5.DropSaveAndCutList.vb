@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Type
-Imports Microsoft.VisualBasic.FileIO
 Partial Public Class Form5
     Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,3 @@
-Imports System.Reflection.Emit
-Imports System.IO
-Imports System.Drawing.Drawing2D
-
 Partial Public Class Form5
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,3 @@
-Imports VB = Microsoft.VisualBasic
-
 Partial Public Class Form5
    Inherits System.Windows.Forms.Form
 

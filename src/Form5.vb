@@ -1,5 +1,3 @@
-Imports System.IO
-
 Partial Public Class Form5
     Inherits System.Windows.Forms.Form
 
