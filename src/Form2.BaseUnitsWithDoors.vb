@@ -62,8 +62,7 @@ Partial Public Class Form2
         Form10.ComboBox4.Text = ""
         Form10.ComboBox5.Text = ""
 
-        ' This type keeps ComboBox6 at "0" and locked; only the PictureBox3 preset enables it,
-        ' with "2".
+        ' This type keeps ComboBox6 at "0" and locked; the presets with drawers enable it.
         Form10.ComboBox6.Text = "0"
         Form10.ComboBox6.Enabled = False
 
@@ -212,7 +211,7 @@ Partial Public Class Form2
         Form10.minus2.Visible = False
         Form10.minus3.Visible = False
 
-        ' This is the only preset that shows plus1 and minus1 and narrows this box. At x 200 with
+        ' Like every preset with drawers, this one shows plus1 and minus1 and narrows this box. At x 200 with
         ' width 43 it ends at 243, still inside the 183 to 261 span the other presets use. That
         ' leaves 17 px on the left and 18 px on the right.
         Form10.TextBox5.Location = New Point(200, 56)

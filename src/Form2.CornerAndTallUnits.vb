@@ -162,8 +162,8 @@ Partial Public Class Form2
         Form10.Panel23.Visible = False
         Form10.TextBox1.Text = ""
         Form10.TextBox2.Text = ""
-        ' Unlike the other cabinets, the editor's TextBox3 takes this form's TextBox3, not
-        ' TextBox2.
+        ' As for the other wall cabinets, the editor's TextBox3 takes this form's TextBox3 (the
+        ' wall depth), not TextBox2.
         Form10.TextBox3.Text = TextBox3.Text
         Form10.TextBox4.Text = "0"
         Form10.ComboBox1.Text = ComboBox1.Text

@@ -40,7 +40,7 @@ Partial Public Class Form2
         Form10.Panel23.Visible = False ''nevidljiv deo za izradu visokog isuda
         Form10.TextBox1.Text = ""
         Form10.TextBox2.Text = ""
-        ' Only the material, door picture and door layout values carry over from this window; the
+        ' Only the wall depth, material thickness and decor name carry over from this window; the
         ' other fields below are reset.
         Form10.TextBox3.Text = TextBox3.Text
         Form10.TextBox4.Text = "0" ''kod ovog elementa nema visine gornjeg dela veseceg (samo visina donjeg dela veseceg)

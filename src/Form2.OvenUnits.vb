@@ -70,7 +70,7 @@ Partial Public Class Form2
         Form10.TextBox2.Text = ""
 
 
-        ' Height, plinth height and the TextBox5 value are carried over from this form, while the
+        ' Depth, plinth height and the TextBox5 value are carried over from this form, while the
         ' width is left empty for entry.
         Form10.TextBox3.Text = TextBox2.Text
         Form10.TextBox4.Text = TextBox4.Text
