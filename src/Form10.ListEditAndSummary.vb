@@ -29,12 +29,9 @@ Partial Public Class Form10
         ' Only the first selected row is edited. Form20 is filled first, then shown non-modal and
         ' kept topmost.
         If ListView1.SelectedItems.Count > 0 Then
-            Dim axis As String
             Dim lvi As ListViewItem = ListView1.SelectedItems(0)
             Dim tempList1 As String()
-            Dim itemm11 As ListViewItem = ListView1.SelectedItems(0)
-            axis = itemm11.SubItems(0).Text
-            Dim strDimenzije1 As String = axis
+            Dim strDimenzije1 As String = lvi.SubItems(0).Text
             ' The text must be "number x number". On any other format a message appears, but the
             ' remaining cells are still copied into Form20.
             tempList1 = strDimenzije1.Split(New Char() {"x"c})
