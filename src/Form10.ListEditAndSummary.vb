@@ -275,11 +275,11 @@ Partial Public Class Form10
                             ' hardboard names counts toward the total shown as "Povrsina
                             ' Elementa".
                             If Materijal = "Lesonit" Then
-                                ucklop3 = ucklop3 + CDbl(val1 * val2 * CDbl(item.SubItems(1).Text))
+                                ucklop3 = ucklop3 + val1 * val2 * CDbl(item.SubItems(1).Text)
                             ElseIf Materijal = "Lesonit 5mm" Then
-                                ucklop4 = ucklop4 + CDbl(val1 * val2 * CDbl(item.SubItems(1).Text))
+                                ucklop4 = ucklop4 + val1 * val2 * CDbl(item.SubItems(1).Text)
                             Else
-                                ucklop5 = ucklop5 + CDbl(val1 * val2 * CDbl(item.SubItems(1).Text))
+                                ucklop5 = ucklop5 + val1 * val2 * CDbl(item.SubItems(1).Text)
                             End If
                         End If
                         ' An empty cell means no banding for that count. Any other text goes
