@@ -29,12 +29,9 @@ Partial Public Class Form10
         ' Only the first selected row is edited. Form20 is filled first, then shown non-modal and
         ' kept topmost.
         If ListView1.SelectedItems.Count > 0 Then
-            Dim axis As String
             Dim lvi As ListViewItem = ListView1.SelectedItems(0)
             Dim tempList1 As String()
-            Dim itemm11 As ListViewItem = ListView1.SelectedItems(0)
-            axis = itemm11.SubItems(0).Text
-            Dim strDimenzije1 As String = axis
+            Dim strDimenzije1 As String = lvi.SubItems(0).Text
             ' The text must be "number x number". On any other format a message appears, but the
             ' remaining cells are still copied into Form20.
             tempList1 = strDimenzije1.Split(New Char() {"x"c})
@@ -278,11 +275,11 @@ Partial Public Class Form10
                             ' hardboard names counts toward the total shown as "Povrsina
                             ' Elementa".
                             If Materijal = "Lesonit" Then
-                                ucklop3 = ucklop3 + CDbl(val1 * val2 * CDbl(item.SubItems(1).Text))
+                                ucklop3 = ucklop3 + val1 * val2 * CDbl(item.SubItems(1).Text)
                             ElseIf Materijal = "Lesonit 5mm" Then
-                                ucklop4 = ucklop4 + CDbl(val1 * val2 * CDbl(item.SubItems(1).Text))
+                                ucklop4 = ucklop4 + val1 * val2 * CDbl(item.SubItems(1).Text)
                             Else
-                                ucklop5 = ucklop5 + CDbl(val1 * val2 * CDbl(item.SubItems(1).Text))
+                                ucklop5 = ucklop5 + val1 * val2 * CDbl(item.SubItems(1).Text)
                             End If
                         End If
                         ' An empty cell means no banding for that count. Any other text goes
