@@ -11,14 +11,14 @@ Partial Public Class Form5
     ''' both rows, widens Panel1 to fit, and sets the buttons and Form1 menu items.
     ''' </summary>
     Private Sub PBs_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
-        Dim Pro As PictureBox
+        Dim Target As PictureBox
         Dim zbirVisina As Integer
         Dim zbirSirina As Integer
-        Pro = DirectCast(sender, PictureBox)
-        Pro.Image = DirectCast(e.Data.GetData(DataFormats.Bitmap), Image)
+        Target = DirectCast(sender, PictureBox)
+        Target.Image = DirectCast(e.Data.GetData(DataFormats.Bitmap), Image)
         ' The identity check stops a drop onto the same box from erasing the picture just placed
         ' there. Only a move clears the source box; a copy leaves the picture in both.
-        If e.Effect = DragDropEffects.Move And Pro IsNot Source Then 'If it was moved, 
+        If e.Effect = DragDropEffects.Move And Target IsNot Source Then
             Source.Image = Nothing
         End If
         Label42.Text = "0"
