@@ -12,7 +12,7 @@ Partial Public Class Form5
     ''' </summary>
     Private Sub PBs_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
         Dim Target As PictureBox
-        Dim zbirVisina As Integer
+        Dim zbirSirinaDonjih As Integer
         Dim zbirSirina As Integer
         Target = DirectCast(sender, PictureBox)
         Target.Image = DirectCast(e.Data.GetData(DataFormats.Bitmap), Image)
@@ -96,13 +96,13 @@ Partial Public Class Form5
         ' from the lower ones, so here both sums are equal; seven boxes 100 wide give 705, the
         ' right edge of the last box.
         zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        zbirVisina = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
 
         ' The larger sum wins so that neither row is clipped by Panel1.
-        If zbirVisina <= zbirSirina Then
+        If zbirSirinaDonjih <= zbirSirina Then
             Panel1.Width = zbirSirina
         Else
-            Panel1.Width = zbirVisina
+            Panel1.Width = zbirSirinaDonjih
         End If
         '--------------------------------------------------------------------------
         If Form7.TextBox11.Text = "" Then
@@ -413,7 +413,7 @@ Partial Public Class Form5
 
     Private Sub Form5_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
 
-        Dim zbirVisina As Integer
+        Dim zbirSirinaDonjih As Integer
         Dim zbirSirina As Integer
 
         ' 700 is the minimum width. Setting Width here raises Resize again, which lands in this
@@ -439,11 +439,11 @@ Partial Public Class Form5
 
             '-----------------------------------------------
             zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-            zbirVisina = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-            If zbirVisina <= zbirSirina Then
+            zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+            If zbirSirinaDonjih <= zbirSirina Then
                 Panel1.Width = zbirSirina
             Else
-                Panel1.Width = zbirVisina
+                Panel1.Width = zbirSirinaDonjih
             End If
 
             ' Top is taken from Panel1's current height, before the next line forces it to 452.
@@ -466,7 +466,7 @@ Partial Public Class Form5
 
     Private Sub PictureBox13_DoubleClick1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.DoubleClick
 
-        Dim zbirVisina As Integer
+        Dim zbirSirinaDonjih As Integer
         Dim zbirSirina As Integer
 
         ' Only the image is removed. The box keeps its width, so the column positions stay where
@@ -496,11 +496,11 @@ Partial Public Class Form5
         '--------------------------------------------------------------------------
 
         zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        zbirVisina = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If zbirVisina <= zbirSirina Then
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
             Panel1.Width = zbirSirina
         Else
-            Panel1.Width = zbirVisina
+            Panel1.Width = zbirSirinaDonjih
         End If
 
     End Sub
@@ -508,7 +508,7 @@ Partial Public Class Form5
 
     Private Sub PictureBox14_DoubleClick1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.DoubleClick
 
-        Dim zbirVisina As Integer
+        Dim zbirSirinaDonjih As Integer
         Dim zbirSirina As Integer
 
         Me.PictureBox14.Image = Nothing
@@ -534,11 +534,11 @@ Partial Public Class Form5
         '--------------------------------------------------------------------------
 
         zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        zbirVisina = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If zbirVisina <= zbirSirina Then
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
             Panel1.Width = zbirSirina
         Else
-            Panel1.Width = zbirVisina
+            Panel1.Width = zbirSirinaDonjih
         End If
 
 

@@ -21,16 +21,16 @@ Partial Public Class Form5
         PictureBox18.Left = PictureBox16.Left + PictureBox16.Width
         PictureBox25.Left = PictureBox18.Left + PictureBox18.Width
         PictureBox42.Left = PictureBox25.Left + PictureBox25.Width
-        Dim Slot As Integer
-        ' Widths are not changed here, so Slot and Model differ only if the two rows already
+        Dim zbirSirina As Integer
+        ' Widths are not changed here, so zbirSirina and zbirSirinaDonjih differ only if the two rows already
         ' differed before this click.
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -51,14 +51,14 @@ Partial Public Class Form5
         PictureBox18.Left = PictureBox16.Left + PictureBox16.Width
         PictureBox25.Left = PictureBox18.Left + PictureBox18.Width
         PictureBox42.Left = PictureBox25.Left + PictureBox25.Width
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -79,14 +79,14 @@ Partial Public Class Form5
         PictureBox18.Left = PictureBox16.Left + PictureBox16.Width
         PictureBox25.Left = PictureBox18.Left + PictureBox18.Width
         PictureBox42.Left = PictureBox25.Left + PictureBox25.Width
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -107,14 +107,14 @@ Partial Public Class Form5
         PictureBox18.Left = PictureBox16.Left + PictureBox16.Width
         PictureBox25.Left = PictureBox18.Left + PictureBox18.Width
         PictureBox42.Left = PictureBox25.Left + PictureBox25.Width
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -161,7 +161,7 @@ Partial Public Class Form5
 
         ' The top row takes its widths pair by pair from the bottom row (4 to 13, 10 to 14, 11 to
         ' 15, 12 to 16, 17 to 18, 26 to 25, 43 to 42). Because this runs before the sums below,
-        ' Slot and Model come out equal in this handler.
+        ' zbirSirina and zbirSirinaDonjih come out equal in this handler.
         PictureBox13.Width = PictureBox4.Width
         PictureBox14.Width = PictureBox10.Width
         PictureBox15.Width = PictureBox11.Width
@@ -172,17 +172,17 @@ Partial Public Class Form5
         ' Clearing element 1 makes PictureBox13, the top-row partner of PictureBox4, visible. Each
         ' bottom-row handler shows only its own partner.
         PictureBox13.Visible = True
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
         ' The panel is as wide as the wider row plus 5, which matches the 5-pixel left offset, so
         ' the last box ends at the right edge. Row widths summing to 700 give a panel width of
-        ' 705. On a tie Slot is used, and it has the same value.
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        ' 705. On a tie zbirSirina is used, and it has the same value.
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -221,15 +221,15 @@ Partial Public Class Form5
         PictureBox25.Width = PictureBox26.Width
         PictureBox42.Width = PictureBox43.Width
         PictureBox14.Visible = True
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
 
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -269,14 +269,14 @@ Partial Public Class Form5
         PictureBox42.Width = PictureBox43.Width
         PictureBox15.Visible = True
 
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -315,14 +315,14 @@ Partial Public Class Form5
         PictureBox25.Width = PictureBox26.Width
         PictureBox42.Width = PictureBox43.Width
         PictureBox16.Visible = True
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -362,14 +362,14 @@ Partial Public Class Form5
         PictureBox42.Width = PictureBox43.Width
         PictureBox18.Visible = True
 
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -409,14 +409,14 @@ Partial Public Class Form5
         PictureBox42.Width = PictureBox43.Width
         PictureBox25.Visible = True
 
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -469,14 +469,14 @@ Partial Public Class Form5
         PictureBox18.Left = PictureBox16.Left + PictureBox16.Width
         PictureBox25.Left = PictureBox18.Left + PictureBox18.Width
         PictureBox42.Left = PictureBox25.Left + PictureBox25.Width
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -520,14 +520,14 @@ Partial Public Class Form5
         PictureBox42.Width = PictureBox43.Width
         PictureBox42.Visible = True
 
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
