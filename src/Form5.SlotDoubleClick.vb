@@ -9,7 +9,7 @@ Partial Public Class Form5
         PictureBox15.Image = Nothing
         ' The folder comes from TextBox11 on Form7's default instance, read again on every
         ' double-click. "\Elementi\" is joined by plain concatenation.
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_10.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_10.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_10.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_10.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_10.bmp")
@@ -39,7 +39,7 @@ Partial Public Class Form5
     ''' </summary>
     Private Sub PictureBox16_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox16.DoubleClick
         PictureBox16.Image = Nothing
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_11.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_11.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_11.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_11.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_11.bmp")
@@ -67,7 +67,7 @@ Partial Public Class Form5
     ''' </summary>
     Private Sub PictureBox18_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox18.DoubleClick
         PictureBox18.Image = Nothing
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_12.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_12.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_12.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_12.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_12.bmp")
@@ -95,7 +95,7 @@ Partial Public Class Form5
     ''' </summary>
     Private Sub PictureBox25_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox25.DoubleClick
         PictureBox25.Image = Nothing
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_13.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_13.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_13.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_13.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_13.bmp")
@@ -131,7 +131,7 @@ Partial Public Class Form5
         PictureBox4.Height = 197
         ' Only the bitmap's existence is checked. If EL_1.bmp is missing, the two .klf files for
         ' element 1 stay on disk.
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_1.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_1.bmp") Then
             ' File.Delete does nothing when a file is absent, so a missing .klf does not stop this
             ' block. The bitmap is deleted last, so if an earlier delete throws, the bitmap stays
             ' and a later double-click passes the check again.
@@ -193,7 +193,7 @@ Partial Public Class Form5
     Private Sub PictureBox10_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox10.DoubleClick
         PictureBox10.Image = Nothing
         PictureBox10.Height = 197
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_2.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_2.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_2.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_2.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_2.bmp")
@@ -240,7 +240,7 @@ Partial Public Class Form5
     Private Sub PictureBox11_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox11.DoubleClick
         PictureBox11.Image = Nothing
         PictureBox11.Height = 197
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_3.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_3.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_3.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_3.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_3.bmp")
@@ -287,7 +287,7 @@ Partial Public Class Form5
     Private Sub PictureBox12_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox12.DoubleClick
         PictureBox12.Image = Nothing
         PictureBox12.Height = 197
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_4.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_4.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_4.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_4.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_4.bmp")
@@ -333,7 +333,7 @@ Partial Public Class Form5
     Private Sub PictureBox17_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox17.DoubleClick
         PictureBox17.Image = Nothing
         PictureBox17.Height = 197
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_5.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_5.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_5.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_5.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_5.bmp")
@@ -380,7 +380,7 @@ Partial Public Class Form5
     Private Sub PictureBox26_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox26.DoubleClick
         PictureBox26.Image = Nothing
         PictureBox26.Height = 197
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_6.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_6.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_6.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_6.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_6.bmp")
@@ -457,7 +457,7 @@ Partial Public Class Form5
     ''' </summary>
     Private Sub PictureBox42_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox42.DoubleClick
         PictureBox42.Image = Nothing
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_14.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_14.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_14.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_14.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_14.bmp")
@@ -491,7 +491,7 @@ Partial Public Class Form5
     Private Sub PictureBox43_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox43.DoubleClick
         PictureBox43.Image = Nothing
         PictureBox43.Height = 197
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_7.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_7.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_7.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_7.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_7.bmp")

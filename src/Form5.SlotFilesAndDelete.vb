@@ -496,7 +496,7 @@ Partial Public Class Form5
         ' Only PD_el_7.klf is checked. File.Delete does not throw for a missing file, so a missing
         ' KL_el_7.klf or EL_7.bmp does not stop the rest. Label42 is reset to "0" only when the PD
         ' file was there.
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\PD_el_7.klf") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\PD_el_7.klf") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_7.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_7.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_7.bmp")

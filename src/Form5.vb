@@ -114,7 +114,7 @@ Partial Public Class Form5
         ' PictureBox4, 10, 11, 12, 17, 26 and 43 (the bottom-aligned row), and EL_8 to EL_14 fill
         ' PictureBox13, 14, 15, 16, 18, 25 and 42. A missing file leaves that box without an
         ' image.
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_1.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_1.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_1.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -130,7 +130,7 @@ Partial Public Class Form5
         End If
 
         On Error Resume Next
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_2.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_2.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_2.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -142,7 +142,7 @@ Partial Public Class Form5
         End If
 
         On Error Resume Next
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_3.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_3.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_3.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -154,7 +154,7 @@ Partial Public Class Form5
         End If
 
         On Error Resume Next
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_4.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_4.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_4.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -166,7 +166,7 @@ Partial Public Class Form5
         End If
 
         On Error Resume Next
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_5.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_5.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_5.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -178,7 +178,7 @@ Partial Public Class Form5
         End If
 
         On Error Resume Next
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_6.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_6.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_6.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -190,7 +190,7 @@ Partial Public Class Form5
         End If
 
         On Error Resume Next
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_7.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_7.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_7.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -202,7 +202,7 @@ Partial Public Class Form5
         End If
 
         On Error Resume Next
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_8.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_8.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_8.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -214,7 +214,7 @@ Partial Public Class Form5
         End If
 
         On Error Resume Next
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_9.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_9.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_9.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -226,7 +226,7 @@ Partial Public Class Form5
         End If
 
         On Error Resume Next
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_10.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_10.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_10.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -238,7 +238,7 @@ Partial Public Class Form5
         End If
 
         On Error Resume Next
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_11.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_11.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_11.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -250,7 +250,7 @@ Partial Public Class Form5
         End If
 
         On Error Resume Next
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_12.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_12.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_12.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -262,7 +262,7 @@ Partial Public Class Form5
         End If
 
         On Error Resume Next
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_13.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_13.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_13.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -274,7 +274,7 @@ Partial Public Class Form5
         End If
 
         On Error Resume Next
-        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_14.bmp") = True Then
+        If File.Exists(Form7.TextBox11.Text + "\Elementi\EL_14.bmp") Then
             Dim iFS As FileStream = New FileStream(Form7.TextBox11.Text + "\Elementi\EL_14.bmp", FileMode.Open)
 
             Dim bmp2 As Bitmap = New Bitmap(Image.FromStream(iFS))
@@ -489,7 +489,7 @@ Partial Public Class Form5
             Else
                 e.Effect = DragDropEffects.Move 'this will show a "actuall picture" on a cursor
                 For Each Picture In Panel1.Controls.OfType(Of PictureBox)()
-                    If IsNothing(Picture.Image) = False Then
+                    If Not IsNothing(Picture.Image) Then
                         Picture.BorderStyle = BorderStyle.None
                     Else
                         Picture.Image = prevucislika.Image
