@@ -123,7 +123,7 @@ Partial Public Class Form5
             PictureBox4.Image = bmp2
 
             ' Marks that at least one element picture was loaded (a file that cannot be read leaves
-            ' bmp2 empty). Read at 415; nothing in this form sets it back.
+            ' bmp2 empty). Read at the end of Load.
             If bmp2 IsNot Nothing Then Label2.Text = "Ima"
         Else
             PictureBox4.Image = Nothing
