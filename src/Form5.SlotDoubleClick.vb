@@ -9,7 +9,7 @@ Partial Public Class Form5
         PictureBox15.Image = Nothing
         ' The folder comes from TextBox11 on Form7's default instance, read again on every
         ' double-click. "\Elementi\" is joined by plain concatenation.
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_10.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_10.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_10.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_10.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_10.bmp")
@@ -21,16 +21,16 @@ Partial Public Class Form5
         PictureBox18.Left = PictureBox16.Left + PictureBox16.Width
         PictureBox25.Left = PictureBox18.Left + PictureBox18.Width
         PictureBox42.Left = PictureBox25.Left + PictureBox25.Width
-        Dim Slot As Integer
-        ' Widths are not changed here, so Slot and Model differ only if the two rows already
+        Dim zbirSirina As Integer
+        ' Widths are not changed here, so zbirSirina and zbirSirinaDonjih differ only if the two rows already
         ' differed before this click.
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -39,7 +39,7 @@ Partial Public Class Form5
     ''' </summary>
     Private Sub PictureBox16_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox16.DoubleClick
         PictureBox16.Image = Nothing
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_11.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_11.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_11.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_11.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_11.bmp")
@@ -51,14 +51,14 @@ Partial Public Class Form5
         PictureBox18.Left = PictureBox16.Left + PictureBox16.Width
         PictureBox25.Left = PictureBox18.Left + PictureBox18.Width
         PictureBox42.Left = PictureBox25.Left + PictureBox25.Width
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -67,7 +67,7 @@ Partial Public Class Form5
     ''' </summary>
     Private Sub PictureBox18_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox18.DoubleClick
         PictureBox18.Image = Nothing
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_12.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_12.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_12.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_12.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_12.bmp")
@@ -79,14 +79,14 @@ Partial Public Class Form5
         PictureBox18.Left = PictureBox16.Left + PictureBox16.Width
         PictureBox25.Left = PictureBox18.Left + PictureBox18.Width
         PictureBox42.Left = PictureBox25.Left + PictureBox25.Width
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -95,7 +95,7 @@ Partial Public Class Form5
     ''' </summary>
     Private Sub PictureBox25_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox25.DoubleClick
         PictureBox25.Image = Nothing
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_13.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_13.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_13.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_13.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_13.bmp")
@@ -107,14 +107,14 @@ Partial Public Class Form5
         PictureBox18.Left = PictureBox16.Left + PictureBox16.Width
         PictureBox25.Left = PictureBox18.Left + PictureBox18.Width
         PictureBox42.Left = PictureBox25.Left + PictureBox25.Width
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -131,7 +131,7 @@ Partial Public Class Form5
         PictureBox4.Height = 197
         ' Only the bitmap's existence is checked. If EL_1.bmp is missing, the two .klf files for
         ' element 1 stay on disk.
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_1.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_1.bmp") Then
             ' File.Delete does nothing when a file is absent, so a missing .klf does not stop this
             ' block. The bitmap is deleted last, so if an earlier delete throws, the bitmap stays
             ' and a later double-click passes the check again.
@@ -161,7 +161,7 @@ Partial Public Class Form5
 
         ' The top row takes its widths pair by pair from the bottom row (4 to 13, 10 to 14, 11 to
         ' 15, 12 to 16, 17 to 18, 26 to 25, 43 to 42). Because this runs before the sums below,
-        ' Slot and Model come out equal in this handler.
+        ' zbirSirina and zbirSirinaDonjih come out equal in this handler.
         PictureBox13.Width = PictureBox4.Width
         PictureBox14.Width = PictureBox10.Width
         PictureBox15.Width = PictureBox11.Width
@@ -172,17 +172,17 @@ Partial Public Class Form5
         ' Clearing element 1 makes PictureBox13, the top-row partner of PictureBox4, visible. Each
         ' bottom-row handler shows only its own partner.
         PictureBox13.Visible = True
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
         ' The panel is as wide as the wider row plus 5, which matches the 5-pixel left offset, so
         ' the last box ends at the right edge. Row widths summing to 700 give a panel width of
-        ' 705. On a tie Slot is used, and it has the same value.
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        ' 705. On a tie zbirSirina is used, and it has the same value.
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -193,7 +193,7 @@ Partial Public Class Form5
     Private Sub PictureBox10_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox10.DoubleClick
         PictureBox10.Image = Nothing
         PictureBox10.Height = 197
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_2.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_2.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_2.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_2.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_2.bmp")
@@ -221,15 +221,15 @@ Partial Public Class Form5
         PictureBox25.Width = PictureBox26.Width
         PictureBox42.Width = PictureBox43.Width
         PictureBox14.Visible = True
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
 
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -240,7 +240,7 @@ Partial Public Class Form5
     Private Sub PictureBox11_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox11.DoubleClick
         PictureBox11.Image = Nothing
         PictureBox11.Height = 197
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_3.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_3.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_3.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_3.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_3.bmp")
@@ -269,14 +269,14 @@ Partial Public Class Form5
         PictureBox42.Width = PictureBox43.Width
         PictureBox15.Visible = True
 
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -287,7 +287,7 @@ Partial Public Class Form5
     Private Sub PictureBox12_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox12.DoubleClick
         PictureBox12.Image = Nothing
         PictureBox12.Height = 197
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_4.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_4.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_4.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_4.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_4.bmp")
@@ -315,14 +315,14 @@ Partial Public Class Form5
         PictureBox25.Width = PictureBox26.Width
         PictureBox42.Width = PictureBox43.Width
         PictureBox16.Visible = True
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -333,7 +333,7 @@ Partial Public Class Form5
     Private Sub PictureBox17_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox17.DoubleClick
         PictureBox17.Image = Nothing
         PictureBox17.Height = 197
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_5.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_5.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_5.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_5.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_5.bmp")
@@ -362,14 +362,14 @@ Partial Public Class Form5
         PictureBox42.Width = PictureBox43.Width
         PictureBox18.Visible = True
 
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -380,7 +380,7 @@ Partial Public Class Form5
     Private Sub PictureBox26_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox26.DoubleClick
         PictureBox26.Image = Nothing
         PictureBox26.Height = 197
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_6.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_6.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_6.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_6.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_6.bmp")
@@ -409,14 +409,14 @@ Partial Public Class Form5
         PictureBox42.Width = PictureBox43.Width
         PictureBox25.Visible = True
 
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -457,7 +457,7 @@ Partial Public Class Form5
     ''' </summary>
     Private Sub PictureBox42_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox42.DoubleClick
         PictureBox42.Image = Nothing
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_14.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_14.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_14.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_14.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_14.bmp")
@@ -469,14 +469,14 @@ Partial Public Class Form5
         PictureBox18.Left = PictureBox16.Left + PictureBox16.Width
         PictureBox25.Left = PictureBox18.Left + PictureBox18.Width
         PictureBox42.Left = PictureBox25.Left + PictureBox25.Width
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
@@ -491,7 +491,7 @@ Partial Public Class Form5
     Private Sub PictureBox43_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox43.DoubleClick
         PictureBox43.Image = Nothing
         PictureBox43.Height = 197
-        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_7.bmp") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text + "\Elementi\EL_7.bmp") Then
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\PD_el_7.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\KL_el_7.klf")
             System.IO.File.Delete(Form7.TextBox11.Text + "\Elementi\EL_7.bmp")
@@ -520,14 +520,14 @@ Partial Public Class Form5
         PictureBox42.Width = PictureBox43.Width
         PictureBox42.Visible = True
 
-        Dim Slot As Integer
-        Slot = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
-        Dim Model As Integer
-        Model = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
-        If Model <= Slot Then
-            Panel1.Width = Slot
+        Dim zbirSirina As Integer
+        zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
+        Dim zbirSirinaDonjih As Integer
+        zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
+        If zbirSirinaDonjih <= zbirSirina Then
+            Panel1.Width = zbirSirina
         Else
-            Panel1.Width = Model
+            Panel1.Width = zbirSirinaDonjih
         End If
     End Sub
 
