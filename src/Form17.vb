@@ -45,7 +45,7 @@ Public Class Form17
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
 
         ' Only the exact text "0" counts as no input; "0.5" or "00" go on to the conversion.
-        If TextBox1.Text = "" Or (TextBox1.Text) = "0" Then
+        If TextBox1.Text = "" Or TextBox1.Text = "0" Then
             TextBox2.Text = ""
 
         Else
@@ -217,7 +217,7 @@ Public Class Form17
     ''' and letters typed by the user are dropped.
     ''' </summary>
     Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        If Not e.KeyChar = ChrW(Keys.Back) Then
+        If e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = ".")
         End If
     End Sub
@@ -228,7 +228,7 @@ Public Class Form17
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
 
 
-        If TextBox1.Text = "" Or (TextBox1.Text) = "0" Then
+        If TextBox1.Text = "" Or TextBox1.Text = "0" Then
             TextBox2.Text = ""
 
         Else
@@ -330,7 +330,7 @@ Public Class Form17
     ''' ComboBox1.Text.
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-        If TextBox1.Text = "" Or (TextBox1.Text) = "0" Then
+        If TextBox1.Text = "" Or TextBox1.Text = "0" Then
             TextBox2.Text = ""
 
         Else
@@ -440,9 +440,9 @@ Public Class Form17
         If Button9.ForeColor = Color.White Then
             ' Button5 to Button8 choose the target unit in ComboBox2. Setting its Text raises
             ' ComboBox2_SelectedIndexChanged, which refreshes the result.
-            ComboBox2.Text = ("mm")
+            ComboBox2.Text = "mm"
         Else
-            ComboBox2.Text = ("mm" & Chr(178))
+            ComboBox2.Text = "mm" & Chr(178)
         End If
 
         ' The picked button is drawn DimGray with white text and its three partners Gainsboro with
@@ -470,9 +470,9 @@ Public Class Form17
     ''' </summary>
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Button9.ForeColor = Color.White Then
-            ComboBox1.Text = ("mm")
+            ComboBox1.Text = "mm"
         Else
-            ComboBox1.Text = ("mm" & Chr(178))
+            ComboBox1.Text = "mm" & Chr(178)
         End If
 
 
@@ -492,9 +492,9 @@ Public Class Form17
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Button9.ForeColor = Color.White Then
-            ComboBox1.Text = ("cm")
+            ComboBox1.Text = "cm"
         Else
-            ComboBox1.Text = ("cm" & Chr(178))
+            ComboBox1.Text = "cm" & Chr(178)
         End If
 
         Button2.BackColor = Color.DimGray
@@ -511,9 +511,9 @@ Public Class Form17
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If Button9.ForeColor = Color.White Then
-            ComboBox2.Text = ("cm")
+            ComboBox2.Text = "cm"
         Else
-            ComboBox2.Text = ("cm" & Chr(178))
+            ComboBox2.Text = "cm" & Chr(178)
         End If
 
         Button6.BackColor = Color.DimGray
@@ -530,9 +530,9 @@ Public Class Form17
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If Button9.ForeColor = Color.White Then
-            ComboBox1.Text = ("dm")
+            ComboBox1.Text = "dm"
         Else
-            ComboBox1.Text = ("dm" & Chr(178))
+            ComboBox1.Text = "dm" & Chr(178)
         End If
 
         Button3.BackColor = Color.DimGray
@@ -549,9 +549,9 @@ Public Class Form17
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If Button9.ForeColor = Color.White Then
-            ComboBox2.Text = ("dm")
+            ComboBox2.Text = "dm"
         Else
-            ComboBox2.Text = ("dm" & Chr(178))
+            ComboBox2.Text = "dm" & Chr(178)
         End If
 
         Button7.BackColor = Color.DimGray
@@ -568,9 +568,9 @@ Public Class Form17
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If Button9.ForeColor = Color.White Then
-            ComboBox1.Text = ("m")
+            ComboBox1.Text = "m"
         Else
-            ComboBox1.Text = ("m" & Chr(178))
+            ComboBox1.Text = "m" & Chr(178)
         End If
 
         Button4.BackColor = Color.DimGray
@@ -588,9 +588,9 @@ Public Class Form17
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         If Button9.ForeColor = Color.White Then
-            ComboBox2.Text = ("m")
+            ComboBox2.Text = "m"
         Else
-            ComboBox2.Text = ("m" & Chr(178))
+            ComboBox2.Text = "m" & Chr(178)
         End If
 
 
