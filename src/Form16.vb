@@ -89,23 +89,22 @@ Partial Public Class Form16
 
         'ucitavanje proracuna u listview
         If System.IO.File.Exists(Form7.TextBox11.Text & "\Troskovi.klf") = True Then
-            Dim reader As String()
-            reader = System.IO.File.ReadAllLines(Form7.TextBox11.Text & "\Troskovi.klf")
-            Dim readerim As String
-            Dim readim() As String
+            Dim lines As String()
+            lines = System.IO.File.ReadAllLines(Form7.TextBox11.Text & "\Troskovi.klf")
+            Dim line As String
+            Dim fields() As String
             ListView1.Items.Clear()
-            For Each readerim In reader
-                Dim text = readerim
+            For Each line In lines
                 Dim separators As Char() = {"|"c}
                 ' Each line needs at least four '|'-separated fields (name, quantity, price,
                 ' total). Fields past the fourth are ignored. An empty line or one with fewer
                 ' fields is skipped.
-                readim = text.Split(separators)
-                If readim.Length < 4 Then Continue For
-                Dim lvItem As New ListViewItem(readim(0))
-                lvItem.SubItems.Add(readim(1))
-                lvItem.SubItems.Add(readim(2))
-                lvItem.SubItems.Add(readim(3))
+                fields = line.Split(separators)
+                If fields.Length < 4 Then Continue For
+                Dim lvItem As New ListViewItem(fields(0))
+                lvItem.SubItems.Add(fields(1))
+                lvItem.SubItems.Add(fields(2))
+                lvItem.SubItems.Add(fields(3))
                 ListView1.Items.Add(lvItem)
             Next
 
@@ -357,21 +356,20 @@ Partial Public Class Form16
             ' This is set before the file is read, so if reading fails partway the estimate still
             ' counts as unsaved.
             Label1.Text = "0"
-            Dim reader() As String
-            reader = System.IO.File.ReadAllLines(OpenFileDialog1.FileName)
-            Dim readerim As String
-            Dim readim() As String
+            Dim lines() As String
+            lines = System.IO.File.ReadAllLines(OpenFileDialog1.FileName)
+            Dim line As String
+            Dim fields() As String
             ListView1.Items.Clear()
-            For Each readerim In reader
-                Dim text = readerim
+            For Each line In lines
                 Dim separators As Char() = {"|"c}
-                readim = text.Split(separators)
+                fields = line.Split(separators)
                 ' As in Load, a line with fewer than four fields is skipped.
-                If readim.Length < 4 Then Continue For
-                Dim lvItem As New ListViewItem(readim(0))
-                lvItem.SubItems.Add(readim(1))
-                lvItem.SubItems.Add(readim(2))
-                lvItem.SubItems.Add(readim(3))
+                If fields.Length < 4 Then Continue For
+                Dim lvItem As New ListViewItem(fields(0))
+                lvItem.SubItems.Add(fields(1))
+                lvItem.SubItems.Add(fields(2))
+                lvItem.SubItems.Add(fields(3))
                 ListView1.Items.Add(lvItem)
             Next
 
