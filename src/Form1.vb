@@ -76,7 +76,7 @@ Partial Public Class Form1
         ' Clearing FileName stops the dialog from preselecting the previously chosen file.
         Form8.OpenFileDialog1.FileName = ""
         If Form8.OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Dim afile() As String = System.IO.File.ReadAllLines((Form8.OpenFileDialog1.FileName))
+            Dim afile() As String = System.IO.File.ReadAllLines(Form8.OpenFileDialog1.FileName)
             For Each line As String In afile
 
                 ' Each line must hold ten "|"-separated fields, in the same order as the columns
@@ -131,7 +131,7 @@ Partial Public Class Form1
         If Form7.TextBox11.Text = "" Then MsgBox("Izaberite folder projekta.", MsgBoxStyle.Exclamation) : Exit Sub
         ' The saved note lives in the project folder held in Form7.TextBox11. If that file exists,
         ' it is deleted. Unsaved text is only cleared from the box.
-        If System.IO.File.Exists(Form7.TextBox11.Text & "\Beleske.klf") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text & "\Beleske.klf") Then
             ' DefaultButton2 makes "No" the default, so pressing Enter does not delete the note.
             If MsgBox("Da li zelite da obrisete Belesku iz svog projekta?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2) = MsgBoxResult.Yes Then
                 rtb1.Text = ""
@@ -310,7 +310,7 @@ Partial Public Class Form1
 
     Private Sub ToolStripButton12_Click(sender As Object, e As EventArgs) Handles ToolStripButton12.Click
         If Form7.TextBox11.Text = "" Then MsgBox("Izaberite folder projekta.", MsgBoxStyle.Exclamation) : Exit Sub
-        If System.IO.File.Exists(Form7.TextBox11.Text & "\Beleske.klf") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text & "\Beleske.klf") Then
             rtb1.Text = System.IO.File.ReadAllText(Form7.TextBox11.Text & "\Beleske.klf")
         End If
     End Sub

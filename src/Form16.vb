@@ -88,7 +88,7 @@ Partial Public Class Form16
         Panel1.Left = TabPage1.Width / 2 - Panel1.Width / 2
 
         'ucitavanje proracuna u listview
-        If System.IO.File.Exists(Form7.TextBox11.Text & "\Troskovi.klf") = True Then
+        If System.IO.File.Exists(Form7.TextBox11.Text & "\Troskovi.klf") Then
             Dim lines As String()
             lines = System.IO.File.ReadAllLines(Form7.TextBox11.Text & "\Troskovi.klf")
             Dim line As String
