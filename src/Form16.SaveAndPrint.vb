@@ -109,13 +109,12 @@ Partial Public Class Form16
         ' Get the column format for e.MarginBounds.Left/Right/Width/Height.
         Dim sf As New StringFormat()
 
-        Dim ff As Single
-        ff = e.Graphics.MeasureString(pagenum, ListView1.Font).Width
+        Dim pagenumWidth As Single
+        pagenumWidth = e.Graphics.MeasureString(pagenum, ListView1.Font).Width
 
         imageToPrint = PictureBox3.Image
-        Dim imgToResize As System.Drawing.Image = imageToPrint
         Dim size As New Size(64, 64)
-        Dim resizedImage As New Bitmap(imgToResize, size)
+        Dim resizedImage As New Bitmap(imageToPrint, size)
 
         ' The x position uses the unscaled image width, so a wider or narrower PictureBox3.Image
         ' shifts the 64x64 logo on the page.
@@ -200,7 +199,7 @@ Partial Public Class Form16
 
                 ' The page number and title block are drawn here and again after the loop so every
                 ' page carries them; the two blocks must be kept identical.
-                e.Graphics.DrawString(pagenum, ListView1.Font, Brushes.Black, (e.PageBounds.Width - ff) / 2, e.PageBounds.Bottom - ListView1.Font.Height * 2)
+                e.Graphics.DrawString(pagenum, ListView1.Font, Brushes.Black, (e.PageBounds.Width - pagenumWidth) / 2, e.PageBounds.Bottom - ListView1.Font.Height * 2)
                 e.Graphics.DrawString("DraveTia Software", font, Brushes.Black, 38, e.PageBounds.Top + 20)
                 e.Graphics.DrawString("Troskovi Izrade Kuhinje", font1, Brushes.Black, 38, e.PageBounds.Top + 40)
                 e.Graphics.DrawString("Kupac:   " + Form7.TextBox12.Text, font2, Brushes.Black, 40, e.PageBounds.Top + 60)
@@ -275,7 +274,7 @@ Partial Public Class Form16
         Next itemIndex
 
         ' End of the last page.
-        e.Graphics.DrawString(pagenum, ListView1.Font, Brushes.Black, (e.PageBounds.Width - ff) / 2, e.PageBounds.Bottom - ListView1.Font.Height * 2)
+        e.Graphics.DrawString(pagenum, ListView1.Font, Brushes.Black, (e.PageBounds.Width - pagenumWidth) / 2, e.PageBounds.Bottom - ListView1.Font.Height * 2)
         e.Graphics.DrawString("DraveTia Software", font, Brushes.Black, 38, e.PageBounds.Top + 20)
         e.Graphics.DrawString("Troskovi Izrade Kuhinje", font1, Brushes.Black, 38, e.PageBounds.Top + 40)
         e.Graphics.DrawString("Kupac:   " + Form7.TextBox12.Text, font2, Brushes.Black, 40, e.PageBounds.Top + 60)
