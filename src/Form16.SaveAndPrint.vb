@@ -294,8 +294,8 @@ Partial Public Class Form16
     Private Sub Form16_LocationChanged(sender As Object, e As EventArgs) Handles MyBase.LocationChanged
         ' Form19 is centred horizontally on this form with its top at this form's vertical middle;
         ' e.g. Top 100 and Height 400 put Form19.Top at 300.
-        Form19.Top = Me.Top + ((Me.Height) / 2)
-        Form19.Left = Me.Left + ((Me.Width - Form19.Width) / 2)
+        Form19.Top = Me.Top + Me.Height / 2
+        Form19.Left = Me.Left + (Me.Width - Form19.Width) / 2
         Form19.TopMost = True
     End Sub
 
@@ -341,8 +341,8 @@ Partial Public Class Form16
             Form19.Button1.Visible = True
             Form19.Button1.Location = New Point(267, 108)
             Form19.Label2.Text = "Izmena Stavke"
-            Form19.Top = Me.Top + ((Me.Height) / 2)
-            Form19.Left = Me.Left + ((Me.Width - Form19.Width) / 2)
+            Form19.Top = Me.Top + Me.Height / 2
+            Form19.Left = Me.Left + (Me.Width - Form19.Width) / 2
             Form19.TopMost = True
             Form19.Show()
 
@@ -363,8 +363,8 @@ Partial Public Class Form16
             Form19.Button2.Visible = True
             Form19.Button2.Location = New Point(267, 108)
             Form19.Label2.Text = "Nova Stavka"
-            Form19.Top = Me.Top + ((Me.Height) / 2)
-            Form19.Left = Me.Left + ((Me.Width - Form19.Width) / 2)
+            Form19.Top = Me.Top + Me.Height / 2
+            Form19.Left = Me.Left + (Me.Width - Form19.Width) / 2
             Form19.TopMost = True
             Form19.Show()
 
