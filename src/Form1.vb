@@ -48,7 +48,6 @@ Partial Public Class Form1
         PictureBox14.Image = PictureBox15.Image
         If e.Button = MouseButtons.Left Then
             Dim dx As Integer = e.X - StartPoint.X
-            Dim dy As Integer = e.Y - StartPoint.Y
             ' Panel4 is dragged horizontally only. Its vertical position never changes here.
             Panel4.Location = New Point(Panel4.Location.X + dx, Panel4.Location.Y)
         End If
@@ -61,7 +60,6 @@ Partial Public Class Form1
     Private Sub Label2_MouseMove(sender As Object, e As MouseEventArgs) Handles Label2.MouseMove
         If e.Button = MouseButtons.Left Then
             Dim dx As Integer = e.X - StartPoint.X
-            Dim dy As Integer = e.Y - StartPoint.Y
             Panel4.Location = New Point(Panel4.Location.X + dx, Panel4.Location.Y)
         End If
     End Sub

@@ -96,7 +96,6 @@ Partial Public Class Form16
         ' the monitor.
         Dim g As Graphics = Me.CreateGraphics
         Dim dpix As Integer = g.DpiX
-        Dim dpiy As Integer = g.DpiY
         g.Dispose()
 
         Dim itembounds As Rectangle = Rectangle.Empty
