@@ -96,7 +96,6 @@ Partial Public Class Form16
         ' the monitor.
         Dim g As Graphics = Me.CreateGraphics
         Dim dpix As Integer = g.DpiX
-        Dim dpiy As Integer = g.DpiY
         g.Dispose()
 
         Dim itembounds As Rectangle = Rectangle.Empty
@@ -109,13 +108,12 @@ Partial Public Class Form16
         ' Get the column format for e.MarginBounds.Left/Right/Width/Height.
         Dim sf As New StringFormat()
 
-        Dim ff As Single
-        ff = e.Graphics.MeasureString(pagenum, ListView1.Font).Width
+        Dim pagenumWidth As Single
+        pagenumWidth = e.Graphics.MeasureString(pagenum, ListView1.Font).Width
 
         imageToPrint = PictureBox3.Image
-        Dim imgToResize As System.Drawing.Image = imageToPrint
         Dim size As New Size(64, 64)
-        Dim resizedImage As New Bitmap(imgToResize, size)
+        Dim resizedImage As New Bitmap(imageToPrint, size)
 
         ' The x position uses the unscaled image width, so a wider or narrower PictureBox3.Image
         ' shifts the 64x64 logo on the page.
@@ -200,7 +198,7 @@ Partial Public Class Form16
 
                 ' The page number and title block are drawn here and again after the loop so every
                 ' page carries them; the two blocks must be kept identical.
-                e.Graphics.DrawString(pagenum, ListView1.Font, Brushes.Black, (e.PageBounds.Width - ff) / 2, e.PageBounds.Bottom - ListView1.Font.Height * 2)
+                e.Graphics.DrawString(pagenum, ListView1.Font, Brushes.Black, (e.PageBounds.Width - pagenumWidth) / 2, e.PageBounds.Bottom - ListView1.Font.Height * 2)
                 e.Graphics.DrawString("DraveTia Software", font, Brushes.Black, 38, e.PageBounds.Top + 20)
                 e.Graphics.DrawString("Troskovi Izrade Kuhinje", font1, Brushes.Black, 38, e.PageBounds.Top + 40)
                 e.Graphics.DrawString("Kupac:   " + Form7.TextBox12.Text, font2, Brushes.Black, 40, e.PageBounds.Top + 60)
@@ -275,7 +273,7 @@ Partial Public Class Form16
         Next itemIndex
 
         ' End of the last page.
-        e.Graphics.DrawString(pagenum, ListView1.Font, Brushes.Black, (e.PageBounds.Width - ff) / 2, e.PageBounds.Bottom - ListView1.Font.Height * 2)
+        e.Graphics.DrawString(pagenum, ListView1.Font, Brushes.Black, (e.PageBounds.Width - pagenumWidth) / 2, e.PageBounds.Bottom - ListView1.Font.Height * 2)
         e.Graphics.DrawString("DraveTia Software", font, Brushes.Black, 38, e.PageBounds.Top + 20)
         e.Graphics.DrawString("Troskovi Izrade Kuhinje", font1, Brushes.Black, 38, e.PageBounds.Top + 40)
         e.Graphics.DrawString("Kupac:   " + Form7.TextBox12.Text, font2, Brushes.Black, 40, e.PageBounds.Top + 60)
@@ -295,8 +293,8 @@ Partial Public Class Form16
     Private Sub Form16_LocationChanged(sender As Object, e As EventArgs) Handles MyBase.LocationChanged
         ' Form19 is centred horizontally on this form with its top at this form's vertical middle;
         ' e.g. Top 100 and Height 400 put Form19.Top at 300.
-        Form19.Top = Me.Top + ((Me.Height) / 2)
-        Form19.Left = Me.Left + ((Me.Width - Form19.Width) / 2)
+        Form19.Top = Me.Top + Me.Height / 2
+        Form19.Left = Me.Left + (Me.Width - Form19.Width) / 2
         Form19.TopMost = True
     End Sub
 
@@ -342,8 +340,8 @@ Partial Public Class Form16
             Form19.Button1.Visible = True
             Form19.Button1.Location = New Point(267, 108)
             Form19.Label2.Text = "Izmena Stavke"
-            Form19.Top = Me.Top + ((Me.Height) / 2)
-            Form19.Left = Me.Left + ((Me.Width - Form19.Width) / 2)
+            Form19.Top = Me.Top + Me.Height / 2
+            Form19.Left = Me.Left + (Me.Width - Form19.Width) / 2
             Form19.TopMost = True
             Form19.Show()
 
@@ -364,8 +362,8 @@ Partial Public Class Form16
             Form19.Button2.Visible = True
             Form19.Button2.Location = New Point(267, 108)
             Form19.Label2.Text = "Nova Stavka"
-            Form19.Top = Me.Top + ((Me.Height) / 2)
-            Form19.Left = Me.Left + ((Me.Width - Form19.Width) / 2)
+            Form19.Top = Me.Top + Me.Height / 2
+            Form19.Left = Me.Left + (Me.Width - Form19.Width) / 2
             Form19.TopMost = True
             Form19.Show()
 
