@@ -1,6 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents KuhinjsiElementiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FajlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

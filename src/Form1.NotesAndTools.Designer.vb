@@ -1,6 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents OtvoriToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrintDocument2 As System.Drawing.Printing.PrintDocument
     Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator

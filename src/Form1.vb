@@ -1,6 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     Private StartPoint As Point
 
     Friend WithEvents PrikaziPodatkeUExceluToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -1,6 +1,4 @@
 Partial Public Class Form10
-    Inherits System.Windows.Forms.Form
-
     Private Sub ListView2_ColumnClick(sender As Object, e As ColumnClickEventArgs) Handles ListView2.ColumnClick
         ' Only the dimensions column reacts; if Label37 holds any other text, nothing changes.
         If e.Column = 1 Then

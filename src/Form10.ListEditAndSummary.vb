@@ -1,6 +1,4 @@
 Partial Public Class Form10
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox

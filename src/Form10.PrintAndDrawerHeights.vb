@@ -1,6 +1,4 @@
 Partial Public Class Form10
-    Inherits System.Windows.Forms.Form
-
     Private Sub PrintDetails(ByRef e As PrintPageEventArgs)
         imageToPrint = PictureBox3.Image
         imageToPrint1 = PictureBox1.Image

@@ -1,6 +1,4 @@
 Partial Public Class Form10
-    Inherits System.Windows.Forms.Form
-
     Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
         ' The stop test compares text, so the timer halts only when TextBox7 reads exactly "0".
         ' Ticks change nothing while TextBox8 is enabled.

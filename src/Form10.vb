@@ -1,6 +1,4 @@
 Partial Public Class Form10
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents ComboBox6 As System.Windows.Forms.ComboBox

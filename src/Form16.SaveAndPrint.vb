@@ -1,6 +1,4 @@
 Partial Public Class Form16
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Saves the list as a pipe-delimited text file, one line per row with its four columns in
     ''' order. A total row holding Label7's text is appended first so it is written as the last

@@ -1,6 +1,4 @@
 Partial Public Class Form16
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents Panel20 As System.Windows.Forms.Panel
     Friend WithEvents Panel29 As System.Windows.Forms.Panel
     Friend WithEvents Label13 As System.Windows.Forms.Label
@@ -242,7 +240,7 @@ Partial Public Class Form16
         End If
     End Sub
 
-    Private Sub ListView2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.SelectedIndexChanged
+    Private Sub ListView1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.SelectedIndexChanged
 
     End Sub
     Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -1,6 +1,4 @@
 Partial Public Class Form2
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Opens the shared element dialog (Form10) for the appliance in PictureBox26 and fills it from
     ''' this form. Form10 is the default form instance, so its controls keep whatever an earlier

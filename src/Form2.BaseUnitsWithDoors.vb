@@ -1,6 +1,4 @@
 Partial Public Class Form2
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
     Friend WithEvents Maska1 As System.Windows.Forms.PictureBox

@@ -1,6 +1,4 @@
 Partial Public Class Form2
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox

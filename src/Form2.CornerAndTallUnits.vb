@@ -1,6 +1,4 @@
 Partial Public Class Form2
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents PictureBox19 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox20 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox21 As System.Windows.Forms.PictureBox

@@ -1,6 +1,4 @@
 Partial Public Class Form2
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox

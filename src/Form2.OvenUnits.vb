@@ -1,6 +1,4 @@
 Partial Public Class Form2
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents PictureBox23 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox22 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox25 As System.Windows.Forms.PictureBox

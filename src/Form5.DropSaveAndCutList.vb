@@ -1,6 +1,4 @@
 Partial Public Class Form5
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog

@@ -1,6 +1,4 @@
 Partial Public Class Form5
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Every hover handler highlights exactly one entry and resets the other seven to black.
     ''' </summary>

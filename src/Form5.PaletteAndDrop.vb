@@ -1,6 +1,4 @@
 Partial Public Class Form5
-    Inherits System.Windows.Forms.Form
-
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         ' Tab indexes 0 to 7 must stay in the same order as the eight tab pages, because each
         ' index picks one category text. Any other index, such as -1 when no tab is selected,

@@ -1,6 +1,4 @@
 Partial Public Class Form5
-   Inherits System.Windows.Forms.Form
-
    Private Sub PictureBox47_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox47.Click
 
    End Sub

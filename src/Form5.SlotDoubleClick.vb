@@ -1,6 +1,4 @@
 Partial Public Class Form5
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Top-row element 10. Top-row handlers keep the box's size and the bottom row as they are:
     ''' they only re-chain the top row's Lefts and resize the panel.

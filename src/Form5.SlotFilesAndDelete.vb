@@ -1,6 +1,4 @@
 Partial Public Class Form5
-    Inherits System.Windows.Forms.Form
-
     ' Image.Save(path) hands the path to GDI+ as it stands, which reads "\" as a folder separator only
     ' on Windows; the file itself is written by System.IO, as every other file of the project is.
     ' A slot without a picture fails in Save, before any file is written.

@@ -1,6 +1,4 @@
 Partial Public Class Form5
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Set only in PBs_MouseMove, to the picture box a drag starts from.
     ''' </summary>
