@@ -209,9 +209,9 @@ Partial Public Class Form2
         Form10.minus2.Visible = False
         Form10.minus3.Visible = False
 
-        ' Like every preset with drawers, this one shows plus1 and minus1 and narrows this box. At x 200 with
-        ' width 43 it ends at 243, still inside the 183 to 261 span the other presets use. That
-        ' leaves 17 px on the left and 18 px on the right.
+        ' Like every preset with drawers, this one shows plus1 and minus1 and narrows this box.
+        ' At x 200 with width 43 it ends at 243, still inside the 183 to 261 span the other
+        ' presets use. That leaves 17 px on the left and 18 px on the right.
         Form10.TextBox5.Location = New Point(200, 56)
         Form10.TextBox5.Width = 43
         Form10.TextBox5.Height = 20

@@ -20,8 +20,8 @@ Partial Public Class Form5
         PictureBox25.Left = PictureBox18.Left + PictureBox18.Width
         PictureBox42.Left = PictureBox25.Left + PictureBox25.Width
         Dim zbirSirina As Integer
-        ' Widths are not changed here, so zbirSirina and zbirSirinaDonjih differ only if the two rows already
-        ' differed before this click.
+        ' Widths are not changed here, so zbirSirina and zbirSirinaDonjih differ only if the two
+        ' rows already differed before this click.
         zbirSirina = PictureBox13.Width + PictureBox14.Width + PictureBox15.Width + PictureBox16.Width + PictureBox18.Width + PictureBox25.Width + PictureBox42.Width + 5
         Dim zbirSirinaDonjih As Integer
         zbirSirinaDonjih = PictureBox4.Width + PictureBox10.Width + PictureBox11.Width + PictureBox12.Width + PictureBox17.Width + PictureBox26.Width + PictureBox43.Width + 5
